@@ -1,0 +1,29 @@
+Partial Class frmConditionDetail
+    Inherits System.Windows.Forms.Form
+
+    Partial Public Class ComboItem
+
+        Sub New(ByVal id As Short, ByVal name As Object)
+            Me.Id = id
+            Me.Name = name
+        End Sub
+        ''' <summary>
+        ''' Must match the Id member's name exactly, since list binding finds the key by this
+        ''' string.
+        ''' </summary>
+        Public Shared ReadOnly Property ValueString() As String
+            Get
+                Return "Id"
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' Likewise must match the Name member exactly.
+        ''' </summary>
+        Public Shared ReadOnly Property DisplayString() As String
+            Get
+                Return "Name"
+            End Get
+        End Property
+    End Class
+End Class
