@@ -176,6 +176,7 @@ Partial Friend Class frmConditionDetail
 		Call set_AcFreq_combo(_Combo6_2)
 		Call set_AcVMcPoint_combo(_Combo6_3)
 
+		seidoDataSource = Combo3(0).Items.Cast(Of String).Select(Function(s, n) New ComboItem(n, s)).ToList()
 		InitGrid()
 
 		Call disp_common_header(vaSpread1, NormalDefine.Edit_jyouken) '常に更新されている部分
