@@ -173,6 +173,7 @@ Module Module1
         On Error Resume Next
         Call InitializeGrobalParam()
         Call LoadEnviron()
+        Excel_exe_path = get_excel_path()
 
         ' Structure assignment copies the values, so later edits to ConnectInput do not reach
         ' ConnectPreset, which save_spread_datas uses for the backup folder.

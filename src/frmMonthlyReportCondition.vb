@@ -409,7 +409,7 @@ file_in_err:
 
                 dp = New DisplayConditionType.DISPLAY_PARAM
                 With dp
-                    .FieldName = VBCommon.Util.ConstUtil.MonthInfoDayColumnName(day)
+                    .FieldName = VBCommon.Util.ConstUtil.MonthInfoDayColumnName & day
                     .Title = day.ToString & "日"
                     .FieldType = DisplayConditionType.DISPLAY_PARAM.FIELD_TYPE.NUMERIC_TYPE
                     .Format = "0"

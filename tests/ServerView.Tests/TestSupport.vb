@@ -1,0 +1,126 @@
+Imports System.Threading
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' What the tests share: a fresh database from the program's schema, rows put into it, the UI
+''' run on a thread of its own, and answers to the dialogs (MsgBox or forms) that a job opens.
+''' </summary>
+Public Module TestSupport
+
+    ''' <summary>
+    ''' Makes an empty program folder with a database made from schema.sql, and opens it as
+    ''' Module1.ConnectDB does. Returns the folder, which is also APP_PATH.
+    ''' </summary>
+    Public Function NewDatabase() As String
+        Dim dir = Path.Combine(Path.GetTempPath(), "sv" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        APP_PATH = dir
+        Dim file = Path.Combine(dir, "ServerView.db")
+        Using cn As New SqliteConnection("Data Source=" & file)
+            cn.Open()
+            Using cmd = cn.CreateCommand()
+                cmd.CommandText = IO.File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql"))
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Seisekisho.Initialize()
+        ConnectPreset = New SERVER_VIEW_SETTING_TYPE With {.csv_backup_folder = Path.Combine(dir, "backup"), .search_caution = 1000}
+        ConnectInput = ConnectPreset
+        NormalDefine.Database = New VBCommon.Util.Database(file)
+        Assert.True(NormalDefine.Database.Connect())
+        Return dir
+    End Function
+
+    ''' <summary>
+    ''' Inserts one row: Insert("Effect", "Kishu", "A", "LotTest", 1, ...).
+    ''' </summary>
+    Public Sub Insert(table As String, ParamArray pairs() As Object)
+        Dim names As New List(Of String)
+        Using cn As New SqliteConnection("Data Source=" & Path.Combine(APP_PATH, "ServerView.db"))
+            cn.Open()
+            Using cmd = cn.CreateCommand()
+                For i = 0 To pairs.Length - 1 Step 2
+                    names.Add(CStr(pairs(i)))
+                    cmd.Parameters.AddWithValue("@p" & i, pairs(i + 1))
+                Next
+                cmd.CommandText = "insert into " & table & " (" & String.Join(",", names) & ") values (" &
+                    String.Join(",", Enumerable.Range(0, names.Count).Select(Function(n) "@p" & (n * 2))) & ")"
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The first cell of a query on the test database.
+    ''' </summary>
+    Public Function Scalar(sql As String) As Object
+        Using cn As New SqliteConnection("Data Source=" & Path.Combine(APP_PATH, "ServerView.db"))
+            cn.Open()
+            Using cmd = cn.CreateCommand()
+                cmd.CommandText = sql
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Runs a job on a UI thread of its own, so that its forms' default instances are new, and
+    ''' fails the test if it throws or takes longer than a minute.
+    ''' </summary>
+    Public Sub RunUI(job As Action)
+        Dim failure As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Try
+                                    job()
+                                Catch ex As Exception
+                                    failure = ex
+                                End Try
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        If Not t.Join(60000) Then Throw New TimeoutException("the job did not end")
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>
+    ''' Answers the dialogs that open from now on, in order: each answer gets the next form that
+    ''' comes up (a MsgBox is a form too) and the text it shows. Call on the UI thread before the job.
+    ''' </summary>
+    Public Function Answer(ParamArray answers() As Action(Of Form, String)) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim known As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim queue As New Queue(Of Action(Of Form, String))(answers)
+        Dim timer As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim frm = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso Not known.Contains(f))
+                                   If frm Is Nothing Then Exit Sub
+                                   known.Add(frm)
+                                   Dim text = DialogText(frm)
+                                   seen.Add(text)
+                                   If queue.Count = 0 Then
+                                       timer.Stop()
+                                   Else
+                                       queue.Dequeue()(frm, text)
+                                   End If
+                               End Sub
+        timer.Start()
+        Return seen
+    End Function
+
+    ''' <summary>
+    ''' An answer that clicks the button with this caption ("OK", "Yes", "No", "ＯＫ"...).
+    ''' </summary>
+    Public Function Click(caption As String) As Action(Of Form, String)
+        Return Sub(frm, text) Buttons(frm).First(Function(b) b.Text.Replace("&", "") = caption).PerformClick()
+    End Function
+
+    Private Function Buttons(parent As Control) As IEnumerable(Of Button)
+        Return parent.Controls.OfType(Of Button)().Concat(parent.Controls.Cast(Of Control)().SelectMany(Function(c) Buttons(c)))
+    End Function
+
+    ' A MsgBox under mono draws its text itself and keeps it in a private field.
+    Private Function DialogText(frm As Form) As String
+        Dim field = frm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(field Is Nothing, frm.Text, CStr(field.GetValue(frm)))
+    End Function
+End Module
