@@ -303,7 +303,7 @@ Module Lot_Set_Access
         Dim pos As Int16
         Dim i As Int16
         Dim fn_opened As Boolean
-        Dim jrs(jyouken_fields_max) As String 'フィールド値
+        Dim jrs(JYOUKEN_FIELD_MAX) As String 'フィールド値
 
         'ファイルオープンできるか
         fn_opened = False
@@ -344,7 +344,7 @@ Module Lot_Set_Access
                 '検査条件サブレコード
                 Call jyouken_to_rs(jrs, Lot_sets(pos).Jyouken)
                 WriteLine(filestream, "Jyouken")
-                For i = 0 To jyouken_fields_max
+                For i = 0 To JYOUKEN_FIELD_MAX
                     WriteLine(filestream, jyouken_Fields(i))
                     WriteLine(filestream, jrs(i))
                 Next
@@ -393,7 +393,7 @@ save_err_close:
         Dim pos2 As Int16
         Dim i As Int16
         Dim fn_opened As Boolean
-        Dim jrs(jyouken_fields_max) As String
+        Dim jrs(JYOUKEN_FIELD_MAX) As String
 
         clear_all_lot_set()
 
@@ -472,9 +472,9 @@ save_err_close:
                 Case "Jyouken"
                     ' Each name read is looked up in jyouken_Fields, so fields may come in any
                     ' order. Values collect in jrs and are decoded when the lot is committed.
-                    For pos2 = 0 To jyouken_fields_max
+                    For pos2 = 0 To JYOUKEN_FIELD_MAX
                         Input(filestream, tbuf)
-                        For t_pos = 0 To jyouken_fields_max
+                        For t_pos = 0 To JYOUKEN_FIELD_MAX
                             If jyouken_Fields(t_pos) = tbuf Then
                                 Input(filestream, tbuf)
                                 jrs(t_pos) = tbuf
