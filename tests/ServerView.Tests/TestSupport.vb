@@ -64,6 +64,13 @@ Public Module TestSupport
     End Function
 
     ''' <summary>
+    ''' The program's default form instances (frmMenu, frmEffectList...) of the calling thread.
+    ''' </summary>
+    Friend Function Forms() As My.MyProject.MyForms
+        Return My.MyProject.Forms
+    End Function
+
+    ''' <summary>
     ''' Runs a job on a UI thread of its own, so that its forms' default instances are new, and
     ''' fails the test if it throws or takes longer than a minute.
     ''' </summary>
