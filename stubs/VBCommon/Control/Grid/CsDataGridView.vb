@@ -79,6 +79,11 @@ Namespace VBCommon.Control.Grid
             End Function
         End Class
 
+        Protected Overrides Sub OnCellBeginEdit(ByVal e As DataGridViewCellCancelEventArgs)
+            If Not ContainsFocus Then e.Cancel = True : Return
+            MyBase.OnCellBeginEdit(e)
+        End Sub
+
         Protected Overrides Sub OnEditingControlShowing(ByVal e As DataGridViewEditingControlShowingEventArgs)
             MyBase.OnEditingControlShowing(e)
             RemoveHandler e.Control.KeyPress, AddressOf NumberKeyPress
