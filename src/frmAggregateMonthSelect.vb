@@ -7,7 +7,7 @@ Partial Friend Class frmAggregateMonthSelect
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOk.Click
         ' Stored as an OLE Automation date number, which the caller reads back after the dialog
         ' closes.
-        frmAggregateMonthSelect_date = DateTimePicker1.Value.ToOADate()
+        frmAggregateMonthSelect_date = DateSerial(DateTimePicker1.Value.Year, DateTimePicker1.Value.Month, 1).ToOADate()
         Me.Close()
     End Sub
     '**********************************************************************************

@@ -73,7 +73,7 @@ Namespace VBCommon.Dao
                 While reader.Read()
                     Dim row As New List(Of String)
                     For i As Integer = 0 To reader.FieldCount - 1
-                        row.Add(TypeConverterUtil.ToString(reader.GetValue(i), String.Empty))
+                        row.Add(TypeConverterUtil.ToString(ValueOf(reader, i), String.Empty))
                     Next
                     rows.Add(row)
                 End While
@@ -117,12 +117,18 @@ Namespace VBCommon.Dao
                 While reader.Read()
                     Dim entity As New TEntity
                     For i As Integer = 0 To props.Length - 1
-                        If props(i) IsNot Nothing Then props(i).SetValue(entity, ConvertTo(reader.GetValue(i), props(i).PropertyType))
+                        If props(i) IsNot Nothing Then props(i).SetValue(entity, ConvertTo(ValueOf(reader, i), props(i).PropertyType))
                     Next
                     list.Add(entity)
                 End While
             End Using
             Return list
+        End Function
+
+        ''' <summary>The cell's value; Mono.Data.Sqlite gives a column declared REAL as Single, so that one is read as the stored Double.</summary>
+        Private Shared Function ValueOf(ByVal reader As SqliteDataReader, ByVal i As Integer) As Object
+            If reader.GetFieldType(i) Is GetType(Single) AndAlso Not reader.IsDBNull(i) Then Return reader.GetDouble(i)
+            Return reader.GetValue(i)
         End Function
 
         Private Shared Function ConvertTo(ByVal value As Object, ByVal type As Type) As Object

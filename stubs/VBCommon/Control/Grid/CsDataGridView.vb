@@ -8,6 +8,14 @@ Namespace VBCommon.Control.Grid
         ''' <summary>When True, every cell takes only digits, "." and "-" while edited.</summary>
         Public Property IsOnlyInputNumber As Boolean
 
+        ''' <summary>
+        ''' Raises CellValueNeeded only in virtual mode, as .NET does (mono raises it for every empty
+        ''' unbound cell).
+        ''' </summary>
+        Protected Overrides Sub OnCellValueNeeded(ByVal e As DataGridViewCellValueEventArgs)
+            If VirtualMode Then MyBase.OnCellValueNeeded(e)
+        End Sub
+
         ''' <summary>Clears the value of every cell.</summary>
         Public Sub ClearText()
             For Each row As DataGridViewRow In Rows
@@ -121,9 +129,30 @@ Namespace VBCommon.Control.Grid
             MyBase.OnKeyUp(e)
         End Sub
 
+        ''' <summary>
+        ''' Draws the text of a cell lower than a line of its font clipped to the cell, as Windows
+        ''' does (under mono, libgdiplus leaves such text out).
+        ''' </summary>
+        Private Sub PaintClippedText(ByVal e As DataGridViewCellPaintingEventArgs)
+            Dim h As Integer = e.CellStyle.Font.Height
+            If e.Handled OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse e.CellBounds.Height - 4 >= h Then Return
+            e.Paint(e.ClipBounds, e.PaintParts And Not DataGridViewPaintParts.ContentForeground)
+            Dim a As Integer = e.CellStyle.Alignment
+            Dim flags = TextFormatFlags.NoPrefix Or If((a And &H444) <> 0, TextFormatFlags.Right, If((a And &H222) <> 0, TextFormatFlags.HorizontalCenter, TextFormatFlags.Left))
+            Dim selected As Boolean = (e.State And DataGridViewElementStates.Selected) <> 0
+            Dim saved = e.Graphics.Save()
+            e.Graphics.IntersectClip(e.CellBounds)
+            TextRenderer.DrawText(e.Graphics, Convert.ToString(e.FormattedValue), e.CellStyle.Font,
+                                  New Rectangle(e.CellBounds.X + 2, e.CellBounds.Y + (e.CellBounds.Height - h) \ 2, e.CellBounds.Width - 4, h),
+                                  If(selected, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor), flags)
+            e.Graphics.Restore(saved)
+            e.Handled = True
+        End Sub
+
         Protected Overrides Sub OnCellPainting(ByVal e As DataGridViewCellPaintingEventArgs)
             MyBase.OnCellPainting(e)
             Dim cell = TextCheckBoxCell(e.ColumnIndex, e.RowIndex)
+            If cell Is Nothing Then PaintClippedText(e)
             If e.Handled OrElse cell Is Nothing Then Return
             e.PaintBackground(e.ClipBounds, cell.Selected)
             Dim glyph = CheckBoxRenderer.GetGlyphSize(e.Graphics, VisualStyles.CheckBoxState.UncheckedNormal)
