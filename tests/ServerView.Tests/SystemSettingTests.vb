@@ -33,7 +33,6 @@ Public Class SystemSettingTests
                   Forms.frmMenu.Show()
                   Forms.frmMenu.Command1(7).PerformClick()
                   Forms.frmMenu.Command1(8).PerformClick()
-                  DisposeDialogs()
               End Sub)
         Assert.Equal({"ＣＳＶファイルバックアップパス", "このアプリケーションを次回起動した時から、設定が有効となります。"}, seen.Skip(1).Take(2))
         Restart()
@@ -72,7 +71,6 @@ Public Class SystemSettingTests
                          End Sub)
                   Forms.frmMenu.Command1(7).PerformClick()
                   Forms.frmMenu.Close()
-                  DisposeDialogs()
               End Sub)
         Assert.Equal({"検索警告数の閾値は数値で入力して下さい。", "検索警告数の閾値を入力して下さい。", "CSVバックアップフォルダが存在しません。", "ＣＳＶファイルバックアップパス"}, seen.Skip(1).Take(4))
         Assert.Equal(Path.Combine(dir, "none"), afterFolderCancel)
@@ -128,7 +126,6 @@ Public Class SystemSettingTests
                   Forms.frmMenu.Show()
                   Forms.frmMenu.Command1(1).PerformClick()
                   Forms.frmMenu.Close()
-                  DisposeDialogs()
               End Sub)
         Assert.Contains("結果レコードが大きくなりました。 [6]件", String.Join("|", seen))
         For i = 1 To 50
@@ -146,7 +143,6 @@ Public Class SystemSettingTests
         RunUI(Sub()
                   Forms.frmMenu.Show()
                   Forms.frmMenu.Close()
-                  DisposeDialogs()
               End Sub)
         ConnectInput = New SERVER_VIEW_SETTING_TYPE
         LoadEnviron()
@@ -165,21 +161,9 @@ Public Class SystemSettingTests
                   Forms.frmMenu.Show()
                   Forms.frmMenu.Command1(7).PerformClick()
                   Forms.frmMenu.Close()
-                  DisposeDialogs()
               End Sub)
         Return shown
     End Function
-
-    ''' <summary>
-    ''' A closed modal form is kept; dispose the ones a job used while their thread lives (mono fails
-    ''' to dispose them later from the finalizer, and the test run then times out at its end).
-    ''' </summary>
-    Private Shared Sub DisposeDialogs()
-        Forms.frmSystemSetting = Nothing
-        Forms.frmFolderSelect = Nothing
-        Forms.frmSearchResult = Nothing
-        Forms.frmEffectSearchCondition = Nothing
-    End Sub
 
     Private Shared Sub DoubleClick(ctl As Control)
         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})

@@ -81,12 +81,24 @@ Public Module TestSupport
                                     job()
                                 Catch ex As Exception
                                     failure = ex
+                                Finally
+                                    DisposeForms()
                                 End Try
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
         If Not t.Join(60000) Then Throw New TimeoutException("the job did not end")
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ' A closed modal form stays in its default instance: dispose them all while their thread lives
+    ' (mono fails to dispose them later from the finalizer, and the run then times out at its end).
+    Private Sub DisposeForms()
+        Dim instances = My.MyProject.Forms
+        For Each field In instances.GetType().GetFields().Where(Function(f) GetType(Form).IsAssignableFrom(f.FieldType))
+            CType(field.GetValue(instances), Form)?.Dispose()
+            field.SetValue(instances, Nothing)
+        Next
     End Sub
 
     ''' <summary>
