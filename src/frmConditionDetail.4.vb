@@ -26,9 +26,9 @@ Partial Friend Class frmConditionDetail
         Else
             Me.Combo4(idx).SelectedIndex = sk_1.idx
             For i = 0 To 2
-                ' Pads the number with four spaces, e.g. 1 becomes "    1" and -1 becomes "
-                ' -1".
-                ary1 = Strings.Format(sk_1.Blk(i).Use, "    0;    -0")
+                ' The 判定適用 check column holds "1" (ticked) or "0", as the other check
+                ' columns do.
+                ary1 = VB6.Format(sk_1.Blk(i).Use, "")
                 Me.vaSpread5.DataGridViewArray(idx)(1, i).Value = ary1
                 If sk_1.Blk(i).Use = 0 Then
                     ary1 = ""
@@ -67,7 +67,7 @@ Partial Friend Class frmConditionDetail
         Else
             Me.Combo4(idx).SelectedIndex = sk_2.idx
             For i = 0 To 12
-                ary1 = Strings.Format(sk_2.Blk(i).Use, "    0;    -0")
+                ary1 = VB6.Format(sk_2.Blk(i).Use, "")
                 Me.vaSpread5.DataGridViewArray(idx)(1, i).Value = ary1
                 If sk_2.Blk(i).Use = 0 Then
                     ary1 = ""
@@ -107,7 +107,7 @@ Partial Friend Class frmConditionDetail
         Else
             Me.Combo4(idx).SelectedIndex = sk_3.idx
             For i = 0 To 30
-                ary1 = Strings.Format(sk_3.Blk(i).Use, "    0;    -0")
+                ary1 = VB6.Format(sk_3.Blk(i).Use, "")
                 Me.vaSpread5.DataGridViewArray(idx)(1, i).Value = ary1
                 If sk_3.Blk(i).Use = 0 Then
                     ary1 = ""
