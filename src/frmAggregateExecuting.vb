@@ -349,8 +349,8 @@ Friend Class frmAggregateExecuting
             VB6.Format(cnt, "") _
         )
         meanvals = EffectList.Select(Of Double)(Function(data) data.VdR).ToList()
-        stdevvals = EffectList.Select(Of Double)(Function(data) data.VdR).ToList()
-        meanstdvals = EffectList.Select(Of Double)(Function(data) data.VdR).ToList()
+        stdevvals = EffectList.Select(Of Double)(Function(data) data.Vs).ToList()
+        meanstdvals = EffectList.Select(Of Double)(Function(data) data.VsVd).ToList()
         Xl.Sheet.Cells(rng_rw + 4, rng_clm + 2).Value = ( _
             VB6.Format(MathUtil.Mean(meanvals), "0.00") _
         )

@@ -140,9 +140,8 @@ Friend Class frmAggregateExecuting2
             If doevents_stop() = True Then GoTo end_
 
             Dim vSosiSNo As Integer = TypeConverterUtil.ToInteger(ds(i)(0), 0)
-            ' Values are rounded to Integer before formatting, so 12.6 is written as "13.00".
-            Dim vVs As Integer = CInt(TypeConverterUtil.ToDouble(ds(i)(1), 0))
-            Dim vVdRP As Integer = CInt(TypeConverterUtil.ToDouble(ds(i)(2), 0))
+            Dim vVs As Double = TypeConverterUtil.ToDouble(ds(i)(1), 0)
+            Dim vVdRP As Double = TypeConverterUtil.ToDouble(ds(i)(2), 0)
             Dim vKyuuNo As Integer = TypeConverterUtil.ToInteger(ds(i)(3), 0)
 
             Xl.Sheet.Cells(4 + i, 4).Value = VB6.Format(vVs, "0.00")
