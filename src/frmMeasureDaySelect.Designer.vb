@@ -24,6 +24,8 @@ Partial Class frmMeasureDaySelect
         '
         'MonthCalendar1
         '
+        ' At 8pt mono draws the day numbers; at its default 8.25pt it leaves them out.
+        Me.MonthCalendar1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!)
         Me.MonthCalendar1.Location = New System.Drawing.Point(12, 12)
         Me.MonthCalendar1.MaxSelectionCount = 1
         Me.MonthCalendar1.Name = "MonthCalendar1"

@@ -140,7 +140,7 @@ Namespace VBCommon.Control.Grid
         ''' </summary>
         Private Sub PaintClippedText(ByVal e As DataGridViewCellPaintingEventArgs)
             Dim h As Integer = e.CellStyle.Font.Height
-            If e.Handled OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse e.CellBounds.Height - 4 >= h Then Return
+            If e.Handled OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse e.CellBounds.Height - 4 > h Then Return
             e.Paint(e.ClipBounds, e.PaintParts And Not DataGridViewPaintParts.ContentForeground)
             Dim a As Integer = e.CellStyle.Alignment
             Dim flags = TextFormatFlags.NoPrefix Or If((a And &H444) <> 0, TextFormatFlags.Right, If((a And &H222) <> 0, TextFormatFlags.HorizontalCenter, TextFormatFlags.Left))
