@@ -151,6 +151,40 @@ Namespace VBCommon.Control.Grid
             Next
         End Sub
 
+        ''' <summary>
+        ''' A value that code puts into the cell being edited goes into its editor too, as in .NET (mono
+        ''' keeps the editor's old text and writes it back over the value when the edit ends).
+        ''' </summary>
+        Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
+            MyBase.OnCellValueChanged(e)
+            If e.ColumnIndex >= ColumnCount OrElse e.RowIndex >= RowCount OrElse CurrentCellAddress <> New Point(e.ColumnIndex, e.RowIndex) OrElse Not IsCurrentCellInEditMode Then Return
+            If Not IsCurrentCellDirty AndAlso EditingControl.Text <> Convert.ToString(CurrentCell.FormattedValue) Then RefreshEdit()
+        End Sub
+
+        Protected Overrides Function CreateColumnsInstance() As DataGridViewColumnCollection
+            Return New ColumnCollection(Me)
+        End Function
+
+        ''' <summary>
+        ''' Ends the edit before the columns go (mono commits the cell being edited after its column
+        ''' is gone, fails, and leaves the grid unusable).
+        ''' </summary>
+        Private Class ColumnCollection
+            Inherits DataGridViewColumnCollection
+
+            Private ReadOnly grid As DataGridView
+
+            Public Sub New(ByVal grid As DataGridView)
+                MyBase.New(grid)
+                Me.grid = grid
+            End Sub
+
+            Public Overrides Sub Clear()
+                grid.EndEdit()
+                MyBase.Clear()
+            End Sub
+        End Class
+
         ' Column factories. Columns are not sortable by a header click: the forms sort through
         ' SortByList. A maxInputLength of 0 means no limit.
 
