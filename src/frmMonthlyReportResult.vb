@@ -26,7 +26,7 @@ Partial Friend Class frmMonthlyReportResult
     ''' </summary>
     Private StopFlag As Boolean
 
-    Private Sort_Order(3) As Integer
+    Private Sort_Order() As Integer = {-1, -1, -1, -1}
 
     ''' <summary>
     ''' Shared so the caller can fill it before showing the form. Load and the queries read it;
@@ -458,10 +458,10 @@ AppendErrRetry:
     Private Sub vaSpread1_ColumnHeaderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles vaSpread1.ColumnHeaderMouseClick
 
         ' Keeps the last three clicked columns, newest first, e.g. clicking c after [a, b, x]
-        ' gives [c, a, b]. A zero slot counts as empty.
-        If Sort_Order(0) = 0 Then
+        ' gives [c, a, b]. A -1 slot counts as empty.
+        If Sort_Order(0) = -1 Then
             Sort_Order(0) = e.ColumnIndex
-        ElseIf Sort_Order(1) = 0 Then
+        ElseIf Sort_Order(1) = -1 Then
             Sort_Order(1) = Sort_Order(0)
             Sort_Order(0) = e.ColumnIndex
         Else

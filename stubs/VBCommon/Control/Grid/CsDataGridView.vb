@@ -79,6 +79,12 @@ Namespace VBCommon.Control.Grid
             End Function
         End Class
 
+        ''' <summary>Shows a value set by code in the cell being edited (Mono's editing control keeps its old text).</summary>
+        Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
+            MyBase.OnCellValueChanged(e)
+            If IsCurrentCellInEditMode AndAlso CurrentCellAddress = New Point(e.ColumnIndex, e.RowIndex) Then RefreshEdit()
+        End Sub
+
         Protected Overrides Sub OnEditingControlShowing(ByVal e As DataGridViewEditingControlShowingEventArgs)
             MyBase.OnEditingControlShowing(e)
             RemoveHandler e.Control.KeyPress, AddressOf NumberKeyPress
