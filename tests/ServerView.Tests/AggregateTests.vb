@@ -1,5 +1,3 @@
-Imports System.Runtime.ExceptionServices
-
 ''' <summary>
 ''' The aggregation (frmEffectAggregateCondition, opened from the menu) and its groups in
 ''' frmSearchResult. Kishu K1 has lot 1 (3 records) and lot 2 (2 records); K2 has one record.
@@ -56,11 +54,8 @@ Public Class AggregateTests
                           Assert.Equal("||False|False|Unchecked", String.Join("|", frm.Text1(3).Text, frm.Text2(3).Text, frm.Text1(3).Enabled, frm.Text2(3).Enabled, frm.Check2(3).CheckState))
                           Assert.Equal({True, True, False}, {frm.Combo3(2).Visible, frm.Combo5(2).Visible, frm.Combo3(3).Visible})
                           frm.Check1(6).CheckState = CheckState.Checked
-                          Answer(Sub(dlg, text)
-                                     DirectCast(dlg, frmMeasureDaySelect).MonthCalendar1.SetDate(#2024-03-21#)
-                                     Click("ＯＫ")(dlg, text)
-                                 End Sub)
-                          GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.Text1(6), {EventArgs.Empty})
+                          Answer(PickDate(#2024-03-21#))
+                          Raise(frm.Text1(6), "OnClick", EventArgs.Empty)
                           Assert.Equal("2024/03/21", frm.Text1(6).Text)
                           rows = Run(frm)
                           frm.Check3(1).CheckState = CheckState.Unchecked
@@ -73,7 +68,7 @@ Public Class AggregateTests
     <Fact>
     Public Sub SavedCriteriaComeBackWhenLoaded()
         Dim file = Path.Combine(APP_PATH, "lots.SVMS")
-        Dim saved As String = Nothing, loaded As String = Nothing
+        Dim saved As List(Of String) = Nothing, loaded As List(Of String) = Nothing
         WithAggregate(Sub(frm)
                           SetLotAggregation(frm)
                           frm.Check1(6).CheckState = CheckState.Checked
@@ -149,27 +144,7 @@ Public Class AggregateTests
 
     ''' <summary>Opens the aggregation from the menu, runs the job on it once it is shown, then closes it with 閉じる.</summary>
     Private Sub WithAggregate(job As Action(Of frmEffectAggregateCondition))
-        Dim failure As ExceptionDispatchInfo = Nothing
-        RunUI(Sub()
-                  Dim timer As New Windows.Forms.Timer With {.Interval = 200}
-                  AddHandler timer.Tick, Sub()
-                                             timer.Stop()
-                                             Try
-                                                 job(Forms.frmEffectAggregateCondition)
-                                             Catch ex As Exception
-                                                 failure = ExceptionDispatchInfo.Capture(ex)
-                                             End Try
-                                             Forms.frmEffectAggregateCondition.Command1(0).PerformClick()
-                                         End Sub
-                  timer.Start()
-                  Forms.frmMenu.Show()
-                  Forms.frmMenu.Command1(2).PerformClick()
-                  Forms.frmMenu.Close()
-                  ' Disposed here: under mono a dialog's finalizer fails on its owner's fonts.
-                  Forms.frmSearchResult = Nothing
-                  Forms.frmEffectAggregateCondition = Nothing
-              End Sub)
-        failure?.Throw()
+        OnScreen(2, job, Sub(frm) frm.Command1(0).PerformClick())
     End Sub
 
     ''' <summary>試験名称 = K1, grouped by 試験名称 and 試験ロット, columns Vs:平均, Vs:最大値, VdR:標準偏差.</summary>
@@ -187,23 +162,9 @@ Public Class AggregateTests
         Next
     End Sub
 
-    ''' <summary>Every check state, text and combo index of the criteria, joined with "|".</summary>
-    Private Function State(frm As frmEffectAggregateCondition) As String
-        Dim parts As New List(Of String)
-        For Each a As IEnumerable In New IEnumerable() {frm.Check1, frm.Check2, frm.Check3, frm.Text1, frm.Text2, frm.Combo1, frm.Combo2, frm.Combo3, frm.Combo4, frm.Combo5}
-            For Each c As Control In a
-                parts.Add(If(TypeOf c Is CheckBox, CStr(DirectCast(c, CheckBox).CheckState), If(TypeOf c Is ComboBox, CStr(DirectCast(c, ComboBox).SelectedIndex), c.Text)))
-            Next
-        Next
-        Return String.Join("|", parts)
-    End Function
-
-    ''' <summary>Answers mono's file dialog: types the file name and clicks the button ("Open", "Save").</summary>
-    Private Function FileAnswer(file As String, button As String) As Action(Of Form, String)
-        Return Sub(dlg, text)
-                   dlg.Controls.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                   Click(button)(dlg, text)
-               End Sub
+    ''' <summary>Every check state, text and combo index of the criteria.</summary>
+    Private Function State(frm As frmEffectAggregateCondition) As List(Of String)
+        Return Inputs(frm.Check1, frm.Check2, frm.Check3, frm.Text1, frm.Text2, frm.Combo1, frm.Combo2, frm.Combo3, frm.Combo4, frm.Combo5)
     End Function
 
     ''' <summary>Clicks 集計実行 and returns what Result reads.</summary>
@@ -216,21 +177,12 @@ Public Class AggregateTests
 
     ''' <summary>An answer for frmSearchResult: once filled, adds its header and rows (cells joined with "|") to rows, runs more, then closes it.</summary>
     Private Function Result(rows As List(Of String), Optional more As Action(Of frmSearchResult) = Nothing) As Action(Of Form, String)
-        Return Sub(dlg, text)
-                   Dim sr = DirectCast(dlg, frmSearchResult)
-                   Dim poll As New Windows.Forms.Timer With {.Interval = 100}
-                   AddHandler poll.Tick, Sub()
-                                             If sr.Label2(0).Text <> "レコードデータ取得完了" Then Exit Sub
-                                             poll.Stop()
-                                             Dim g = sr.vaSpread1
-                                             rows.Add(String.Join("|", g.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText)))
-                                             For r = 0 To CInt(sr.Label2(2).Text) - 1
-                                                 rows.Add(String.Join("|", Enumerable.Range(0, g.ColumnCount).Select(Function(c) CStr(g(c, r).Value))))
-                                             Next
-                                             more?.Invoke(sr)
-                                             sr.Command1(4).PerformClick()
-                                         End Sub
-                   poll.Start()
-               End Sub
+        Return WhenFilled(Sub(sr)
+                              rows.Add(GridHeader(sr.vaSpread1))
+                              For r = 0 To CInt(sr.Label2(2).Text) - 1
+                                  rows.Add(GridRow(sr.vaSpread1, r))
+                              Next
+                              more?.Invoke(sr)
+                          End Sub)
     End Function
 End Class

@@ -132,27 +132,9 @@ Public Class ConditionTests
         Return CStr(grid(grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = header).Index, row).Value)
     End Function
 
-    ' As when the program is started with the argument Super_User.
-    Private Sub AsSuperUser(job As Action)
-        Super_User = True
-        Try
-            job()
-        Finally
-            Super_User = False
-        End Try
-    End Sub
-
     ' Opens the list from the menu, runs the job on it while it is shown, then closes it with 閉じる.
     Private Sub OpenList(job As Action(Of frmJyoukenList))
-        RunUI(Sub()
-                  WhenShown(Of frmJyoukenList)(Sub(list)
-                                                   job(list)
-                                                   list.Command1(0).PerformClick()
-                                               End Sub)
-                  Forms.frmMenu.Show()
-                  Forms.frmMenu.Command1(4).PerformClick()
-                  Forms.frmMenu.Close()
-              End Sub)
+        OnScreen(4, job, Sub(list) list.Command1(0).PerformClick())
     End Sub
 
     ' Clicks 詳細表示 on the list and runs the job on the detail form while it is shown; then 閉じる.

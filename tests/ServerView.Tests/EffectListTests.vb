@@ -1,5 +1,3 @@
-Imports System.Runtime.ExceptionServices
-
 ''' <summary>
 ''' The lot list (frmEffectList) opened from the menu: lot summary, month choice, records of a lot,
 ''' timestamps, delete and the row buttons. Two lots lie within the last two months (A: 3 records,
@@ -82,18 +80,13 @@ Public Class EffectListTests
 
     <Fact>
     Public Sub SuperUserDeletesExactlyTheSelectedLot()
-        Super_User = True
-        Try
-            WithList(Sub(frm)
-                         Assert.True(frm.Command1(1).Visible)
-                         frm.fpSpread1.CurrentCell = frm.fpSpread1(0, 0)
-                         Answer(Click("Yes"))
-                         frm.Command1(1).PerformClick()
-                         Assert.Equal(1, frm.fpSpread1.RowCount)
-                     End Sub)
-        Finally
-            Super_User = False
-        End Try
+        AsSuperUser(Sub() WithList(Sub(frm)
+                                       Assert.True(frm.Command1(1).Visible)
+                                       frm.fpSpread1.CurrentCell = frm.fpSpread1(0, 0)
+                                       Answer(Click("Yes"))
+                                       frm.Command1(1).PerformClick()
+                                       Assert.Equal(1, frm.fpSpread1.RowCount)
+                                   End Sub))
         Assert.Equal(0L, Scalar("select count(*) from Effect where LotMaker='M1'"))
         Assert.Equal(3L, Scalar("select count(*) from Effect"))
     End Sub
@@ -128,24 +121,7 @@ Public Class EffectListTests
 
     ''' <summary>Opens the list from the menu, runs the job on it once it is shown, then closes it.</summary>
     Private Sub WithList(job As Action(Of frmEffectList))
-        Dim failure As ExceptionDispatchInfo = Nothing
-        RunUI(Sub()
-                  Dim timer As New Windows.Forms.Timer With {.Interval = 200}
-                  AddHandler timer.Tick, Sub()
-                                             timer.Stop()
-                                             Try
-                                                 job(Forms.frmEffectList)
-                                             Catch ex As Exception
-                                                 failure = ExceptionDispatchInfo.Capture(ex)
-                                             End Try
-                                             Forms.frmEffectList.Close()
-                                         End Sub
-                  timer.Start()
-                  Forms.frmMenu.Show()
-                  Forms.frmMenu.Command1(0).PerformClick()
-                  Forms.frmMenu.Close()
-              End Sub)
-        failure?.Throw()
+        OnScreen(0, job, Sub(frm) frm.Close())
     End Sub
 
     Private Sub ShowRecords(frm As frmEffectList, lotRow As Integer)
@@ -155,7 +131,6 @@ Public Class EffectListTests
 
     ''' <summary>The lot view's cells, a row joined with "|".</summary>
     Private Function Rows(frm As frmEffectList) As IEnumerable(Of String)
-        Return Enumerable.Range(0, frm.fpSpread1.RowCount).Select(
-            Function(r) String.Join("|", Enumerable.Range(0, frm.fpSpread1.ColumnCount).Select(Function(c) CStr(frm.fpSpread1(c, r).Value))))
+        Return Enumerable.Range(0, frm.fpSpread1.RowCount).Select(Function(r) GridRow(frm.fpSpread1, r))
     End Function
 End Class

@@ -20,7 +20,7 @@ Public Class MonthlyReportTests
         Report(Sub(r)
                    r.Command1(2).PerformClick()
                    told = BackupLabel()
-               End Sub, SaveAs(csv))
+               End Sub, LaterFile(csv, "Save"))
         Assert.Equal({Header, """B"",3,0,0,1,2,0" & Zeros, """A"",4,0,0,1,1,2" & Zeros}, File.ReadAllLines(csv))
         Assert.Equal(File.ReadAllText(csv), File.ReadAllText(Path.Combine(APP_PATH, "backup", "report.CSV")))
         Assert.StartsWith("CSVバックアップ完了", told)
@@ -34,7 +34,7 @@ Public Class MonthlyReportTests
         Report(Sub(r)
                    r.Command1(3).PerformClick()
                    BackupLabel()
-               End Sub, SaveAs(csv), Click("OK"))
+               End Sub, LaterFile(csv, "Save"), Click("OK"))
         Assert.Equal({"April", Header, """B"",3,0,0,1,2,0" & Zeros, """A"",4,0,0,1,1,2" & Zeros}, File.ReadAllLines(csv))
         Assert.Equal(File.ReadAllText(csv), File.ReadAllText(Path.Combine(APP_PATH, "backup", "report.CSV")))
     End Sub
@@ -57,8 +57,7 @@ Public Class MonthlyReportTests
         Dim rows As List(Of String) = Nothing
         Report(Sub(r)
                    For Each c In {1, 0, 2}
-                       r.vaSpread1.GetType().GetMethod("OnColumnHeaderMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(r.vaSpread1,
-                           {New DataGridViewCellMouseEventArgs(c, -1, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))})
+                       HeaderClick(r.vaSpread1, c)
                    Next
                    rows = Grid(r)
                End Sub)
@@ -77,7 +76,7 @@ Public Class MonthlyReportTests
                         c.Check1(0).CheckState = CheckState.Checked
                         c.Command1(1).PerformClick()
                         boxes = String.Concat(Enumerable.Range(0, 11).Select(Function(i) CInt(c.Check1(i).CheckState)))
-                    End Sub, SaveAs(file), SaveAs(file))
+                    End Sub, LaterFile(file, "Save"), LaterFile(file, "Open"))
         Assert.Equal("01010000000", boxes)
     End Sub
 
@@ -121,7 +120,7 @@ Public Class MonthlyReportTests
         ' which starts its fill, is raised as a window manager would.
         Dim fill = Later(Of frmMonthlyReportResult)(Sub(r)
                                                         Filling?.Invoke(r)
-                                                        r.GetType().GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(r, {EventArgs.Empty})
+                                                        Raise(r, "OnActivated", EventArgs.Empty)
                                                         onResult(r)
                                                         r.Command1(4).PerformClick()
                                                     End Sub)
@@ -134,27 +133,10 @@ Public Class MonthlyReportTests
 
     ''' <summary>Opens the condition screen from the menu, runs drive on it, then closes it.</summary>
     Private Shared Function OnCondition(drive As Action(Of frmMonthlyReportCondition), ParamArray answers() As Action(Of Form, String)) As List(Of String)
-        Dim seen As List(Of String) = Nothing
-        RunUI(Sub()
-                  Forms.frmMenu.Show()
-                  seen = Answer({Later(Of frmMonthlyReportCondition)(Sub(c)
-                                                                        drive(c)
-                                                                        c.Command1(0).PerformClick()
-                                                                    End Sub)}.Concat(answers).ToArray())
-                  Forms.frmMenu.Command1(3).PerformClick()
-                  ' Disposed here, while its fonts live, so that no form it owns lays it out when finalized.
-                  Forms.frmMonthlyReportCondition.Dispose()
-                  Forms.frmMenu.Close()
-              End Sub)
-        Return seen
-    End Function
-
-    ''' <summary>
-    ''' An answer that runs act in the dialog's own loop, where the dialogs act opens get answered
-    ''' (mono does not raise a timer's Tick again while it runs).
-    ''' </summary>
-    Private Shared Function Later(Of T As Form)(act As Action(Of T)) As Action(Of Form, String)
-        Return Sub(f, text) f.BeginInvoke(New Action(Sub() act(DirectCast(f, T))))
+        Return FromMenu(3, {Later(Of frmMonthlyReportCondition)(Sub(c)
+                                                                   drive(c)
+                                                                   c.Command1(0).PerformClick()
+                                                               End Sub)}.Concat(answers).ToArray())
     End Function
 
     ''' <summary>The grid's rows as text: the cells up to day 5, joined by commas.</summary>
@@ -163,22 +145,10 @@ Public Class MonthlyReportTests
     End Function
 
     ''' <summary>
-    ''' Answers mono's file dialog: types the file name and clicks Save (or Open). Mono shows the same
+    ''' Answers mono's file dialog (FileAnswer) in the dialog's own loop (Later). Mono shows the same
     ''' dialog form again for a second use of a dialog, which Answer then no longer sees.
     ''' </summary>
-    Private Shared Function SaveAs(file As String) As Action(Of Form, String)
-        Return Later(Of Form)(Sub(f)
-                                  f.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                                  f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
-                              End Sub)
-    End Function
-
-    ''' <summary>Waits (up to 10 s) for the menu to tell how the CSV backup copy went, and returns that.</summary>
-    Private Shared Function BackupLabel() As String
-        Dim until = Now.AddSeconds(10)
-        Do While Forms.frmMenu.lblBackup.Text = "" AndAlso Now < until
-            Application.DoEvents()
-        Loop
-        Return Forms.frmMenu.lblBackup.Text
+    Private Shared Function LaterFile(file As String, button As String) As Action(Of Form, String)
+        Return Later(Of Form)(Sub(f) FileAnswer(file, button)(f, f.Text))
     End Function
 End Class

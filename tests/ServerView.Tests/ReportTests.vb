@@ -22,8 +22,7 @@ Public Class ReportTests
     ''' and runs. onRun gets the executing form. Returns the texts of the dialogs seen.
     ''' </summary>
     Private Function RunReport(menuIndex As Short, inputs() As String, onRun As Action(Of Form), ParamArray after() As Action(Of Form, String)) As List(Of String)
-        Dim seen As List(Of String) = Nothing
-        Dim fillIn As Action(Of Form, String) = Sub(frm, t) frm.BeginInvoke(New Action(Sub() Fill(frm, inputs)))
+        Dim fillIn = Later(Of frmPerformanceInput)(Sub(frm) Fill(frm, inputs))
         Dim pickLot As Action(Of Form, String) = Sub(frm, t)
                                                      Dim grid = Forms.frmEffectList.fpSpread1
                                                      grid.CurrentCell = grid(0, grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(3).Value) = "5").Index)
@@ -33,15 +32,9 @@ Public Class ReportTests
         ' Activated, which starts its run, as a window manager would.
         Dim activate As Action(Of Form, String) = Sub(frm, t)
                                                       onRun(frm)
-                                                      frm.GetType().GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {EventArgs.Empty})
+                                                      Raise(frm, "OnActivated", EventArgs.Empty)
                                                   End Sub
-        RunUI(Sub()
-                  seen = Answer({fillIn, pickLot, activate}.Concat(after).ToArray())
-                  Forms.frmMenu.Show()
-                  Forms.frmMenu.Command1(menuIndex).PerformClick()
-                  Forms.frmMenu.Close()
-              End Sub)
-        Return seen
+        Return FromMenu(menuIndex, {fillIn, pickLot, activate}.Concat(after).ToArray())
     End Function
 
     ' ロット選択 (answered by the list), the inputs, 実行 (returns when the run ends), 閉じる.

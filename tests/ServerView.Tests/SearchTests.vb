@@ -10,16 +10,16 @@ Public Class SearchTests
     Public Sub SearchForOneKishuAndDaysPickedInTheDialogShowsTheMatchingRecords()
         Records()
         Dim rows As List(Of String) = Nothing
-        RunUI(Sub() OnSearchScreen(Sub(esc)
-                                       Tick(esc.Check1(0)) : esc.Text1(0).Text = "A"
-                                       Tick(esc.Check1(6)) : Tick(esc.Check2(6))
-                                       Answer(PickDate(#3/2/2024#))
-                                       FireClick(esc.Text1(6))
-                                       Answer(PickDate(#3/4/2024#))
-                                       FireClick(esc.Text2(6))
-                                       Columns(esc, 0, 4, 5)
-                                       Search(esc, Sub(sr) rows = Shown(sr))
-                                   End Sub))
+        OnSearchScreen(Sub(esc)
+                           Tick(esc.Check1(0)) : esc.Text1(0).Text = "A"
+                           Tick(esc.Check1(6)) : Tick(esc.Check2(6))
+                           Answer(PickDate(#3/2/2024#))
+                           Raise(esc.Text1(6), "OnClick", EventArgs.Empty)
+                           Answer(PickDate(#3/4/2024#))
+                           Raise(esc.Text2(6), "OnClick", EventArgs.Empty)
+                           Columns(esc, 0, 4, 5)
+                           Search(esc, Sub(sr) rows = Shown(sr))
+                       End Sub)
         Assert.Equal({"試験名称|素子No.|試験日",
                       "A|21|24/03/02 09:01", "A|22|24/03/02 09:02", "A|31|24/03/03 09:01",
                       "A|32|24/03/03 09:02", "A|41|24/03/04 09:01", "A|42|24/03/04 09:02"}, rows)
@@ -30,23 +30,23 @@ Public Class SearchTests
         NewDatabase()
         Dim opened As New List(Of Date)
         Dim boxes As New List(Of String)
-        RunUI(Sub() OnSearchScreen(Sub(esc)
-                                       Tick(esc.Check1(6))
-                                       esc.Text1(6).Text = "2024/03/05"
-                                       Answer(Sub(f, t)
-                                                  opened.Add(DirectCast(f, frmMeasureDaySelect).MonthCalendar1.SelectionStart)
-                                                  PickDate(#3/6/2024#)(f, t)
-                                              End Sub)
-                                       FireClick(esc.Text1(6))
-                                       boxes.Add(esc.Text1(6).Text)
-                                       Answer(Sub(f, t)
-                                                  opened.Add(DirectCast(f, frmMeasureDaySelect).MonthCalendar1.SelectionStart)
-                                                  DirectCast(f, frmMeasureDaySelect).cmdCancel.PerformClick()
-                                              End Sub)
-                                       FireClick(esc.Text1(6))
-                                       boxes.Add(esc.Text1(6).Text)
-                                       boxes.Add(frmMeasureDaySelect_date)
-                                   End Sub))
+        OnSearchScreen(Sub(esc)
+                           Tick(esc.Check1(6))
+                           esc.Text1(6).Text = "2024/03/05"
+                           Answer(Sub(f, t)
+                                      opened.Add(DirectCast(f, frmMeasureDaySelect).MonthCalendar1.SelectionStart)
+                                      PickDate(#3/6/2024#)(f, t)
+                                  End Sub)
+                           Raise(esc.Text1(6), "OnClick", EventArgs.Empty)
+                           boxes.Add(esc.Text1(6).Text)
+                           Answer(Sub(f, t)
+                                      opened.Add(DirectCast(f, frmMeasureDaySelect).MonthCalendar1.SelectionStart)
+                                      DirectCast(f, frmMeasureDaySelect).cmdCancel.PerformClick()
+                                  End Sub)
+                           Raise(esc.Text1(6), "OnClick", EventArgs.Empty)
+                           boxes.Add(esc.Text1(6).Text)
+                           boxes.Add(frmMeasureDaySelect_date)
+                       End Sub)
         Assert.Equal({#3/5/2024#, #3/6/2024#}, opened)
         Assert.Equal({"2024/03/06", "2024/03/06", ""}, boxes)
     End Sub
@@ -55,19 +55,19 @@ Public Class SearchTests
     Public Sub RowsEnableAndClearTheirBoxesAndTheCountShowsTheColumns()
         NewDatabase()
         Dim seen As New List(Of Boolean)
-        RunUI(Sub() OnSearchScreen(Sub(esc)
-                                       Tick(esc.Check1(3)) : Tick(esc.Check2(3))
-                                       esc.Text1(3).Text = "1" : esc.Text2(3).Text = "2"
-                                       Tick(esc.Check3(0))
-                                       esc.Combo2(0).SelectedIndex = 1 : esc.Text3(0).Text = "5"
-                                       seen.AddRange({esc.Text1(3).Enabled, esc.Text2(3).Enabled, esc.Combo2(0).Enabled, esc.Text3(0).Enabled})
-                                       esc.Check1(3).CheckState = CheckState.Unchecked
-                                       esc.Check3(0).CheckState = CheckState.Unchecked
-                                       seen.AddRange({esc.Text1(3).Enabled, esc.Text1(3).Text <> "", esc.Text2(3).Text <> "", esc.Check2(3).Checked,
-                                                      esc.Combo2(0).SelectedIndex <> -1, esc.Text3(0).Text <> ""})
-                                       esc.Combo4(0).SelectedIndex = 2
-                                       seen.AddRange({esc.Combo3(2).Visible, esc.Combo3(3).Visible})
-                                   End Sub))
+        OnSearchScreen(Sub(esc)
+                           Tick(esc.Check1(3)) : Tick(esc.Check2(3))
+                           esc.Text1(3).Text = "1" : esc.Text2(3).Text = "2"
+                           Tick(esc.Check3(0))
+                           esc.Combo2(0).SelectedIndex = 1 : esc.Text3(0).Text = "5"
+                           seen.AddRange({esc.Text1(3).Enabled, esc.Text2(3).Enabled, esc.Combo2(0).Enabled, esc.Text3(0).Enabled})
+                           esc.Check1(3).CheckState = CheckState.Unchecked
+                           esc.Check3(0).CheckState = CheckState.Unchecked
+                           seen.AddRange({esc.Text1(3).Enabled, esc.Text1(3).Text <> "", esc.Text2(3).Text <> "", esc.Check2(3).Checked,
+                                          esc.Combo2(0).SelectedIndex <> -1, esc.Text3(0).Text <> ""})
+                           esc.Combo4(0).SelectedIndex = 2
+                           seen.AddRange({esc.Combo3(2).Visible, esc.Combo3(3).Visible})
+                       End Sub)
         Assert.Equal({True, True, True, True, False, False, False, False, False, False, True, False}, seen)
     End Sub
 
@@ -75,21 +75,21 @@ Public Class SearchTests
     Public Sub CriteriaSavedToAFileComeBackOnAFreshScreen()
         Dim file = Path.Combine(NewDatabase(), "cond.SVMJ")
         Dim saved As List(Of String) = Nothing, loaded As List(Of String) = Nothing
-        RunUI(Sub() OnSearchScreen(Sub(esc)
-                                       Tick(esc.Check1(0)) : esc.Text1(0).Text = "A"
-                                       Tick(esc.Check1(3)) : Tick(esc.Check2(3)) : esc.Text1(3).Text = "9" : esc.Text2(3).Text = "10"
-                                       Tick(esc.Check1(7)) : esc.Combo1(7).SelectedIndex = 2
-                                       Tick(esc.Check3(1)) : esc.Combo2(1).SelectedIndex = 1 : esc.Text3(1).Text = "1.5"
-                                       Columns(esc, 0, 5)
-                                       saved = State(esc)
-                                       Answer(FileName(file))
-                                       esc.Command1(2).PerformClick()
-                                   End Sub))
-        RunUI(Sub() OnSearchScreen(Sub(esc)
-                                       Answer(FileName(file))
-                                       esc.Command1(1).PerformClick()
-                                       loaded = State(esc)
-                                   End Sub))
+        OnSearchScreen(Sub(esc)
+                           Tick(esc.Check1(0)) : esc.Text1(0).Text = "A"
+                           Tick(esc.Check1(3)) : Tick(esc.Check2(3)) : esc.Text1(3).Text = "9" : esc.Text2(3).Text = "10"
+                           Tick(esc.Check1(7)) : esc.Combo1(7).SelectedIndex = 2
+                           Tick(esc.Check3(1)) : esc.Combo2(1).SelectedIndex = 1 : esc.Text3(1).Text = "1.5"
+                           Columns(esc, 0, 5)
+                           saved = State(esc)
+                           Answer(FileAnswer(file, "Save"))
+                           esc.Command1(2).PerformClick()
+                       End Sub)
+        OnSearchScreen(Sub(esc)
+                           Answer(FileAnswer(file, "Open"))
+                           esc.Command1(1).PerformClick()
+                           loaded = State(esc)
+                       End Sub)
         Assert.Equal(72, IO.File.ReadAllLines(file).Length)
         Assert.Equal(saved, loaded)
     End Sub
@@ -100,17 +100,17 @@ Public Class SearchTests
         ConnectPreset.search_caution = 5
         Dim texts As New List(Of String)
         Dim refused As List(Of String) = Nothing, stopped As List(Of String) = Nothing
-        RunUI(Sub() OnSearchScreen(Sub(esc)
-                                       Tick(esc.Check1(0)) : esc.Text1(0).Text = "B"
-                                       Columns(esc, 4)
-                                       texts.AddRange(Search(esc, Sub(sr) refused = Shown(sr), Click("No")))
-                                       texts.AddRange(Search(esc, Sub(sr) stopped = Shown(sr),
-                                                             Sub(f, t)
-                                                                 Dim sr = Application.OpenForms.OfType(Of frmSearchResult)().First()
-                                                                 sr.BeginInvoke(New Action(Sub() sr.Command1(1).PerformClick()))
-                                                                 Click("Yes")(f, t)
-                                                             End Sub))
-                                   End Sub))
+        OnSearchScreen(Sub(esc)
+                           Tick(esc.Check1(0)) : esc.Text1(0).Text = "B"
+                           Columns(esc, 4)
+                           texts.AddRange(Search(esc, Sub(sr) refused = Shown(sr), Click("No")))
+                           texts.AddRange(Search(esc, Sub(sr) stopped = Shown(sr),
+                                                 Sub(f, t)
+                                                     Dim sr = Application.OpenForms.OfType(Of frmSearchResult)().First()
+                                                     sr.BeginInvoke(New Action(Sub() sr.Command1(1).PerformClick()))
+                                                     Click("Yes")(f, t)
+                                                 End Sub))
+                       End Sub)
         Assert.Equal(2, texts.Where(Function(t) t.Contains("[10]件")).Count)
         Assert.Equal({"素子No.", "結果レコード件数判断で中止"}, refused)
         Assert.Equal({"素子No.", "11", "検索中に中断指示"}, stopped)
@@ -120,14 +120,14 @@ Public Class SearchTests
     Public Sub HeaderClickSortsTheRows()
         Records()
         Dim rows As List(Of String) = Nothing
-        RunUI(Sub() OnSearchScreen(Sub(esc)
-                                       Tick(esc.Check1(5)) : esc.Text1(5).Text = "12"
-                                       Columns(esc, 0, 8)
-                                       Search(esc, Sub(sr)
-                                                       HeaderClick(sr.vaSpread1, 1)
-                                                       rows = Shown(sr)
-                                                   End Sub)
-                                   End Sub))
+        OnSearchScreen(Sub(esc)
+                           Tick(esc.Check1(5)) : esc.Text1(5).Text = "12"
+                           Columns(esc, 0, 8)
+                           Search(esc, Sub(sr)
+                                           HeaderClick(sr.vaSpread1, 1)
+                                           rows = Shown(sr)
+                                       End Sub)
+                       End Sub)
         Assert.Equal({"試験名称|制限電圧値", "B|1.10", "A|1.20"}, rows)
     End Sub
 
@@ -137,24 +137,18 @@ Public Class SearchTests
         Dim csv = Path.Combine(dir, "out.CSV")
         Dim afterSave As String() = Nothing
         Dim told As String = Nothing
-        RunUI(Sub()
-                  OnSearchScreen(Sub(esc)
-                                     Tick(esc.Check1(5)) : esc.Text1(5).Text = "52"
-                                     Columns(esc, 0, 4)
-                                     Search(esc, Sub(sr)
-                                                     Answer(FileName(csv))
-                                                     sr.Command1(2).PerformClick()
-                                                     afterSave = IO.File.ReadAllLines(csv)
-                                                     Answer(FileName(csv, Click("OK")))
-                                                     sr.Command1(3).PerformClick()
-                                                 End Sub)
-                                 End Sub)
-                  Dim until = Now.AddSeconds(10)
-                  Do While Forms.frmMenu.lblBackup.Text = "" AndAlso Now < until
-                      Application.DoEvents()
-                  Loop
-                  told = Forms.frmMenu.lblBackup.Text
-              End Sub)
+        OnSearchScreen(Sub(esc)
+                           Tick(esc.Check1(5)) : esc.Text1(5).Text = "52"
+                           Columns(esc, 0, 4)
+                           Search(esc, Sub(sr)
+                                           Answer(FileAnswer(csv, "Save"))
+                                           sr.Command1(2).PerformClick()
+                                           afterSave = IO.File.ReadAllLines(csv)
+                                           Answer(FileAnswer(csv, "Save", Click("OK")))
+                                           sr.Command1(3).PerformClick()
+                                           told = BackupLabel()
+                                       End Sub)
+                       End Sub)
         Dim rows = {"""試験名称"",""素子No.""", """A"",52", """B"",52"}
         Assert.Equal(rows, afterSave)
         Assert.Equal(rows.Concat(rows), IO.File.ReadAllLines(csv))
@@ -166,17 +160,17 @@ Public Class SearchTests
     Public Sub SearchIsRefusedWithoutCriteriaOrWithAReversedRange()
         NewDatabase()
         Dim answered As New List(Of List(Of String))
-        RunUI(Sub() OnSearchScreen(Sub(esc)
-                                       Columns(esc, 0)
-                                       answered.Add(Answer(Click("OK")))
-                                       esc.Command1(3).PerformClick()
-                                       Tick(esc.Check1(8)) : esc.Text1(8).Text = "3"
-                                       answered.Add(Answer(Click("No")))
-                                       esc.Command1(3).PerformClick()
-                                       Tick(esc.Check1(5)) : Tick(esc.Check2(5)) : esc.Text1(5).Text = "20" : esc.Text2(5).Text = "3"
-                                       answered.Add(Answer(Click("OK")))
-                                       esc.Command1(3).PerformClick()
-                                   End Sub))
+        OnSearchScreen(Sub(esc)
+                           Columns(esc, 0)
+                           answered.Add(Answer(Click("OK")))
+                           esc.Command1(3).PerformClick()
+                           Tick(esc.Check1(8)) : esc.Text1(8).Text = "3"
+                           answered.Add(Answer(Click("No")))
+                           esc.Command1(3).PerformClick()
+                           Tick(esc.Check1(5)) : Tick(esc.Check2(5)) : esc.Text1(5).Text = "20" : esc.Text2(5).Text = "3"
+                           answered.Add(Answer(Click("OK")))
+                           esc.Command1(3).PerformClick()
+                       End Sub)
         Dim seen = answered.Select(Function(a) a(0)).ToList()
         Assert.Equal(3, seen.Count)
         Assert.Equal("どれかの検索条件を設定して下さい。", seen(0))
@@ -188,13 +182,13 @@ Public Class SearchTests
     Public Sub LotTestAndNumericRangesCompareAsNumbers()
         Records()
         Dim rows As List(Of String) = Nothing
-        RunUI(Sub() OnSearchScreen(Sub(esc)
-                                       Tick(esc.Check1(3)) : Tick(esc.Check2(3)) : esc.Text1(3).Text = "9" : esc.Text2(3).Text = "10"
-                                       Tick(esc.Check3(0)) : Tick(esc.Check4(0)) : esc.Combo2(0).SelectedIndex = 1
-                                       esc.Text3(0).Text = "2.15" : esc.Text4(0).Text = "3.1"
-                                       Columns(esc, 0, 3, 8)
-                                       Search(esc, Sub(sr) rows = Shown(sr))
-                                   End Sub))
+        OnSearchScreen(Sub(esc)
+                           Tick(esc.Check1(3)) : Tick(esc.Check2(3)) : esc.Text1(3).Text = "9" : esc.Text2(3).Text = "10"
+                           Tick(esc.Check3(0)) : Tick(esc.Check4(0)) : esc.Combo2(0).SelectedIndex = 1
+                           esc.Text3(0).Text = "2.15" : esc.Text4(0).Text = "3.1"
+                           Columns(esc, 0, 3, 8)
+                           Search(esc, Sub(sr) rows = Shown(sr))
+                       End Sub)
         Assert.Equal({"試験名称|試験ﾛｯﾄ|制限電圧値", "A|9|2.20", "A|10|3.10", "B|9|2.20", "B|10|3.10"}, rows)
     End Sub
 
@@ -214,13 +208,7 @@ Public Class SearchTests
 
     ' Opens the search screen from the menu, runs job on it, then closes it.
     Private Shared Sub OnSearchScreen(job As Action(Of frmEffectSearchCondition))
-        Answer(Sub(f, t)
-                   Dim esc = DirectCast(f, frmEffectSearchCondition)
-                   job(esc)
-                   esc.Command1(0).PerformClick()
-               End Sub)
-        Forms.frmMenu.Show()
-        Forms.frmMenu.Command1(1).PerformClick()
+        OnScreen(1, job, Sub(esc) esc.Command1(0).PerformClick())
     End Sub
 
     ' Runs the search; once the result screen has ended its search, job runs on it and the screen
@@ -251,10 +239,8 @@ Public Class SearchTests
 
     ' The header line and the filled rows of the result grid (cells joined by "|"), then the status.
     Private Shared Function Shown(sr As frmSearchResult) As List(Of String)
-        Dim grid = sr.vaSpread1
-        Dim cols = Enumerable.Range(0, grid.ColumnCount)
-        Dim list As New List(Of String) From {String.Join("|", cols.Select(Function(c) grid.Columns(c).HeaderText))}
-        list.AddRange(Enumerable.Range(0, grid.RowCount).Select(Function(r) String.Join("|", cols.Select(Function(c) CStr(grid(c, r).Value)))).TakeWhile(Function(s) s.Trim("|"c) <> ""))
+        Dim list As New List(Of String) From {GridHeader(sr.vaSpread1)}
+        list.AddRange(Enumerable.Range(0, sr.vaSpread1.RowCount).Select(Function(r) GridRow(sr.vaSpread1, r)).TakeWhile(Function(s) s.Trim("|"c) <> ""))
         list.Add(sr.Label2(0).Text)
         list.Remove("レコードデータ取得完了")
         Return list
@@ -274,37 +260,6 @@ Public Class SearchTests
 
     ' Each check state, text and list choice of the screen, in order.
     Private Shared Function State(esc As frmEffectSearchCondition) As List(Of String)
-        Dim checks = {esc.Check1, esc.Check2, esc.Check3, esc.Check4}.SelectMany(Function(a) a.Cast(Of CheckBox)().Select(Function(c) CStr(c.CheckState)))
-        Dim texts = {esc.Text1, esc.Text2, esc.Text3, esc.Text4}.SelectMany(Function(a) a.Cast(Of TextBox)().Select(Function(c) c.Text))
-        Dim combos = {esc.Combo1, esc.Combo2, esc.Combo3, esc.Combo4}.SelectMany(Function(a) a.Cast(Of ComboBox)().Select(Function(c) CStr(c.SelectedIndex)))
-        Return checks.Concat(texts).Concat(combos).ToList()
-    End Function
-
-    ' The date boxes open the dialog on a click, which TextBox has no PerformClick for.
-    Private Shared Sub FireClick(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub HeaderClick(grid As DataGridView, col As Integer)
-        Dim e As New DataGridViewCellMouseEventArgs(col, -1, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
-        GetType(DataGridView).GetMethod("OnColumnHeaderMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {e})
-    End Sub
-
-    Private Shared Function PickDate(d As Date) As Action(Of Form, String)
-        Return Sub(f, t)
-                   Dim dlg = DirectCast(f, frmMeasureDaySelect)
-                   dlg.MonthCalendar1.SetDate(d)
-                   dlg.cmdOk.PerformClick()
-               End Sub
-    End Function
-
-    ' Answers mono's file dialog: types the file name and clicks Save or Open. A dialog that this
-    ' opens (e.g. "overwrite?") gets thenAnswers.
-    Private Shared Function FileName(file As String, ParamArray thenAnswers() As Action(Of Form, String)) As Action(Of Form, String)
-        Return Sub(f, t)
-                   If thenAnswers.Length > 0 Then Answer(thenAnswers)
-                   f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
-               End Sub
+        Return Inputs(esc.Check1, esc.Check2, esc.Check3, esc.Check4, esc.Text1, esc.Text2, esc.Text3, esc.Text4, esc.Combo1, esc.Combo2, esc.Combo3, esc.Combo4)
     End Function
 End Class

@@ -12,21 +12,18 @@ Public Class SystemSettingTests
         IO.Directory.CreateDirectory(Path.Combine(dir, "picked"))
         Dim seen As List(Of String) = Nothing
         RunUI(Sub()
-                  seen = Answer(Sub(frm, text)
-                                    Dim f = DirectCast(frm, frmSystemSetting)
-                                    f.txtSearchCaution.Text = "5"
-                                    f.BeginInvoke(New Action(Sub()
-                                                                 f.cmdBackupDir.PerformClick()
-                                                                 f.cmdOk.PerformClick()
-                                                             End Sub))
-                                End Sub,
+                  seen = Answer(Later(Of frmSystemSetting)(Sub(f)
+                                                               f.txtSearchCaution.Text = "5"
+                                                               f.cmdBackupDir.PerformClick()
+                                                               f.cmdOk.PerformClick()
+                                                           End Sub),
                                 Sub(frm, text)
                                     ' The dialog starts in the old folder: up with "..", into "picked".
                                     Dim f = DirectCast(frm, frmFolderSelect)
                                     f.lstFolder.SelectedItem = ".."
-                                    DoubleClick(f.lstFolder)
+                                    Raise(f.lstFolder, "OnDoubleClick", EventArgs.Empty)
                                     f.lstFolder.SelectedItem = "picked"
-                                    DoubleClick(f.lstFolder)
+                                    Raise(f.lstFolder, "OnDoubleClick", EventArgs.Empty)
                                     f.cmdOk.PerformClick()
                                 End Sub,
                                 Click("OK"))
@@ -47,21 +44,18 @@ Public Class SystemSettingTests
         Dim afterFolderCancel As String = Nothing
         Dim reopened As String() = Nothing
         RunUI(Sub()
-                  seen = Answer(Sub(frm, text)
-                                    Dim f = DirectCast(frm, frmSystemSetting)
-                                    f.BeginInvoke(New Action(Sub()
-                                                                 f.txtSearchCaution.Text = "abc"
-                                                                 f.cmdOk.PerformClick()
-                                                                 f.txtSearchCaution.Text = ""
-                                                                 f.cmdOk.PerformClick()
-                                                                 f.txtSearchCaution.Text = "5"
-                                                                 f.txtBackupDir.Text = Path.Combine(dir, "none")
-                                                                 f.cmdOk.PerformClick()
-                                                                 f.cmdBackupDir.PerformClick()
-                                                                 afterFolderCancel = f.txtBackupDir.Text
-                                                                 f.cmdCancel.PerformClick()
-                                                             End Sub))
-                                End Sub, Click("OK"), Click("OK"), Click("OK"), Click("キャンセル"))
+                  seen = Answer(Later(Of frmSystemSetting)(Sub(f)
+                                                               f.txtSearchCaution.Text = "abc"
+                                                               f.cmdOk.PerformClick()
+                                                               f.txtSearchCaution.Text = ""
+                                                               f.cmdOk.PerformClick()
+                                                               f.txtSearchCaution.Text = "5"
+                                                               f.txtBackupDir.Text = Path.Combine(dir, "none")
+                                                               f.cmdOk.PerformClick()
+                                                               f.cmdBackupDir.PerformClick()
+                                                               afterFolderCancel = f.txtBackupDir.Text
+                                                               f.cmdCancel.PerformClick()
+                                                           End Sub), Click("OK"), Click("OK"), Click("OK"), Click("キャンセル"))
                   Forms.frmMenu.Show()
                   Forms.frmMenu.Command1(7).PerformClick()
                   Answer(Sub(frm, text)
@@ -96,37 +90,16 @@ Public Class SystemSettingTests
                              Click("Yes")(frm, text)
                              Exit Sub
                          End If
-                         Dim r = DirectCast(frm, frmSearchResult)
-                         Dim poll As New Windows.Forms.Timer With {.Interval = 100}
-                         AddHandler poll.Tick, Sub()
-                                                   If r.Label2(0).Text <> "レコードデータ取得完了" Then Exit Sub
-                                                   poll.Stop()
-                                                   r.Command1(2).PerformClick()
-                                                   r.Command1(4).PerformClick()
-                                               End Sub
-                         poll.Start()
+                         WhenFilled(Sub(r) r.Command1(2).PerformClick())(frm, text)
                      End Sub
-        RunUI(Sub()
-                  seen = Answer(Sub(frm, text)
-                                    Dim f = DirectCast(frm, frmEffectSearchCondition)
-                                    f.Check1(0).CheckState = CheckState.Checked
-                                    f.Text1(0).Text = "A"
-                                    f.Combo4(0).SelectedIndex = 0
-                                    f.Combo3(0).SelectedIndex = 0
-                                    f.BeginInvoke(New Action(Sub()
-                                                                 f.Command1(3).PerformClick()
-                                                                 f.Close()
-                                                             End Sub))
-                                End Sub, result, result,
-                                Sub(frm, text)
-                                    ' The save dialog: its file name box, then Save.
-                                    frm.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = csv
-                                    Click("Save")(frm, text)
-                                End Sub)
-                  Forms.frmMenu.Show()
-                  Forms.frmMenu.Command1(1).PerformClick()
-                  Forms.frmMenu.Close()
-              End Sub)
+        OnScreen(1, Sub(f As frmEffectSearchCondition)
+                        f.Check1(0).CheckState = CheckState.Checked
+                        f.Text1(0).Text = "A"
+                        f.Combo4(0).SelectedIndex = 0
+                        f.Combo3(0).SelectedIndex = 0
+                        seen = Answer(result, result, FileAnswer(csv, "Save"))
+                        f.Command1(3).PerformClick()
+                    End Sub, Sub(f) f.Close())
         Assert.Contains("結果レコードが大きくなりました。 [6]件", String.Join("|", seen))
         For i = 1 To 50
             If IO.File.Exists(Path.Combine(dir, "copies", "result.CSV")) Then Exit For
@@ -152,20 +125,7 @@ Public Class SystemSettingTests
     ''' <summary>Opens the settings from the menu and returns the folder and threshold shown; キャンセル.</summary>
     Private Shared Function ShownSettings() As String()
         Dim shown As String() = Nothing
-        RunUI(Sub()
-                  Answer(Sub(frm, text)
-                             Dim f = DirectCast(frm, frmSystemSetting)
-                             shown = {f.txtBackupDir.Text, f.txtSearchCaution.Text}
-                             f.cmdCancel.PerformClick()
-                         End Sub)
-                  Forms.frmMenu.Show()
-                  Forms.frmMenu.Command1(7).PerformClick()
-                  Forms.frmMenu.Close()
-              End Sub)
+        OnScreen(7, Sub(f As frmSystemSetting) shown = {f.txtBackupDir.Text, f.txtSearchCaution.Text}, Sub(f) f.cmdCancel.PerformClick())
         Return shown
     End Function
-
-    Private Shared Sub DoubleClick(ctl As Control)
-        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
-    End Sub
 End Class

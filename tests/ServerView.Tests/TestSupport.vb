@@ -1,3 +1,5 @@
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
 Imports System.Threading
 Imports Mono.Data.Sqlite
 
@@ -102,6 +104,99 @@ Public Module TestSupport
     End Sub
 
     ''' <summary>
+    ''' Opens the screen of this menu button as the program does (frmMenu.Command1) and closes the
+    ''' menu once it is closed. The answers get the screen and then the dialogs, in order (Answer).
+    ''' Returns the texts seen.
+    ''' </summary>
+    Public Function FromMenu(menuIndex As Short, ParamArray answers() As Action(Of Form, String)) As List(Of String)
+        Dim seen As List(Of String) = Nothing
+        RunUI(Sub()
+                  seen = Answer(answers)
+                  Forms.frmMenu.Show()
+                  Forms.frmMenu.Command1(menuIndex).PerformClick()
+                  Forms.frmMenu.Close()
+              End Sub)
+        Return seen
+    End Function
+
+    ''' <summary>
+    ''' Opens the screen of this menu button (FromMenu), runs job on it once it is shown, then closes
+    ''' it with close. A failure of job is thrown here.
+    ''' </summary>
+    Public Sub OnScreen(Of T As Form)(menuIndex As Short, job As Action(Of T), close As Action(Of T))
+        Dim failure As ExceptionDispatchInfo = Nothing
+        FromMenu(menuIndex, Sub(frm, text)
+                                Try
+                                    job(DirectCast(frm, T))
+                                Catch ex As Exception
+                                    failure = ExceptionDispatchInfo.Capture(ex)
+                                End Try
+                                close(DirectCast(frm, T))
+                            End Sub)
+        failure?.Throw()
+    End Sub
+
+    ''' <summary>
+    ''' Runs job as when the program is started with the argument Super_User.
+    ''' </summary>
+    Public Sub AsSuperUser(job As Action)
+        Super_User = True
+        Try
+            job()
+        Finally
+            Super_User = False
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Raises an event of a control as Windows would, through its protected method (a TextBox has
+    ''' no PerformClick, for instance): Raise(box, "OnClick", EventArgs.Empty).
+    ''' </summary>
+    Public Sub Raise(target As Control, method As String, e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
+    End Sub
+
+    ''' <summary>
+    ''' A left click on the header of this column of the grid.
+    ''' </summary>
+    Public Sub HeaderClick(grid As DataGridView, col As Integer)
+        Raise(grid, "OnColumnHeaderMouseClick", New DataGridViewCellMouseEventArgs(col, -1, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)))
+    End Sub
+
+    ''' <summary>
+    ''' The header texts of a grid, joined with "|".
+    ''' </summary>
+    Public Function GridHeader(grid As DataGridView) As String
+        Return String.Join("|", grid.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))
+    End Function
+
+    ''' <summary>
+    ''' The cells of a grid's row, joined with "|".
+    ''' </summary>
+    Public Function GridRow(grid As DataGridView, row As Integer) As String
+        Return String.Join("|", Enumerable.Range(0, grid.ColumnCount).Select(Function(c) CStr(grid(c, row).Value)))
+    End Function
+
+    ''' <summary>
+    ''' Each check state, text and list choice of the controls of these control arrays, in order.
+    ''' </summary>
+    Public Function Inputs(ParamArray arrays() As IEnumerable) As List(Of String)
+        Return arrays.SelectMany(Function(a) a.Cast(Of Control)()).Select(
+            Function(c) If(TypeOf c Is CheckBox, CStr(DirectCast(c, CheckBox).CheckState), If(TypeOf c Is ComboBox, CStr(DirectCast(c, ComboBox).SelectedIndex), c.Text))).ToList()
+    End Function
+
+    ''' <summary>
+    ''' Waits (up to 10 s) for the menu to tell how the CSV backup copy went, and returns that.
+    ''' </summary>
+    Friend Function BackupLabel() As String
+        Dim until = Now.AddSeconds(10)
+        Do While Forms.frmMenu.lblBackup.Text = "" AndAlso Now < until
+            Application.DoEvents()
+        Loop
+        Return Forms.frmMenu.lblBackup.Text
+    End Function
+
+    ''' <summary>
     ''' Answers the dialogs that open from now on, in order: each answer gets the next form that
     ''' comes up (a MsgBox is a form too) and the text it shows. Call on the UI thread before the job.
     ''' </summary>
@@ -127,10 +222,57 @@ Public Module TestSupport
     End Function
 
     ''' <summary>
+    ''' An answer that runs act in the dialog's own loop, where the dialogs act opens get answered
+    ''' (mono does not raise a timer's Tick again while it runs).
+    ''' </summary>
+    Public Function Later(Of T As Form)(act As Action(Of T)) As Action(Of Form, String)
+        Return Sub(f, text) f.BeginInvoke(New Action(Sub() act(DirectCast(f, T))))
+    End Function
+
+    ''' <summary>
     ''' An answer that clicks the button with this caption ("OK", "Yes", "No", "ＯＫ"...).
     ''' </summary>
     Public Function Click(caption As String) As Action(Of Form, String)
         Return Sub(frm, text) Buttons(frm).First(Function(b) b.Text.Replace("&", "") = caption).PerformClick()
+    End Function
+
+    ''' <summary>
+    ''' Answers mono's file dialog: types the file name into its editable combo and clicks the button
+    ''' ("Save", "Open"). A dialog that this opens (e.g. "overwrite?") gets thenAnswers.
+    ''' </summary>
+    Public Function FileAnswer(file As String, button As String, ParamArray thenAnswers() As Action(Of Form, String)) As Action(Of Form, String)
+        Return Sub(dlg, text)
+                   If thenAnswers.Length > 0 Then Answer(thenAnswers)
+                   dlg.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                   Click(button)(dlg, text)
+               End Sub
+    End Function
+
+    ''' <summary>
+    ''' An answer for frmMeasureDaySelect: picks the day and clicks ＯＫ.
+    ''' </summary>
+    Friend Function PickDate(day As Date) As Action(Of Form, String)
+        Return Sub(dlg, text)
+                   DirectCast(dlg, frmMeasureDaySelect).MonthCalendar1.SetDate(day)
+                   DirectCast(dlg, frmMeasureDaySelect).cmdOk.PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>
+    ''' An answer for frmSearchResult: once it has read all its records, runs job on it and closes it (閉じる).
+    ''' </summary>
+    Friend Function WhenFilled(job As Action(Of frmSearchResult)) As Action(Of Form, String)
+        Return Sub(dlg, text)
+                   Dim sr = DirectCast(dlg, frmSearchResult)
+                   Dim poll As New Windows.Forms.Timer With {.Interval = 100}
+                   AddHandler poll.Tick, Sub()
+                                             If sr.Label2(0).Text <> "レコードデータ取得完了" Then Exit Sub
+                                             poll.Stop()
+                                             job(sr)
+                                             sr.Command1(4).PerformClick()
+                                         End Sub
+                   poll.Start()
+               End Sub
     End Function
 
     Private Function Buttons(parent As Control) As IEnumerable(Of Button)
