@@ -416,13 +416,13 @@ Friend Class frmEffectList
 
             '先頭を計算キーにする
             If Tmmode = 0 Then
-                ' The default window is the 62 days up to now. A chosen month gives Tmmode to
-                ' Tmmode + 32; for example, Tmmode 45000 selects DateStart 45000 through 45032.
+                ' The default window is the 62 days up to now. A chosen month gives Tmmode, its
+                ' first day, to the last second of that month.
                 tmmod2 = Now.ToOADate
                 tmmod1 = tmmod2 - 62
             Else
                 tmmod1 = Tmmode
-                tmmod2 = Tmmode + 32
+                tmmod2 = Date.FromOADate(Tmmode).AddMonths(1).AddSeconds(-1).ToOADate
             End If
 
             grd.Columns.Add(CsDataGridView.CreateGridViewTextBoxColumn("試験名称", String.Empty, 120, DataGridViewContentAlignment.MiddleLeft, False))

@@ -7,13 +7,17 @@ Public Class ConditionTests
     <Fact>
     Public Sub TheListShowsEveryVersionAndHidesDeleteFromOtherUsers()
         ThreeConditions()
-        Dim rows As String() = Nothing, deleteShown As Boolean = True
+        Dim rows As String() = Nothing, deleteShown As Boolean = True, columns As Integer, pattern As String = Nothing
         OpenList(Sub(list)
                      rows = Enumerable.Range(0, list.fpSpread1.RowCount).Select(Function(r) Cell(list.fpSpread1, "Kishu", r) & "/" & Cell(list.fpSpread1, "UpdateVer", r)).ToArray()
                      deleteShown = list.Command1(1).Visible
+                     columns = list.fpSpread1.ColumnCount
+                     pattern = Cell(list.fpSpread1, "PrintN1PttnL1", 2)
                  End Sub)
         Assert.Equal({"KA/1", "KA/2", "KB/1"}, rows)
         Assert.False(deleteShown)
+        Assert.Equal(GetType(VBCommon.Logic.Entity.JyoukenEntity).GetProperties().Length, columns)
+        Assert.Equal("KB-1", pattern)
     End Sub
 
     <Fact>
@@ -70,15 +74,19 @@ Public Class ConditionTests
     <Fact>
     Public Sub DeleteRemovesAVersionThatNoRecordUses()
         ThreeConditions()
-        Dim texts As List(Of String) = Nothing, rows As Integer
+        Dim texts As List(Of String) = Nothing, rows As Integer, columns As Integer, pattern As String = Nothing
         AsSuperUser(Sub() OpenList(Sub(list)
                                        list.cmdLast.PerformClick()
                                        texts = Answer(Click("Yes"))
                                        list.Command1(1).PerformClick()
                                        rows = list.fpSpread1.RowCount
+                                       columns = list.fpSpread1.ColumnCount
+                                       pattern = Cell(list.fpSpread1, "PrintN1PttnL1", 1)
                                    End Sub))
         Assert.Contains("Kishu:KB / Ver.:1", texts(0))
         Assert.Equal(2, rows)
+        Assert.Equal(GetType(VBCommon.Logic.Entity.JyoukenEntity).GetProperties().Length, columns)
+        Assert.Equal("KA-2", pattern)
         Assert.Equal(0L, Scalar("select count(*) from JYOUKEN where Kishu='KB'"))
     End Sub
 

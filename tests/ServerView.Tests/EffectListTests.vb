@@ -38,6 +38,8 @@ Public Class EffectListTests
                      Answer(Click("キャンセル"))
                      frm.Command1(3).PerformClick()
                      Assert.Equal(2, frm.fpSpread1.RowCount)
+                     ' A lot at the very start of the next month stays out of the chosen month.
+                     Insert("Effect", "Kishu", "K3", "LotMaker", "M4", "LotTest", 4, "SosiSNo", 1, "DateStart", ThreeMonthsBack.Date.AddMonths(1).ToOADate)
                      Answer(Sub(dlg, text)
                                 Dim picker = dlg.Controls.OfType(Of VBCommon.Control.CsYmPicker).Single()
                                 picker.Value = picker.Value.AddMonths(-3)

@@ -9,6 +9,14 @@ Namespace VBCommon.Control.Grid
         Public Property IsOnlyInputNumber As Boolean
 
         ''' <summary>
+        ''' Makes no columns of its own when a DataSource is bound: the forms add every column with
+        ''' its DataPropertyName, and binding fills those.
+        ''' </summary>
+        Public Sub New()
+            AutoGenerateColumns = False
+        End Sub
+
+        ''' <summary>
         ''' Raises CellValueNeeded only in virtual mode, as .NET does (mono raises it for every empty
         ''' unbound cell).
         ''' </summary>
