@@ -968,7 +968,7 @@ Module JyoukenAccess
         decode_idid(jk.Judge, String.Empty, 5)
         For i As Short = 0 To 2
             jk.opt(i).Use = 0
-            jk.opt(i).txt = 0
+            jk.opt(i).txt = ""
             decode_optminmax(jk.opt(i), String.Empty)
             ' This leaves Idx1 and Idx2 at -1 rather than 0.
             decode_optidxparam(jk.opt(i), String.Empty)
@@ -1335,7 +1335,7 @@ Module JyoukenAccess
                 ' From each list entry only Kishu and UpdateVer are used. The full record is
                 ' fetched again by model and version.
                 Dim en As Object = jykdao.SelectFirstData(par)
-                If en Is Nothing Then Exit Sub
+                If en Is Nothing Then Continue For
                 decode_jyouken_com(dt1, CType(en, VBCommon.Logic.Entity.JyoukenEntity))
                 rc = dt1.KishuPrint
                 ss(1, i).Value = rc

@@ -261,12 +261,12 @@ Module Lot_Set_Access
         ' cl's counts. Only a head with accepted units is pushed down.
         If Lot_sets(pos).exist = False Then
             'リストが空の場合はそのまま登録
-            Lot_sets(pos) = cl
+            Lot_sets(pos) = Copy(cl)
         Else
             '先頭のデータと入れ替わるデータの場合、置き換えて終了する
             If Lot_sets(pos).accepted_count = 0 Then
                 '登録としては追加ではなく更新
-                Lot_sets(pos) = cl
+                Lot_sets(pos) = Copy(cl)
             Else
                 'データをずらして登録
                 For pos = MAX_LOT_SETS To 1 Step -1
@@ -274,7 +274,7 @@ Module Lot_Set_Access
                     ' overwritten. Example: slot 18 goes to 19 first, then 17 to 18.
                     Lot_sets(pos) = Lot_Set_Access.Copy(Lot_sets(pos - 1))
                 Next
-                Lot_sets(0) = cl
+                Lot_sets(0) = Copy(cl)
                 ' Only an inserted lot starts with zeroed counts. The replace paths above keep the
                 ' counts in cl.
                 For pos = 0 To 23
@@ -307,8 +307,8 @@ Module Lot_Set_Access
 
         'ファイルオープンできるか
         fn_opened = False
-        ' Any error jumps to save_err_close, which closes the file if it is open. The sub then
-        ' returns normally.
+        ' Any error jumps to save_err_close, which closes the file if it is open and says that
+        ' the write failed.
         On Error GoTo save_err_close
 
         'ファイルディスクリプタ取得とファイルオープン
@@ -379,6 +379,7 @@ Module Lot_Set_Access
 save_err_close:
         'ファイルクローズ
         If fn_opened = True Then FileClose(filestream)
+        MsgBox("ファイル書込 " & fn & " でエラーが発生しました", MsgBoxStyle.Critical, "ロット設定書込エラー")
     End Sub
 
     '【機能】全てのロット設定データをファイルから取得する

@@ -30,10 +30,11 @@ Module Module1
         Public cnt() As Integer
 
         ''' <summary>
-        ''' Gives cnt six elements (0 to 5); until this is called, cnt is Nothing.
+        ''' Gives cnt 24 elements (0 to 23), as the lot set list counts them; until this is called,
+        ''' cnt is Nothing.
         ''' </summary>
         Public Sub Initialize()
-            ReDim cnt(5)
+            ReDim cnt(23)
         End Sub
     End Structure
 
@@ -51,6 +52,7 @@ Module Module1
 
     Public Const REG_SZ As Integer = 1
     Public Const KEY_ALL_ACCESS As Integer = &H3F
+    Public Const KEY_READ As Integer = &H20019
     Public Const HKEY_LOCAL_MACHINE As Integer = &H80000002
 
     Public Xl As Excel_type
@@ -299,7 +301,7 @@ end_sub:
         cid = "Excel.Application"
         ky = HKEY_LOCAL_MACHINE
         keyValuelng = 0
-        ret = RegOpenKeyEx(ky, "Software\Classes\" & cid & "\CLSID", 0, KEY_ALL_ACCESS, keyHandle)
+        ret = RegOpenKeyEx(ky, "Software\Classes\" & cid & "\CLSID", 0, KEY_READ, keyHandle)
         If ret = 0 Then
             ' First call with length 0 only obtains the required buffer size, which includes the
             ' terminating null that Left drops below.
@@ -312,7 +314,7 @@ end_sub:
 
         ky = HKEY_LOCAL_MACHINE
         keyValuelng = 0
-        ret = RegOpenKeyEx(ky, "Software\Classes\CLSID\" & keyValuetmp & "\LocalServer32", 0, KEY_ALL_ACCESS, keyHandle)
+        ret = RegOpenKeyEx(ky, "Software\Classes\CLSID\" & keyValuetmp & "\LocalServer32", 0, KEY_READ, keyHandle)
         If ret = 0 Then
             ret = RegQueryValueEx(keyHandle, "", 0, REG_SZ, "", keyValuelng)
             '文字列を大きくする
@@ -435,7 +437,7 @@ end_proc:
         Dim rwmax As Integer = ss.RowCount - 1
         If until_rowdatamax Then
             For r = 0 To ss.RowCount - 1
-                If String.IsNullOrEmpty(ss(0, r).Value) Then
+                If IsDBNull(ss(0, r).Value) OrElse String.IsNullOrEmpty(ss(0, r).Value) Then
                     ' Data stops at the first row whose first column is empty. If row 0 is empty,
                     ' rwmax is -1 and no data rows are written.
                     rwmax = r - 1
@@ -514,7 +516,7 @@ end_sub:
         st = Right(st, ln)
         ll = 0
         For i = 1 To ln
-            If Asc(Mid(st, i, 1)) < 0 Or Asc(Mid(st, i, 1)) > &HFFS Then
+            If Asc(Mid(st, Len(st) - i + 1, 1)) < 0 Or Asc(Mid(st, Len(st) - i + 1, 1)) > &HFFS Then
                 ll += 2
             Else
                 ll += 1
@@ -692,8 +694,8 @@ end_sub:
                 KeyAscii = 0
                 KeyMask_path = KeyAscii
 
-            ' The backslash is allowed here as a path separator, unlike in is_proper_fname.
-            Case 47, 58, 59, 42, &H3F, 60, 62, 124 ' / : ; * ? < > |
+            ' The backslash and the drive letter's colon are allowed here, unlike in is_proper_fname.
+            Case 47, 59, 42, &H3F, 60, 62, 124 ' / ; * ? < > |
                 KeyAscii = 0
                 KeyMask_path = KeyAscii
             Case 127  '削除

@@ -81,15 +81,15 @@ Module NormalDefine
     'メイン画面を表示する（予期せぬエラーはログに記録）
     Public Sub ShowMainForm(ByVal frm As Form)
         ' log is created before the form is shown so the handler below can write to it. Any
-        ' exception reaching here closes the form, is logged and shows the log path, and the sub
-        ' then returns normally.
+        ' exception reaching here closes the form, is logged and shows the log path (neither when
+        ' the log itself could not be created), and the sub then returns normally.
         Try
             log = New LogWriter(get_ErrorLogPath(KidoProject), AppConfig.LogLevel)
             frm.ShowDialog()
         Catch ex As Exception
             frm.Close()
-            log.WriteError(ex)
-            MsgBox("予期せぬエラーが発生しました。管理者に問い合わせてください。" & vbCrLf & "エラーログパス:" & DirectCast(log, BaseLog).LogFilePath, MsgBoxStyle.Information)
+            log?.WriteError(ex)
+            MsgBox("予期せぬエラーが発生しました。管理者に問い合わせてください。" & vbCrLf & "エラーログパス:" & DirectCast(log, BaseLog)?.LogFilePath, MsgBoxStyle.Information)
         End Try
     End Sub
 

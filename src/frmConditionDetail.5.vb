@@ -183,9 +183,14 @@ Partial Class frmConditionDetail
 
             If st = "0" Then
                 st = ""
-                ' Columns 2 and 3 are cleared the same way in every grid of the array.
+                ' Columns 2 and 3 are cleared in every grid of the array; grid 4 keeps its
+                ' lower and upper values in columns 4 and 5, which are cleared too.
                 vaSpread5.DataGridViewArray(Index).Item(2, nRow).Value = st
                 vaSpread5.DataGridViewArray(Index).Item(3, nRow).Value = st
+                If Index = 4 Then
+                    vaSpread5.DataGridViewArray(Index).Item(4, nRow).Value = st
+                    vaSpread5.DataGridViewArray(Index).Item(5, nRow).Value = st
+                End If
             Else
                 vaSpread5.DataGridViewArray(Index).CurrentCell = vaSpread5.DataGridViewArray(Index).Item(nCol + 1, nRow)
             End If

@@ -62,6 +62,10 @@ Partial Friend Class frmConditionDetail
                 Exit Function
             End If
         Catch ex As Exception
+            Dim msgstr0 As String
+            msgstr0 = "電圧リミッターが不正なデータです。"
+            MsgBox(msgstr0, MsgBoxStyle.OkOnly, "入力確認")
+            Exit Function
         End Try
         ' Index 0 skips the component-type warning entirely.
         If _Combo6_0.SelectedIndex <> 0 Then

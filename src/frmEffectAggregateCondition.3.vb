@@ -152,7 +152,7 @@ Partial Friend Class frmEffectAggregateCondition
 					' ファイル処理の指定
 					s = CommonDialog1Open.FileName
 					Call decode(s)
-					frmEffectAggregateCondition_path = CommonDialog1Open.FileName
+					frmEffectAggregateCondition_path = System.IO.Path.GetDirectoryName(CommonDialog1Open.FileName)
 				End If
 				Exit Sub
 				
@@ -206,7 +206,7 @@ ERR_RTN:
 					' ファイル処理の指定
 					s = CommonDialog1Open.FileName
 					Call encode(s)
-					frmEffectAggregateCondition_path = CommonDialog1Open.FileName
+					frmEffectAggregateCondition_path = System.IO.Path.GetDirectoryName(CommonDialog1Open.FileName)
 				End If
 				Exit Sub
 				
@@ -320,6 +320,11 @@ ERR_RTN2:
 							Text1(Index).Focus()
 							Exit Function
 						End If
+						If Index = 6 And Not IsDate(Text1(Index).Text) Then
+							MsgBox(chk.Text & "の条件で、日付が正しくありません。", MsgBoxStyle.Information, "実行前チェック")
+							Text1(Index).Focus()
+							Exit Function
+						End If
 						If Check2(Index).CheckState = CheckState.Checked Then
 							If Trim(Text2(Index).Text) = "" Then
 								MsgBox(chk.Text & "の条件で、範囲条件が未入力です。", MsgBoxStyle.Information, "実行前チェック")
@@ -337,7 +342,12 @@ ERR_RTN2:
 								End If
 							ElseIf Index = 6 Then 
 								' DateValue needs date text in both boxes; it raises an error
-								' instead of returning False.
+								' instead of returning False, so Text2 is checked first (Text1 above).
+								If Not IsDate(Text2(Index).Text) Then
+									MsgBox(chk.Text & "の条件で、日付が正しくありません。", MsgBoxStyle.Information, "実行前チェック")
+									Text2(Index).Focus()
+									Exit Function
+								End If
 								If DateValue(Text1(Index).Text) > DateValue(Text2(Index).Text) Then
 									MsgBox(chk.Text & "の条件で、下限と上限が逆転しています。", MsgBoxStyle.Information, "実行前チェック")
 									Text1(Index).Focus()

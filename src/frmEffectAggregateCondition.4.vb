@@ -83,12 +83,13 @@ Partial Friend Class frmEffectAggregateCondition
         FileClose(nm)
         Exit Sub
 
-' Any error, such as a missing file or a non-numeric record, ends loading silently. Controls
-' already filled keep their new values.
+' Any error, such as a missing file or a non-numeric record, ends loading with a message.
+' Controls already filled keep their new values.
 err_decode:
         If Check_Err = True Then
             FileClose(nm)
         End If
+        MsgBox("ファイル読込 " & fn & " でエラーが発生しました", MsgBoxStyle.Critical, "条件ファイル読込エラー")
 	End Sub
 	
 	
@@ -165,6 +166,7 @@ err_encode:
         If Check_Err = True Then
             FileClose(nm)
         End If
+        MsgBox("ファイル書込 " & fn & " でエラーが発生しました", MsgBoxStyle.Critical, "条件ファイル書込エラー")
 	End Sub
 
     Private Sub make_where_sql()

@@ -140,8 +140,8 @@ Partial Friend Class frmEffectSearchCondition
                     CommonDialog1Save.InitialDirectory = NormalDefine.APP_PATH
                 Else
                     ' Dir with the Directory attribute returns a non-empty name when the path
-                    ' exists, whether it is a file or a folder. The stored path is the last loaded
-                    ' or saved file name.
+                    ' exists, whether it is a file or a folder. The stored path is the folder of
+                    ' the last loaded or saved file.
                     If Dir(frmEffectSearchCondition_path, Microsoft.VisualBasic.FileAttribute.Directory) <> "" Then
                         CommonDialog1Open.InitialDirectory = frmEffectSearchCondition_path
                         CommonDialog1Save.InitialDirectory = frmEffectSearchCondition_path
@@ -176,7 +176,7 @@ Partial Friend Class frmEffectSearchCondition
                 CommonDialog1Save.FileName = CommonDialog1Open.FileName
                 If CommonDialog1Open.FileName <> "" Then
                     decode(CommonDialog1Open.FileName)
-                    frmEffectSearchCondition_path = CommonDialog1Open.FileName
+                    frmEffectSearchCondition_path = System.IO.Path.GetDirectoryName(CommonDialog1Open.FileName)
                 End If
                 ' This Exit Sub keeps a successful run from falling through into the error labels
                 ' below.
@@ -229,7 +229,7 @@ Partial Friend Class frmEffectSearchCondition
                 CommonDialog1Open.FileName = CommonDialog1Save.FileName
                 If CommonDialog1Open.FileName <> "" Then
                     encode(CommonDialog1Open.FileName)
-                    frmEffectSearchCondition_path = CommonDialog1Open.FileName
+                    frmEffectSearchCondition_path = System.IO.Path.GetDirectoryName(CommonDialog1Open.FileName)
                 End If
                 ' This Exit Sub keeps a successful run from falling through into the error labels
                 ' below.
@@ -371,6 +371,11 @@ Partial Friend Class frmEffectSearchCondition
                             Text1(Index).Focus()
                             Exit Function
                         End If
+                        If Index = 6 And Not IsDate(Text1(Index).Text) Then
+                            MsgBox(chk1.Text & "の条件で、日付が正しくありません。", MsgBoxStyle.Information, "実行前チェック")
+                            Text1(Index).Focus()
+                            Exit Function
+                        End If
                         If Check2(Index).CheckState = System.Windows.Forms.CheckState.Checked Then
                             If Trim(Text2(Index).Text) = "" Then
                                 MsgBox(chk1.Text & "の条件で、範囲条件が未入力です。", MsgBoxStyle.Information, "実行前チェック")
@@ -387,8 +392,13 @@ Partial Friend Class frmEffectSearchCondition
                                 End If
                             End If
                             If Index = 6 Then
-                                ' DateValue raises an error on text it cannot read as a date. Both
-                                ' boxes are normally filled by the date dialog.
+                                ' DateValue raises an error on text it cannot read as a date, so
+                                ' Text2 is checked first (Text1 above).
+                                If Not IsDate(Text2(Index).Text) Then
+                                    MsgBox(chk1.Text & "の条件で、日付が正しくありません。", MsgBoxStyle.Information, "実行前チェック")
+                                    Text2(Index).Focus()
+                                    Exit Function
+                                End If
                                 If DateValue(Text1(Index).Text) > DateValue(Text2(Index).Text) Then
                                     MsgBox(chk1.Text & "の条件で、下限と上限が逆転しています。", MsgBoxStyle.Information, "実行前チェック")
                                     Text1(Index).Focus()

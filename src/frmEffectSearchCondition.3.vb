@@ -70,7 +70,8 @@ Partial Friend Class frmEffectSearchCondition
         Dim wStatus0ComboBox1 As Short
 
         ' Any read or conversion error stops loading partway, so controls already restored keep
-        ' the file values and the rest keep what they had; the file is still closed.
+        ' the file values and the rest keep what they had; the file is still closed and a message
+        ' tells of the error.
         On Error GoTo EXCEPTION_LABEL
         fileno = FreeFile()
 
@@ -117,6 +118,7 @@ Partial Friend Class frmEffectSearchCondition
         Exit Sub
 EXCEPTION_LABEL:
         If fileno <> 0 Then FileClose(fileno)
+        MsgBox("ファイル読込 " & fn & " でエラーが発生しました", MsgBoxStyle.Critical, "条件ファイル読込エラー")
     End Sub
 
     Private Sub encode(ByRef fn As String)
@@ -177,6 +179,7 @@ EXCEPTION_LABEL:
         Exit Sub
 EXCEPTION_LABEL:
         If fileno <> 0 Then FileClose(fileno)
+        MsgBox("ファイル書込 " & fn & " でエラーが発生しました", MsgBoxStyle.Critical, "条件ファイル書込エラー")
     End Sub
 
     Private Sub make_where_sql()

@@ -95,7 +95,7 @@ Friend Class frmMonthlyReportCondition
                     ' empty and nothing is read.
                     If CommonDialog1Open.FileName <> "" Then
                         decode((CommonDialog1Open.FileName))
-                        frmMonthlyReportCondition_path = CommonDialog1Open.FileName
+                        frmMonthlyReportCondition_path = System.IO.Path.GetDirectoryName(CommonDialog1Open.FileName)
                     End If
 CANCEL1:
                     Exit Sub
@@ -156,7 +156,7 @@ FILE_READ_ERR:
                     CommonDialog1Open.FileName = CommonDialog1Save.FileName
                     If CommonDialog1Open.FileName <> "" Then
                         encode((CommonDialog1Open.FileName))
-                        frmMonthlyReportCondition_path = CommonDialog1Open.FileName
+                        frmMonthlyReportCondition_path = System.IO.Path.GetDirectoryName(CommonDialog1Open.FileName)
                     End If
 CANCEL2:
                     Exit Sub
@@ -189,8 +189,8 @@ FILE_WRITE_ERR:
         ''' <summary>
         ''' Reads one CheckState per existing Check1 index, in index order, as written by encode.
         ''' Hidden boxes 5, 6 and 10 are set too. If the file runs short or holds a bad value,
-        ''' reading stops at that box: earlier boxes keep the file's values and later ones keep
-        ''' their current state.
+        ''' reading stops at that box with a message: earlier boxes keep the file's values and later
+        ''' ones keep their current state.
         ''' </summary>
         Private Sub decode(ByRef fn As String) '--ファイル読み込み
             Dim f_num As Short
@@ -226,6 +226,7 @@ file_in_err:
             If IO_Sucsess = True Then
                 FileClose((f_num))
             End If
+            MsgBox("ファイル読込 " & fn & " でエラーが発生しました", MsgBoxStyle.Critical, "条件ファイル読込エラー")
 
         End Sub
         ''' <summary>
@@ -263,6 +264,7 @@ file_in_err:
             If IO_Sucsess = True Then
                 FileClose((f_num))
             End If
+            MsgBox("ファイル書込 " & fn & " でエラーが発生しました", MsgBoxStyle.Critical, "条件ファイル書込エラー")
 
         End Sub
 

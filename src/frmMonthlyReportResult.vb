@@ -127,9 +127,9 @@ Partial Friend Class frmMonthlyReportResult
 
                     If CommonDialog1Open.FileName <> "" Then
                         save_spread_datas(vaSpread1, (CommonDialog1Open.FileName), True, True, False)
-                        ' The full file name is remembered and tried as the start folder next
+                        ' The file's folder is remembered and tried as the start folder next
                         ' time.
-                        frmSearchResult_path = CommonDialog1Open.FileName
+                        frmSearchResult_path = System.IO.Path.GetDirectoryName(CommonDialog1Open.FileName)
                     End If
                     Exit Sub
 SaveErrExit:
@@ -180,7 +180,7 @@ SaveErrRetry:
                     If CommonDialog1Open.FileName <> "" Then
                         ' Same as save except the last argument, which selects appending.
                         save_spread_datas(vaSpread1, (CommonDialog1Open.FileName), True, True, True)
-                        frmSearchResult_path = CommonDialog1Open.FileName
+                        frmSearchResult_path = System.IO.Path.GetDirectoryName(CommonDialog1Open.FileName)
                     End If
                     Exit Sub
 AppendErrExit:

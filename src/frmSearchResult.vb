@@ -130,9 +130,9 @@ Friend Class frmSearchResult
                 ' cancels and nothing is written.
                 If CommonDialog1Open.FileName <> "" Then
                     Call save_spread_datas(vaSpread1, (CommonDialog1Open.FileName), True, True, False)
-                    ' This stores the chosen file path, which the next save or append hands to Dir
-                    ' as the folder to check.
-                    frmSearchResult_path = CommonDialog1Open.FileName
+                    ' This stores the chosen file's folder, which the next save or append hands to
+                    ' Dir as the folder to check.
+                    frmSearchResult_path = System.IO.Path.GetDirectoryName(CommonDialog1Open.FileName)
                 End If
 
                 Exit Sub
@@ -188,7 +188,7 @@ ERROR_RTN2:
                 If CommonDialog1Open.FileName <> "" Then
                     ' The only difference from the save branch is the final True, the append flag.
                     Call save_spread_datas(vaSpread1, (CommonDialog1Open.FileName), True, True, True)
-                    frmSearchResult_path = CommonDialog1Open.FileName
+                    frmSearchResult_path = System.IO.Path.GetDirectoryName(CommonDialog1Open.FileName)
                 End If
 
                 Exit Sub

@@ -91,19 +91,31 @@ Public Class AggregateTests
     End Sub
 
     <Fact>
-    Public Sub RunIsRefusedWithoutABasisOrWithAnAverageOfText()
+    Public Sub CriteriaFilesThatCannotBeWrittenOrReadAreTold()
+        Dim bad = Path.Combine(APP_PATH, "bad.SVMS")
+        IO.File.WriteAllText(bad, "x" & vbCrLf)
+        Dim seen As List(Of String) = Nothing
+        WithAggregate(Sub(frm) seen = FileErrors(frm.Command1(2), "/proc/lots.SVMS", frm.Command1(1), bad))
+        Assert.Equal({"ファイル書込 /proc/lots.SVMS でエラーが発生しました", "ファイル読込 " & bad & " でエラーが発生しました"}, seen)
+    End Sub
+
+    <Fact>
+    Public Sub RunIsRefusedWithoutABasisOrWithAnAverageOfTextOrANonDate()
         Dim seen As List(Of String) = Nothing
         WithAggregate(Sub(frm)
                           SetLotAggregation(frm)
                           frm.Combo3(0).SelectedIndex = 0
-                          seen = Answer(Click("OK"), Click("OK"))
+                          seen = Answer(Click("OK"), Click("OK"), Click("OK"))
                           frm.Command1(3).PerformClick()
                           frm.Combo3(0).SelectedIndex = 8
                           frm.Check3(0).CheckState = CheckState.Unchecked
                           frm.Check3(1).CheckState = CheckState.Unchecked
                           frm.Command1(3).PerformClick()
+                          frm.Check1(6).CheckState = CheckState.Checked
+                          frm.Text1(6).Text = "2024/13/45"
+                          frm.Command1(3).PerformClick()
                       End Sub)
-        Assert.Equal({"文字列データでは演算出来ない集計方法です。文字列では 個数、最大、最小のみ可能です。", "集計基準を、どれか１つは選択して下さい。"}, seen)
+        Assert.Equal({"文字列データでは演算出来ない集計方法です。文字列では 個数、最大、最小のみ可能です。", "集計基準を、どれか１つは選択して下さい。", "試験日の条件で、日付が正しくありません。"}, seen)
     End Sub
 
     <Fact>

@@ -81,6 +81,17 @@ Public Class MonthlyReportTests
     End Sub
 
     <Fact>
+    Public Sub ConditionFilesThatCannotBeWrittenOrReadAreTold()
+        Dim bad = Path.Combine(NewDatabase(), "bad.SVGS")
+        IO.File.WriteAllText(bad, "x" & vbCrLf)
+        Dim seen = OnCondition(Sub(c)
+                                   c.Command1(2).PerformClick()
+                                   c.Command1(1).PerformClick()
+                               End Sub, LaterFile("/proc/cond.SVGS", "Save"), Click("OK"), LaterFile(bad, "Open"), Click("OK"))
+        Assert.Equal({"ファイル書込 /proc/cond.SVGS でエラーが発生しました", "ファイル読込 " & bad & " でエラーが発生しました"}, seen.Where(Function(t) t.StartsWith("ファイル")))
+    End Sub
+
+    <Fact>
     Public Sub AFutureMonthOrNoBoxIsRefused()
         NewDatabase()
         Dim seen = OnCondition(Sub(c)

@@ -95,6 +95,15 @@ Public Class SearchTests
     End Sub
 
     <Fact>
+    Public Sub CriteriaFilesThatCannotBeWrittenOrReadAreTold()
+        Dim bad = Path.Combine(NewDatabase(), "bad.SVMJ")
+        IO.File.WriteAllText(bad, "x" & vbCrLf)
+        Dim seen As List(Of String) = Nothing
+        OnSearchScreen(Sub(esc) seen = FileErrors(esc.Command1(2), "/proc/cond.SVMJ", esc.Command1(1), bad))
+        Assert.Equal({"ファイル書込 /proc/cond.SVMJ でエラーが発生しました", "ファイル読込 " & bad & " でエラーが発生しました"}, seen)
+    End Sub
+
+    <Fact>
     Public Sub AboveTheCautionTheSearchAsksAndStopEndsTheFilling()
         Records()
         ConnectPreset.search_caution = 5
@@ -156,6 +165,22 @@ Public Class SearchTests
         Assert.StartsWith("CSVバックアップ完了", told)
     End Sub
 
+    ' A bound grid holds a database null in an empty cell: the rows end there as at an empty one
+    ' (a write error would wait in its message until the run times out).
+    <Fact>
+    Public Sub CsvSaveEndsAtAFirstCellThatHoldsADatabaseNull()
+        Dim csv = Path.Combine(NewDatabase(), "null.CSV")
+        RunUI(Sub()
+                  Dim grid As New VBCommon.Control.Grid.CsDataGridView
+                  grid.Columns.Add("a", "A")
+                  grid.Columns.Add("b", "B")
+                  grid.Rows.Add("x", "1")
+                  grid.Rows.Add(DBNull.Value, "2")
+                  save_spread_datas(grid, csv, True, True, False)
+              End Sub)
+        Assert.Equal({"""A"",""B""", """x"",""1"""}, IO.File.ReadAllLines(csv))
+    End Sub
+
     <Fact>
     Public Sub SearchIsRefusedWithoutCriteriaOrWithAReversedRange()
         NewDatabase()
@@ -170,12 +195,17 @@ Public Class SearchTests
                            Tick(esc.Check1(5)) : Tick(esc.Check2(5)) : esc.Text1(5).Text = "20" : esc.Text2(5).Text = "3"
                            answered.Add(Answer(Click("OK")))
                            esc.Command1(3).PerformClick()
+                           esc.Text2(5).Text = "30"
+                           Tick(esc.Check1(6)) : Tick(esc.Check2(6)) : esc.Text1(6).Text = "2024/03/01" : esc.Text2(6).Text = "2024/13/45"
+                           answered.Add(Answer(Click("OK")))
+                           esc.Command1(3).PerformClick()
                        End Sub)
         Dim seen = answered.Select(Function(a) a(0)).ToList()
-        Assert.Equal(3, seen.Count)
+        Assert.Equal(4, seen.Count)
         Assert.Equal("どれかの検索条件を設定して下さい。", seen(0))
         Assert.StartsWith("検索条件で、一般条件が入力されていません。", seen(1))
         Assert.Equal("素子No.の条件で、下限と上限が逆転しています。", seen(2))
+        Assert.Equal("試験日の条件で、日付が正しくありません。", seen(3))
     End Sub
 
     <Fact>

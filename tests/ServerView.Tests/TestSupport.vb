@@ -249,6 +249,18 @@ Public Module TestSupport
     End Function
 
     ''' <summary>
+    ''' Clicks save and saves as file, then clicks open and opens bad, in mono's file dialogs, and
+    ''' answers the messages that follow with OK. Returns the messages that begin with ファイル.
+    ''' </summary>
+    Friend Function FileErrors(save As Button, file As String, open As Button, bad As String) As List(Of String)
+        Dim saving = Answer(FileAnswer(file, "Save"), Click("OK"))
+        save.PerformClick()
+        Dim loading = Answer(FileAnswer(bad, "Open"), Click("OK"))
+        open.PerformClick()
+        Return saving.Concat(loading).Where(Function(t) t.StartsWith("ファイル")).ToList()
+    End Function
+
+    ''' <summary>
     ''' An answer for frmMeasureDaySelect: picks the day and clicks ＯＫ.
     ''' </summary>
     Friend Function PickDate(day As Date) As Action(Of Form, String)
