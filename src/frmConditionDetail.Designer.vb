@@ -79,5 +79,77 @@ Partial Friend Class frmConditionDetail
 	Public WithEvents _vaSpread5_0 As VBCommon.Control.Grid.CsDataGridView
 	Public WithEvents _Label2_26 As System.Windows.Forms.Label
 	Public WithEvents _Frame4_0 As System.Windows.Forms.Panel
+    Public WithEvents _Check2_1 As System.Windows.Forms.CheckBox
+    Public WithEvents _Check2_2 As System.Windows.Forms.CheckBox
+    Public WithEvents _Combo4_1 As System.Windows.Forms.ComboBox
+    Public WithEvents _vaSpread5_1 As VBCommon.Control.Grid.CsDataGridView
+    Public WithEvents _Label2_0 As System.Windows.Forms.Label
+    Public WithEvents _Frame4_1 As System.Windows.Forms.Panel
+    Public WithEvents _Combo4_2 As System.Windows.Forms.ComboBox
+    Public WithEvents _vaSpread5_2 As VBCommon.Control.Grid.CsDataGridView
+    Public WithEvents _Label2_27 As System.Windows.Forms.Label
+    Public WithEvents _Frame4_2 As System.Windows.Forms.Panel
+    Public WithEvents Frame5 As System.Windows.Forms.GroupBox
+    Public WithEvents _Check2_3 As System.Windows.Forms.CheckBox
+    Public WithEvents _Combo4_3 As System.Windows.Forms.ComboBox
+    Public WithEvents _vaSpread5_3 As VBCommon.Control.Grid.CsDataGridView
+    Public WithEvents _Label2_40 As System.Windows.Forms.Label
+    Public WithEvents _Frame4_3 As System.Windows.Forms.Panel
+    Public WithEvents Frame6 As System.Windows.Forms.GroupBox
+    Public WithEvents _SSTab1_TabPage4 As System.Windows.Forms.TabPage
+    Public WithEvents _Label2_54 As System.Windows.Forms.Label
+    Public WithEvents _Label2_56 As System.Windows.Forms.Label
+    Public WithEvents _Label2_57 As System.Windows.Forms.Label
+    Public WithEvents _Label2_58 As System.Windows.Forms.Label
+    Public WithEvents _Label2_59 As System.Windows.Forms.Label
+    Public WithEvents _vaSpread5_4 As VBCommon.Control.Grid.CsDataGridView
+    Public WithEvents _Combo4_4 As System.Windows.Forms.ComboBox
+    Public WithEvents _Label2_55 As System.Windows.Forms.Label
+    Public WithEvents _Frame4_4 As System.Windows.Forms.Panel
+    Public WithEvents _Check2_4 As System.Windows.Forms.CheckBox
+    Public WithEvents _SSTab1_TabPage5 As System.Windows.Forms.TabPage
+    Public WithEvents _Label2_53 As System.Windows.Forms.Label
+    Public WithEvents _Label2_49 As System.Windows.Forms.Label
+    Public WithEvents _Label2_39 As System.Windows.Forms.Label
+    Public WithEvents _Label2_38 As System.Windows.Forms.Label
+    Public WithEvents vaSpread6 As VBCommon.Control.Grid.CsDataGridView
+    Public WithEvents _Combo5_1 As System.Windows.Forms.ComboBox
+    Public WithEvents _Combo5_0 As System.Windows.Forms.ComboBox
+    Public WithEvents _SSTab1_TabPage6 As System.Windows.Forms.TabPage
+    Public WithEvents SSTab1 As System.Windows.Forms.TabControl
+    Public WithEvents _Command1_3 As System.Windows.Forms.Button
+    Public WithEvents _Command1_2 As System.Windows.Forms.Button
+    Public WithEvents _Command1_1 As System.Windows.Forms.Button
+    Public WithEvents _Command1_0 As System.Windows.Forms.Button
+    Public WithEvents vaSpread1 As VBCommon.Control.Grid.CsDataGridView
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents _Label1_0 As System.Windows.Forms.Label
+    Public WithEvents Check1 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents Check2 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents Check3 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents Check4 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents Combo1 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents Combo2 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents Combo3 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents Combo4 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents Combo5 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents Command1 As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents Frame2 As Microsoft.VisualBasic.Compatibility.VB6.GroupBoxArray
+    Public WithEvents Frame3 As Microsoft.VisualBasic.Compatibility.VB6.PanelArray
+    Public WithEvents Frame4 As Microsoft.VisualBasic.Compatibility.VB6.PanelArray
+    Public WithEvents Label1 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label2 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label3 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Text1 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents Text2 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents Text3 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents Text4 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents Text5 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    ''' <summary>
+    ''' WithEvents is required for Handles clauses on these arrays.
+    ''' </summary>
+    Public WithEvents vaSpread5 As VBCommon.Control.DataGridViewArray
+    Public WithEvents Text6 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents Text7 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
 #End Region 
 End Class

@@ -97,5 +97,58 @@ Partial Class frmEffectSearchCondition
 	Public WithEvents _Label1_6 As System.Windows.Forms.Label
 	Public WithEvents _Label2_3 As System.Windows.Forms.Label
 	Public WithEvents _Label4_19 As System.Windows.Forms.Label
+    Public WithEvents _Label4_18 As Label
+    Public WithEvents _Label4_17 As Label
+    Public WithEvents _Label4_16 As Label
+    Public WithEvents _Label4_15 As Label
+    Public WithEvents _Label4_14 As Label
+    Public WithEvents _Label4_13 As Label
+    Public WithEvents _Label4_12 As Label
+    Public WithEvents _Label4_11 As Label
+    Public WithEvents _Label4_10 As Label
+    Public WithEvents _Label4_9 As Label
+    Public WithEvents _Label4_8 As Label
+    Public WithEvents _Label4_7 As Label
+    Public WithEvents _Label4_6 As Label
+    Public WithEvents _Label4_5 As Label
+    Public WithEvents _Label4_4 As Label
+    Public WithEvents _Label4_3 As Label
+    Public WithEvents _Label4_2 As Label
+    Public WithEvents _Label4_1 As Label
+    Public WithEvents _Label4_0 As Label
+    Public WithEvents _Label1_5 As Label
+    Public WithEvents _Label3_2 As Label
+    Public WithEvents _Label3_1 As Label
+    Public WithEvents _Label3_0 As Label
+    Public WithEvents _Label2_9 As Label
+    Public WithEvents _Label2_8 As Label
+    Public WithEvents _Label2_6 As Label
+    Public WithEvents _Label2_5 As Label
+    Public WithEvents _Label2_2 As Label
+    Public WithEvents _Label2_1 As Label
+    Public WithEvents _Label2_0 As Label
+    Public WithEvents _Label1_4 As Label
+    Public WithEvents _Label1_3 As Label
+    Public WithEvents _Label1_2 As Label
+    Public WithEvents _Label1_1 As Label
+    Public WithEvents _Label1_0 As Label
+    Public WithEvents Check1 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents Check2 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents Check3 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents Check4 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
+    Public WithEvents Combo1 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents Combo2 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents Combo3 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents Combo4 As Microsoft.VisualBasic.Compatibility.VB6.ComboBoxArray
+    Public WithEvents Command1 As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents Label1 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label2 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label3 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label4 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Text1 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents Text2 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents Text3 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents Text4 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents Shape1 As VBCommon.Control.RectangleShapeArray
 #End Region
 End Class

@@ -1,7 +1,12 @@
 Partial Class frmConditionDetail
     Inherits System.Windows.Forms.Form
 
-    Partial Public Class ComboItem
+    Public Class ComboItem
+        Public Property Id As Short
+        ''' <summary>
+        ''' Name has no As clause, so its type is Object.
+        ''' </summary>
+        Public Property Name '名称
 
         Sub New(ByVal id As Short, ByVal name As Object)
             Me.Id = id
