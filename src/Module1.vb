@@ -294,7 +294,7 @@ end_sub:
         Dim cid As String
         Dim keyValue, keyValuetmp, defValue As String
         Dim keyValuelng As Integer
-        Dim posBkslsh As Object
+        Dim posAutomation As Object
         'EXCEL98
         defValue = "C:\Program Files\Microsoft Office\Office\EXCEL.EXE"
         'EXCEL
@@ -328,10 +328,10 @@ end_sub:
             'デフォルト値を戻り値にする
             defValue = keyValue
             'コマンドオプションをとり除く
-            posBkslsh = InStr(1, defValue, "/automation", vbTextCompare)
-            If Not IsDBNull(posBkslsh) Then
-                If posBkslsh > 1 Then
-                    defValue = Left(defValue, posBkslsh - 1)
+            posAutomation = InStr(1, defValue, "/automation", vbTextCompare)
+            If Not IsDBNull(posAutomation) Then
+                If posAutomation > 1 Then
+                    defValue = Left(defValue, posAutomation - 1)
                 End If
             End If
         End If
