@@ -400,7 +400,6 @@ Module JyoukenAccess
     Public Sub decode_dn(ByRef d() As Double, ByRef sst As String, ByRef cnt As Short)
         Dim s As String
         Dim i, lng, ix As Integer
-        Dim v As Short
         Dim st As String
 
         ' All cnt slots are zeroed first, so tokens missing from a short or empty string read as
@@ -412,7 +411,6 @@ Module JyoukenAccess
 
         lng = Len(sst)
         s = ""
-        v = 0
         ix = 0
         For i = 1 To lng
             st = Mid(sst, i, 1)
@@ -439,7 +437,6 @@ Module JyoukenAccess
     Public Sub decode_in(ByRef d() As Short, ByRef sst As String, ByRef cnt As Short)
         Dim s As String
         Dim i, lng, ix As Integer
-        Dim v As Short
         Dim st As String
 
         ' Same token rules as decode_dn. Val returns a Double, and storing it in a Short rounds a
@@ -451,7 +448,6 @@ Module JyoukenAccess
 
         lng = Len(sst)
         s = ""
-        v = 0
         ix = 0
         For i = 1 To lng
             st = Mid(sst, i, 1)
@@ -1300,7 +1296,6 @@ Module JyoukenAccess
     '   db=データベースアクセス・オブジェクト
     ' 戻値: なし
     Public Sub get_jyouken_ichiran(ByRef ss As VBCommon.Control.Grid.CsDataGridView, ByVal db As VBCommon.Util.Database, ByVal programId As String)
-        Dim fld As Object = Nothing
         Dim rc As Object = Nothing
         Dim i As Integer
 
@@ -1481,7 +1476,6 @@ Module JyoukenAccess
 
         jykdao = VBCommon.Logic.JyoukenLogic.get_JyoukenDao(db, programId)
         ret = False
-        Dim maxUpdateVer As Double = -1
         Dim upvers As List(Of VBCommon.Logic.Entity.JyoukenEntity)
         ' 指定機種の尤も大きな更新年月日を探す
         Dim methods As New Dictionary(Of String, String)

@@ -76,7 +76,6 @@ Friend Class frmJyoukenList
         Dim i As Integer
 
         Dim ii As Integer
-        Dim flds(10) As String
         Dim effectDao As New EffectDao(Database, Me.Name)
         Dim jyoukenDao As New JyoukenDao(Database, Me.Name)
 
