@@ -1329,9 +1329,9 @@ Module JyoukenAccess
                 Dim par As New VBCommon.Logic.Parameter.JyoukenParameter With {.Kishu = udv(i).Kishu, .UpdateVer = udv(i).UpdateVer}
                 ' From each list entry only Kishu and UpdateVer are used. The full record is
                 ' fetched again by model and version.
-                Dim en As Object = jykdao.SelectFirstData(par)
+                Dim en As VBCommon.Logic.Entity.JyoukenEntity = jykdao.SelectFirstData(par)
                 If en Is Nothing Then Continue For
-                decode_jyouken_com(dt1, CType(en, VBCommon.Logic.Entity.JyoukenEntity))
+                decode_jyouken_com(dt1, en)
                 rc = dt1.KishuPrint
                 ss(1, i).Value = rc
                 rc = VB6.Format(dt1.DateMade, "yyyy/mm/dd hh:nn")
@@ -1886,18 +1886,14 @@ Module JyoukenAccess
 
         ' 測定条件ＤＡＯの取得
         Dim jykDao As VBCommon.Dao.JyoukenDao = VBCommon.Logic.JyoukenLogic.get_JyoukenDao(db, programId)
-        ' Rows are sorted by model, then by version in ascending order. DirectCast on the result
-        ' throws if SelectData returns any other type.
+        ' Rows are sorted by model, then by version in ascending order.
         Dim param As New VBCommon.Logic.Parameter.JyoukenParameter()
         param.SortList = New List(Of VBCommon.Logic.Parameter.BaseParameter.SortParameter)()
         param.SortList.Add(New VBCommon.Logic.Parameter.BaseParameter.SortParameter("Kishu"))
         param.SortList.Add(New VBCommon.Logic.Parameter.BaseParameter.SortParameter("UpdateVer"))
 
         ' データ検索
-        Dim rec As Object = jykDao.SelectData(param)
-
-        ' 戻り
-        Return DirectCast(rec, List(Of VBCommon.Logic.Entity.JyoukenEntity))
+        Return jykDao.SelectData(param)
 
     End Function
 #End Region
