@@ -747,7 +747,7 @@ Module JyoukenAccess
     '   　最大値　OpMax
     '   左　コード化されたデータ
     ' 戻値: なし
-    Public Sub decode_optminmax(ByRef idid As OPTSET_TYPE, ByRef sst As String)
+    Public Sub decode_optminmax(ByRef optset As OPTSET_TYPE, ByRef sst As String)
         Dim s As String
         Dim i, lng As Integer
         Dim v16 As Short
@@ -755,10 +755,10 @@ Module JyoukenAccess
 
         ' encode_optminmax writes no trailing comma, so OpMax arrives through the final step after
         ' the loop.
-        idid.UseMin = 0
-        idid.UseMax = 0
-        idid.OpMin = 0
-        idid.OpMax = 0
+        optset.UseMin = 0
+        optset.UseMax = 0
+        optset.OpMin = 0
+        optset.OpMax = 0
         If sst = "" Then Exit Sub
 
         lng = Len(sst)
@@ -768,13 +768,13 @@ Module JyoukenAccess
             sl = Mid(sst, i, 1)
             If sl = "," Then
                 If v16 = 0 Then
-                    idid.UseMin = Val(s)
+                    optset.UseMin = Val(s)
                 ElseIf v16 = 1 Then
-                    idid.OpMin = Val(s)
+                    optset.OpMin = Val(s)
                 ElseIf v16 = 2 Then
-                    idid.UseMax = Val(s)
+                    optset.UseMax = Val(s)
                 Else
-                    idid.OpMax = Val(s)
+                    optset.OpMax = Val(s)
                 End If
                 s = ""
                 v16 += 1
@@ -787,13 +787,13 @@ Module JyoukenAccess
             End If
         Next
         If v16 = 0 Then
-            idid.UseMin = Val(s)
+            optset.UseMin = Val(s)
         ElseIf v16 = 1 Then
-            idid.OpMin = Val(s)
+            optset.OpMin = Val(s)
         ElseIf v16 = 2 Then
-            idid.UseMax = Val(s)
+            optset.UseMax = Val(s)
         ElseIf v16 = 3 Then
-            idid.OpMax = Val(s)
+            optset.OpMax = Val(s)
         End If
     End Sub
     ' 機能: OPTSET_TYPE 型データのインデックスとパラメータのデコード
@@ -805,7 +805,7 @@ Module JyoukenAccess
     '   　パラメータ２
     '   左　コード化されたデータ
     ' 戻値: なし
-    Public Sub decode_optidxparam(ByRef idid As OPTSET_TYPE, ByRef sst As String)
+    Public Sub decode_optidxparam(ByRef optset As OPTSET_TYPE, ByRef sst As String)
         Dim s As String
         Dim i, lng As Integer
         Dim v16 As Short
@@ -813,10 +813,10 @@ Module JyoukenAccess
 
         ' Empty input leaves both indexes at -1, not 0, so an absent value stays distinct from
         ' index 0.
-        idid.Idx1 = -1
-        idid.Idx2 = -1
-        idid.p1 = 0
-        idid.p2 = 0
+        optset.Idx1 = -1
+        optset.Idx2 = -1
+        optset.p1 = 0
+        optset.p2 = 0
         If sst = "" Then Exit Sub
 
         lng = Len(sst)
@@ -826,13 +826,13 @@ Module JyoukenAccess
             sl = Mid(sst, i, 1)
             If sl = "," Then
                 If v16 = 0 Then
-                    idid.Idx1 = Val(s)
+                    optset.Idx1 = Val(s)
                 ElseIf v16 = 1 Then
-                    idid.p1 = Val(s)
+                    optset.p1 = Val(s)
                 ElseIf v16 = 2 Then
-                    idid.Idx2 = Val(s)
+                    optset.Idx2 = Val(s)
                 Else
-                    idid.p2 = Val(s)
+                    optset.p2 = Val(s)
                 End If
                 s = ""
                 v16 += 1
@@ -845,13 +845,13 @@ Module JyoukenAccess
             End If
         Next
         If v16 = 0 Then
-            idid.Idx1 = Val(s)
+            optset.Idx1 = Val(s)
         ElseIf v16 = 1 Then
-            idid.p1 = Val(s)
+            optset.p1 = Val(s)
         ElseIf v16 = 2 Then
-            idid.Idx2 = Val(s)
+            optset.Idx2 = Val(s)
         ElseIf v16 = 3 Then
-            idid.p2 = Val(s)
+            optset.p2 = Val(s)
         End If
     End Sub
     ' 機能: ITIDD_TYPE 型データのデコード
@@ -1601,18 +1601,18 @@ Module JyoukenAccess
     ' 引数：
     '   OPTSET_TYPE データ型　１個
     ' 戻値：エンコード結果
-    Public Function encode_optminmax(ByRef idid As OPTSET_TYPE) As String
+    Public Function encode_optminmax(ByRef optset As OPTSET_TYPE) As String
         ' Unlike the list encoders, there is no trailing comma. decode_optminmax reads the last
         ' token after its loop.
-        encode_optminmax = VB6.Format(idid.UseMin) & "," & VB6.Format(idid.OpMin) & "," & VB6.Format(idid.UseMax) & "," & VB6.Format(idid.OpMax)
+        encode_optminmax = VB6.Format(optset.UseMin) & "," & VB6.Format(optset.OpMin) & "," & VB6.Format(optset.UseMax) & "," & VB6.Format(optset.OpMax)
     End Function
     ' 機能: OPTSET_TYPE データ型のエンコード(idx パラメータ部)
     ' 引数：
     '   OPTSET_TYPE データ型　１個
     ' 戻値：エンコード結果
-    Public Function encode_optidxparam(ByRef idid As OPTSET_TYPE) As String
+    Public Function encode_optidxparam(ByRef optset As OPTSET_TYPE) As String
         ' No trailing comma. decode_optidxparam reads the last token after its loop.
-        encode_optidxparam = VB6.Format(idid.Idx1) & "," & VB6.Format(idid.p1) & "," & VB6.Format(idid.Idx2) & "," & VB6.Format(idid.p2)
+        encode_optidxparam = VB6.Format(optset.Idx1) & "," & VB6.Format(optset.p1) & "," & VB6.Format(optset.Idx2) & "," & VB6.Format(optset.p2)
     End Function
     ' 機能: IDD_TYPE データ型のエンコード
     ' 引数：

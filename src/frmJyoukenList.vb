@@ -35,17 +35,17 @@ Friend Class frmJyoukenList
                 For fieldIndex = 0 To fields.GetLength(0) - 1 Step 1
                     Dim column = fpSpread1.Columns(fieldIndex)
                     Dim target = column.DataPropertyName
-                    Dim fieldName As PropertyInfo = GetType(JyoukenEntity).GetProperty(target)
+                    Dim fieldProperty As PropertyInfo = GetType(JyoukenEntity).GetProperty(target)
                     ' Unparsable numbers become 0. Properties that are not Integer, Double or
                     ' String keep their defaults.
-                    If (fieldName.PropertyType.Equals(GetType(Integer))) Then
-                        fieldName.SetValue(jyoukenEntity, TypeConverterUtil.ToInteger(fields(fieldIndex), 0))
+                    If (fieldProperty.PropertyType.Equals(GetType(Integer))) Then
+                        fieldProperty.SetValue(jyoukenEntity, TypeConverterUtil.ToInteger(fields(fieldIndex), 0))
 
-                    ElseIf (fieldName.PropertyType.Equals(GetType(Double))) Then
-                        fieldName.SetValue(jyoukenEntity, TypeConverterUtil.ToDouble(fields(fieldIndex), 0))
+                    ElseIf (fieldProperty.PropertyType.Equals(GetType(Double))) Then
+                        fieldProperty.SetValue(jyoukenEntity, TypeConverterUtil.ToDouble(fields(fieldIndex), 0))
 
-                    ElseIf (fieldName.PropertyType.Equals(GetType(String))) Then
-                        fieldName.SetValue(jyoukenEntity, fields(fieldIndex))
+                    ElseIf (fieldProperty.PropertyType.Equals(GetType(String))) Then
+                        fieldProperty.SetValue(jyoukenEntity, fields(fieldIndex))
 
                     End If
                 Next
