@@ -471,10 +471,10 @@ Module JyoukenAccess
     Public Sub decode_idd(ByRef idd() As IDD_TYPE, ByRef sst As String, ByRef cnt As Short)
         Dim s As String
         Dim i, lng, lix, ix As Integer
-        Dim v16 As Short
+        Dim pos As Short
         Dim sl As String
 
-        ' Each element takes three tokens. v16 is the position inside the current element and lix
+        ' Each element takes three tokens. pos is the position inside the current element and lix
         ' is the element. Example with cnt=2: "1,0.5,2,0,0,0," gives element 0 = (1, 0.5, 2) and
         ' element 1 = (0, 0, 0).
         For ix = 0 To cnt - 1
@@ -486,22 +486,22 @@ Module JyoukenAccess
 
         lng = Len(sst)
         s = ""
-        v16 = 0
+        pos = 0
         lix = 0
         For i = 1 To lng
             sl = Mid(sst, i, 1)
             If sl = "," Then
-                If v16 = 0 Then
+                If pos = 0 Then
                     idd(lix).Use = Val(s)
-                ElseIf v16 = 1 Then
+                ElseIf pos = 1 Then
                     idd(lix).Param1 = Val(s)
                 Else
                     idd(lix).Param2 = Val(s)
                 End If
                 s = ""
-                v16 += 1
-                If v16 >= 3 Then
-                    v16 = 0
+                pos += 1
+                If pos >= 3 Then
+                    pos = 0
                     lix += 1
                     ' Stops once cnt elements are filled, which also skips the trailing comma
                     ' written by encode_idd.
@@ -512,11 +512,11 @@ Module JyoukenAccess
             End If
         Next
         ' A final token without a closing comma goes to the field its position selects.
-        If v16 = 0 Then
+        If pos = 0 Then
             idd(lix).Use = Val(s)
-        ElseIf v16 = 1 Then
+        ElseIf pos = 1 Then
             idd(lix).Param1 = Val(s)
-        ElseIf v16 = 2 Then
+        ElseIf pos = 2 Then
             idd(lix).Param2 = Val(s)
         End If
     End Sub
@@ -534,7 +534,7 @@ Module JyoukenAccess
     Public Sub decode_iidd(ByRef iidd() As IIDD_TYPE, ByRef sst As String, ByRef cnt As Short)
         Dim s As String
         Dim i, lng, lix, ix As Integer
-        Dim v16 As Short
+        Dim pos As Short
         Dim sl As String
 
         ' Four tokens per element. On empty input every element, OpFix included, stays 0.
@@ -548,24 +548,24 @@ Module JyoukenAccess
 
         lng = Len(sst)
         s = ""
-        v16 = 0
+        pos = 0
         lix = 0
         For i = 1 To lng
             sl = Mid(sst, i, 1)
             If sl = "," Then
-                If v16 = 0 Then
+                If pos = 0 Then
                     iidd(lix).Use = Val(s)
-                ElseIf v16 = 1 Then
+                ElseIf pos = 1 Then
                     iidd(lix).OpFix = Val(s)
-                ElseIf v16 = 2 Then
+                ElseIf pos = 2 Then
                     iidd(lix).Param1 = Val(s)
                 Else
                     iidd(lix).Param2 = Val(s)
                 End If
                 s = ""
-                v16 += 1
-                If v16 >= 4 Then
-                    v16 = 0
+                pos += 1
+                If pos >= 4 Then
+                    pos = 0
                     lix += 1
                     If lix >= cnt Then Exit Sub
                 End If
@@ -573,13 +573,13 @@ Module JyoukenAccess
                 s &= sl
             End If
         Next
-        If v16 = 0 Then
+        If pos = 0 Then
             iidd(lix).Use = Val(s)
-        ElseIf v16 = 1 Then
+        ElseIf pos = 1 Then
             iidd(lix).OpFix = Val(s)
-        ElseIf v16 = 2 Then
+        ElseIf pos = 2 Then
             iidd(lix).Param1 = Val(s)
-        ElseIf v16 = 3 Then
+        ElseIf pos = 3 Then
             iidd(lix).Param2 = Val(s)
         End If
     End Sub
@@ -592,7 +592,7 @@ Module JyoukenAccess
     Public Sub decode_idid(ByRef idid() As IDID_TYPE, ByRef sst As String, ByRef cnt As Short)
         Dim s As String
         Dim i, lng, lix, ix As Integer
-        Dim v16 As Short
+        Dim pos As Short
         Dim sl As String
 
         ' Four tokens per element, in the order Use1, Param1, Use2, Param2.
@@ -606,24 +606,24 @@ Module JyoukenAccess
 
         lng = Len(sst)
         s = ""
-        v16 = 0
+        pos = 0
         lix = 0
         For i = 1 To lng
             sl = Mid(sst, i, 1)
             If sl = "," Then
-                If v16 = 0 Then
+                If pos = 0 Then
                     idid(lix).Use1 = Val(s)
-                ElseIf v16 = 1 Then
+                ElseIf pos = 1 Then
                     idid(lix).Param1 = Val(s)
-                ElseIf v16 = 2 Then
+                ElseIf pos = 2 Then
                     idid(lix).Use2 = Val(s)
                 Else
                     idid(lix).Param2 = Val(s)
                 End If
                 s = ""
-                v16 += 1
-                If v16 >= 4 Then
-                    v16 = 0
+                pos += 1
+                If pos >= 4 Then
+                    pos = 0
                     lix += 1
                     If lix >= cnt Then Exit Sub
                 End If
@@ -631,13 +631,13 @@ Module JyoukenAccess
                 s &= sl
             End If
         Next
-        If v16 = 0 Then
+        If pos = 0 Then
             idid(lix).Use1 = Val(s)
-        ElseIf v16 = 1 Then
+        ElseIf pos = 1 Then
             idid(lix).Param1 = Val(s)
-        ElseIf v16 = 2 Then
+        ElseIf pos = 2 Then
             idid(lix).Use2 = Val(s)
-        ElseIf v16 = 3 Then
+        ElseIf pos = 3 Then
             idid(lix).Param2 = Val(s)
         End If
     End Sub
@@ -649,7 +649,7 @@ Module JyoukenAccess
     Public Sub decode_idid_1(ByRef idid As IDID_TYPE, ByRef sst As String)
         Dim s As String
         Dim i, lng As Integer
-        Dim v16 As Short
+        Dim pos As Short
         Dim sl As String
 
         ' Single-element form. It reads at most four tokens and ignores the rest.
@@ -661,36 +661,36 @@ Module JyoukenAccess
 
         lng = Len(sst)
         s = ""
-        v16 = 0
+        pos = 0
         For i = 1 To lng
             sl = Mid(sst, i, 1)
             If sl = "," Then
-                If v16 = 0 Then
+                If pos = 0 Then
                     idid.Use1 = Val(s)
-                ElseIf v16 = 1 Then
+                ElseIf pos = 1 Then
                     idid.Param1 = Val(s)
-                ElseIf v16 = 2 Then
+                ElseIf pos = 2 Then
                     idid.Use2 = Val(s)
                 Else
                     idid.Param2 = Val(s)
                 End If
                 s = ""
-                v16 += 1
-                If v16 >= 4 Then
-                    v16 = 0
+                pos += 1
+                If pos >= 4 Then
+                    pos = 0
                     Exit Sub
                 End If
             Else
                 s &= sl
             End If
         Next
-        If v16 = 0 Then
+        If pos = 0 Then
             idid.Use1 = Val(s)
-        ElseIf v16 = 1 Then
+        ElseIf pos = 1 Then
             idid.Param1 = Val(s)
-        ElseIf v16 = 2 Then
+        ElseIf pos = 2 Then
             idid.Use2 = Val(s)
-        ElseIf v16 = 3 Then
+        ElseIf pos = 3 Then
             idid.Param2 = Val(s)
         End If
     End Sub
@@ -702,7 +702,7 @@ Module JyoukenAccess
     Public Sub decode_ii(ByRef p1 As Short, ByRef p2 As Short, ByRef sst As String)
         Dim s As String
         Dim i, lng As Integer
-        Dim v16 As Short
+        Dim pos As Short
         Dim sl As String
 
         ' Reads two tokens into p1 and p2. The trailing comma from encode_ii ends the routine
@@ -713,28 +713,28 @@ Module JyoukenAccess
 
         lng = Len(sst)
         s = ""
-        v16 = 0
+        pos = 0
         For i = 1 To lng
             sl = Mid(sst, i, 1)
             If sl = "," Then
-                If v16 = 0 Then
+                If pos = 0 Then
                     p1 = Val(s)
                 Else
                     p2 = Val(s)
                 End If
                 s = ""
-                v16 += 1
-                If v16 >= 2 Then
-                    v16 = 0
+                pos += 1
+                If pos >= 2 Then
+                    pos = 0
                     Exit Sub
                 End If
             Else
                 s &= sl
             End If
         Next
-        If v16 = 0 Then
+        If pos = 0 Then
             p1 = Val(s)
-        ElseIf v16 = 1 Then
+        ElseIf pos = 1 Then
             p2 = Val(s)
         End If
     End Sub
@@ -750,7 +750,7 @@ Module JyoukenAccess
     Public Sub decode_optminmax(ByRef optset As OPTSET_TYPE, ByRef sst As String)
         Dim s As String
         Dim i, lng As Integer
-        Dim v16 As Short
+        Dim pos As Short
         Dim sl As String
 
         ' encode_optminmax writes no trailing comma, so OpMax arrives through the final step after
@@ -763,36 +763,36 @@ Module JyoukenAccess
 
         lng = Len(sst)
         s = ""
-        v16 = 0
+        pos = 0
         For i = 1 To lng
             sl = Mid(sst, i, 1)
             If sl = "," Then
-                If v16 = 0 Then
+                If pos = 0 Then
                     optset.UseMin = Val(s)
-                ElseIf v16 = 1 Then
+                ElseIf pos = 1 Then
                     optset.OpMin = Val(s)
-                ElseIf v16 = 2 Then
+                ElseIf pos = 2 Then
                     optset.UseMax = Val(s)
                 Else
                     optset.OpMax = Val(s)
                 End If
                 s = ""
-                v16 += 1
-                If v16 >= 4 Then
-                    v16 = 0
+                pos += 1
+                If pos >= 4 Then
+                    pos = 0
                     Exit Sub
                 End If
             Else
                 s &= sl
             End If
         Next
-        If v16 = 0 Then
+        If pos = 0 Then
             optset.UseMin = Val(s)
-        ElseIf v16 = 1 Then
+        ElseIf pos = 1 Then
             optset.OpMin = Val(s)
-        ElseIf v16 = 2 Then
+        ElseIf pos = 2 Then
             optset.UseMax = Val(s)
-        ElseIf v16 = 3 Then
+        ElseIf pos = 3 Then
             optset.OpMax = Val(s)
         End If
     End Sub
@@ -808,7 +808,7 @@ Module JyoukenAccess
     Public Sub decode_optidxparam(ByRef optset As OPTSET_TYPE, ByRef sst As String)
         Dim s As String
         Dim i, lng As Integer
-        Dim v16 As Short
+        Dim pos As Short
         Dim sl As String
 
         ' Empty input leaves both indexes at -1, not 0, so an absent value stays distinct from
@@ -821,36 +821,36 @@ Module JyoukenAccess
 
         lng = Len(sst)
         s = ""
-        v16 = 0
+        pos = 0
         For i = 1 To lng
             sl = Mid(sst, i, 1)
             If sl = "," Then
-                If v16 = 0 Then
+                If pos = 0 Then
                     optset.Idx1 = Val(s)
-                ElseIf v16 = 1 Then
+                ElseIf pos = 1 Then
                     optset.p1 = Val(s)
-                ElseIf v16 = 2 Then
+                ElseIf pos = 2 Then
                     optset.Idx2 = Val(s)
                 Else
                     optset.p2 = Val(s)
                 End If
                 s = ""
-                v16 += 1
-                If v16 >= 4 Then
-                    v16 = 0
+                pos += 1
+                If pos >= 4 Then
+                    pos = 0
                     Exit Sub
                 End If
             Else
                 s &= sl
             End If
         Next
-        If v16 = 0 Then
+        If pos = 0 Then
             optset.Idx1 = Val(s)
-        ElseIf v16 = 1 Then
+        ElseIf pos = 1 Then
             optset.p1 = Val(s)
-        ElseIf v16 = 2 Then
+        ElseIf pos = 2 Then
             optset.Idx2 = Val(s)
-        ElseIf v16 = 3 Then
+        ElseIf pos = 3 Then
             optset.p2 = Val(s)
         End If
     End Sub
@@ -862,7 +862,7 @@ Module JyoukenAccess
     Public Sub decode_itidd(ByRef itidd() As ITIDD_TYPE, ByRef sst As String, ByRef cnt As Short)
         Dim s As String
         Dim i, lng, lix, ix As Integer
-        Dim v16 As Short
+        Dim pos As Short
         Dim sl As String
 
         ' Five tokens per element. A comma inside classtxt splits it and moves every later token
@@ -878,27 +878,27 @@ Module JyoukenAccess
 
         lng = Len(sst)
         s = ""
-        v16 = 0
+        pos = 0
         lix = 0
         For i = 1 To lng
             sl = Mid(sst, i, 1)
             If sl = "," Then
-                If v16 = 0 Then
+                If pos = 0 Then
                     itidd(lix).Use = Val(s)
-                ElseIf v16 = 1 Then
+                ElseIf pos = 1 Then
                     ' The text token is stored as is, without Val or Trim.
                     itidd(lix).classtxt = s
-                ElseIf v16 = 2 Then
+                ElseIf pos = 2 Then
                     itidd(lix).stacker = Val(s)
-                ElseIf v16 = 3 Then
+                ElseIf pos = 3 Then
                     itidd(lix).Param1 = Val(s)
                 Else
                     itidd(lix).Param2 = Val(s)
                 End If
                 s = ""
-                v16 += 1
-                If v16 >= 5 Then
-                    v16 = 0
+                pos += 1
+                If pos >= 5 Then
+                    pos = 0
                     lix += 1
                     If lix >= cnt Then Exit Sub
                 End If
@@ -908,13 +908,13 @@ Module JyoukenAccess
         Next
         ' The Else branch covers position 4, so a final Param2 without a closing comma is still
         ' stored.
-        If v16 = 0 Then
+        If pos = 0 Then
             itidd(lix).Use = Val(s)
-        ElseIf v16 = 1 Then
+        ElseIf pos = 1 Then
             itidd(lix).classtxt = s
-        ElseIf v16 = 2 Then
+        ElseIf pos = 2 Then
             itidd(lix).stacker = Val(s)
-        ElseIf v16 = 3 Then
+        ElseIf pos = 3 Then
             itidd(lix).Param1 = Val(s)
         Else
             itidd(lix).Param2 = Val(s)
