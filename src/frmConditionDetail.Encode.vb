@@ -325,38 +325,38 @@ lblskp:
         Select Case frmConditionDetail_edit_mode
             ' In view mode, only Command1(0) stays usable and every input is disabled.
             Case False
-                ' OLE colours are in BGR order, so &HFF0000 is blue and &HFF00 is green.
-                ' &H8000000F is the system button-face colour.
-                Label4.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                ' OLE colours are in BGR order, so VBC_BLUE is &HFF0000 and VBC_GREEN is &HFF00.
+                ' VBC_GRAY is &H8000000F, the system button-face colour.
+                Label4.BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Command1(0).Enabled = True
                 Command1(1).Enabled = False
                 Command1(2).Enabled = False
                 Command1(3).Enabled = False
                 Frame8.Enabled = False
-                Frame8.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame8.BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 vaSpread2.Enabled = False
                 vaSpread3.Enabled = False
                 Frame2(0).Enabled = False
-                Frame2(0).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame2(0).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Frame2(1).Enabled = False
-                Frame2(1).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame2(1).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Frame2(2).Enabled = False
-                Frame2(2).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame2(2).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Frame2(3).Enabled = False
-                Frame2(3).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame2(3).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 vaSpread4.Enabled = False
                 Frame9.Enabled = False
-                Frame9.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame9.BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Frame3(0).Enabled = False
-                Frame3(0).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame3(0).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Frame3(1).Enabled = False
-                Frame3(1).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame3(1).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Frame3(2).Enabled = False
-                Frame3(2).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame3(2).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Frame5.Enabled = False
-                Frame5.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame5.BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Frame6.Enabled = False
-                Frame6.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame6.BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Check2(4).Enabled = False
                 Frame4(4).Enabled = False
                 vaSpread5.DataGridViewArray(4).Enabled = False
@@ -373,36 +373,36 @@ lblskp:
             ' Edit mode is the mirror image: Command1(0) is disabled and everything else is
             ' enabled.
             Case True
-                Label4.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF0000)
+                Label4.BackColor = System.Drawing.ColorTranslator.FromOle(VBC_BLUE)
                 Command1(0).Enabled = False
                 Command1(1).Enabled = True
                 Command1(2).Enabled = True
                 Command1(3).Enabled = True
                 Frame8.Enabled = True
-                Frame8.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame8.BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 vaSpread2.Enabled = True
                 vaSpread3.Enabled = True
                 Frame2(0).Enabled = True
-                Frame2(0).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame2(0).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Frame2(1).Enabled = True
-                Frame2(1).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame2(1).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Frame2(2).Enabled = True
-                Frame2(2).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame2(2).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Frame2(3).Enabled = True
-                Frame2(3).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame2(3).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 vaSpread4.Enabled = True
                 Frame9.Enabled = True
-                Frame9.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame9.BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Frame3(0).Enabled = True
-                Frame3(0).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame3(0).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Frame3(1).Enabled = True
-                Frame3(1).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame3(1).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Frame3(2).Enabled = True
-                Frame3(2).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame3(2).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Frame5.Enabled = True
-                Frame5.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame5.BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Frame6.Enabled = True
-                Frame6.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Frame6.BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
                 Check2(4).Enabled = True
                 Frame4(4).Enabled = True
                 vaSpread5.DataGridViewArray(4).Enabled = True
@@ -422,10 +422,10 @@ lblskp:
 
         ' The Frame3 fields are shown only while the option is checked.
         If Check1(idx).CheckState = CheckState.Checked Then
-            Check1(idx).BackColor = System.Drawing.ColorTranslator.FromOle(&HFF00)
+            Check1(idx).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GREEN)
             Frame3(idx).Visible = True
         Else
-            Check1(idx).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Check1(idx).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
             Frame3(idx).Visible = False
         End If
     End Sub
@@ -438,13 +438,13 @@ lblskp:
 
         ' The Frame4 fields are shown only while the check box is checked.
         If Check2(idx).CheckState = CheckState.Checked Then
-            Check2(idx).BackColor = System.Drawing.ColorTranslator.FromOle(&HFF00)
+            Check2(idx).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GREEN)
             Frame4(idx).Visible = True
             If idx = 4 Then
                 vaSpread5.DataGridViewArray(idx).Visible = True
             End If
         Else
-            Check2(idx).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Check2(idx).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
             Frame4(idx).Visible = False
             If idx = 4 Then
                 vaSpread5.DataGridViewArray(idx).Visible = True
@@ -459,11 +459,11 @@ lblskp:
     '-----------------------------------------------------------------------------------
     Private Sub opt_usemin_control(ByRef idx As Short)
         If Check3(idx).CheckState = CheckState.Checked Then
-            Check3(idx).BackColor = System.Drawing.ColorTranslator.FromOle(&HFF00)
+            Check3(idx).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GREEN)
         Else
             ' Unchecking clears the minimum, so opt_encode then stores 0 through Val.
             Text6(idx).Text = ""
-            Check3(idx).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Check3(idx).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
         End If
     End Sub
     '-----------------------------------------------------------------------------------
@@ -473,11 +473,11 @@ lblskp:
     '-----------------------------------------------------------------------------------
     Private Sub opt_usemax_control(ByRef idx As Short)
         If Check4(idx).CheckState = CheckState.Checked Then
-            Check4(idx).BackColor = System.Drawing.ColorTranslator.FromOle(&HFF00)
+            Check4(idx).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GREEN)
         Else
             ' Unchecking clears the maximum, so opt_encode then stores 0 through Val.
             Text7(idx).Text = ""
-            Check4(idx).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Check4(idx).BackColor = System.Drawing.ColorTranslator.FromOle(VBC_GRAY)
         End If
     End Sub
     '-----------------------------------------------------------------------------------

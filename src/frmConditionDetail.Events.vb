@@ -87,12 +87,12 @@ Partial Friend Class frmConditionDetail
 				Dim KeepMode As Short
 				If Not (JyoukenAccess.save_jyouken(NormalDefine.Edit_jyouken, NormalDefine.Database, Me.Name)) Then
 					JktOpe = "OPE:試験条件更新失敗 名称:[" & NormalDefine.Edit_jyouken.Kishu & "], Ver.[" & VB6.Format(NormalDefine.Edit_jyouken.UpdateVer, "0.00") & "]"
-					KeepMode = &H200S
+					KeepMode = J_ARM_MID
 					Call J_PLUS(JktOpe, KeepMode)
 					MsgBox("保存に失敗しました")
 				Else
 					JktOpe = "OPE:試験条件更新 名称:[" & NormalDefine.Edit_jyouken.Kishu & "], Ver.[" & VB6.Format(NormalDefine.Edit_jyouken.UpdateVer, "0.00") & "]"
-					KeepMode = 1
+					KeepMode = J_LVL_OK
 					Call J_PLUS(JktOpe, KeepMode)
 					' Lot sets that use the same condition are updated only after a successful
 					' save. On failure the form stays in input mode.
