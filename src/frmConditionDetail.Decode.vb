@@ -206,9 +206,9 @@ Partial Friend Class frmConditionDetail
 
         ' The stored count is divided by 10 for display, e.g. 25 shows as "2.5". CStr follows the
         ' current culture's decimal separator.
-        Me._Text8_0.Text = CStr(CDbl(jk.AcMsTime.ToString) / 10)
+        Me._Text8_0.Text = CStr(jk.AcMsTime / 10)
         ' The stored count is divided by 100 for display, e.g. 150 shows as "1.5".
-        Me._Text8_1.Text = CStr(CDbl(jk.AcVLimit.ToString) / 100)
+        Me._Text8_1.Text = CStr(jk.AcVLimit / 100)
     End Sub
 
 

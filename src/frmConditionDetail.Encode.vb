@@ -532,7 +532,7 @@ lblskp:
     '-----------------------------------------------------------------------------------
     Private Sub cmp_enc_vnt_dbl(ByRef txt As Object, ByRef tgtdata As Double, _
                             ByRef orgdata As Double, ByRef chg As Boolean)
-        tgtdata = CType(Val(txt), Double)
+        tgtdata = Val(txt)
         If tgtdata <> orgdata Then chg = True
     End Sub
     '-----------------------------------------------------------------------------------

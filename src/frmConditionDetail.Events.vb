@@ -75,7 +75,7 @@ Partial Friend Class frmConditionDetail
 				' program version, update version and date go onto the record just taken from the
 				' screen.
 				encode(NormalDefine.Edit_jyouken)
-				NormalDefine.Edit_jyouken.ProgramVer = CShort(NormalDefine.SikenkiSetting.GetProgramVersion)
+				NormalDefine.Edit_jyouken.ProgramVer = NormalDefine.SikenkiSetting.GetProgramVersion
 				' The version is raised before saving and is not rolled back if the save fails.
 				' The log shows it with two decimals, e.g. 3 becomes "3.00".
 				NormalDefine.Edit_jyouken.UpdateVer = NormalDefine.Edit_jyouken.UpdateVer + 1
