@@ -9,62 +9,43 @@ Partial Friend Class frmConditionDetail
     Private Function ac_inpcheck() As Boolean
         Dim tcode As String
         Dim reslt As Short
-        Dim tmp As Object
         ac_inpcheck = False
         Try
             ' IsNumeric is checked first so that ordinary bad text gives this message before
             ' Double.Parse runs.
-            tmp = IsNumeric(_Text8_0.Text)
-            If tmp = False Then
-                Dim msgstr As String
-                msgstr = "測定時間が不正なデータです。"
-                MsgBox(msgstr, MsgBoxStyle.OkOnly, "入力確認")
+            If IsNumeric(_Text8_0.Text) = False Then
+                MsgBox("測定時間が不正なデータです。", MsgBoxStyle.OkOnly, "入力確認")
                 Exit Function
             End If
             ' Zero is accepted; the range is 0 to 13 inclusive.
             If Double.Parse(_Text8_0.Text) < 0 Then
-                Dim msgstr As String
-                msgstr = "測定時間が下限値を超えています。"
-                MsgBox(msgstr, MsgBoxStyle.OkOnly, "入力確認")
+                MsgBox("測定時間が下限値を超えています。", MsgBoxStyle.OkOnly, "入力確認")
                 Exit Function
             End If
             If Double.Parse(_Text8_0.Text) > 13 Then
-                Dim msgstr As String
-                msgstr = "測定時間が上限値を超えています。"
-                MsgBox(msgstr, MsgBoxStyle.OkOnly, "入力確認")
+                MsgBox("測定時間が上限値を超えています。", MsgBoxStyle.OkOnly, "入力確認")
                 Exit Function
             End If
         Catch ex As Exception
-            Dim msgstr0 As String
-            msgstr0 = "測定時間が不正なデータです。"
-            MsgBox(msgstr0, MsgBoxStyle.OkOnly, "入力確認")
+            MsgBox("測定時間が不正なデータです。", MsgBoxStyle.OkOnly, "入力確認")
             Exit Function
         End Try
         Try
-            tmp = IsNumeric(_Text8_1.Text)
-            If tmp = False Then
-                Dim msgstr1 As String
-                msgstr1 = "電圧リミッターが不正なデータです。"
-                MsgBox(msgstr1, MsgBoxStyle.OkOnly, "入力確認")
+            If IsNumeric(_Text8_1.Text) = False Then
+                MsgBox("電圧リミッターが不正なデータです。", MsgBoxStyle.OkOnly, "入力確認")
                 Exit Function
             End If
             ' The accepted limiter range is 0 to 30.3 inclusive.
             If Double.Parse(_Text8_1.Text) < 0 Then
-                Dim msgstr As String
-                msgstr = "電圧リミッタが下限値を超えています。"
-                MsgBox(msgstr, MsgBoxStyle.OkOnly, "入力確認")
+                MsgBox("電圧リミッタが下限値を超えています。", MsgBoxStyle.OkOnly, "入力確認")
                 Exit Function
             End If
             If Double.Parse(_Text8_1.Text) > 30.3 Then
-                Dim msgstr As String
-                msgstr = "電圧リミッタが上限値を超えています。"
-                MsgBox(msgstr, MsgBoxStyle.OkOnly, "入力確認")
+                MsgBox("電圧リミッタが上限値を超えています。", MsgBoxStyle.OkOnly, "入力確認")
                 Exit Function
             End If
         Catch ex As Exception
-            Dim msgstr0 As String
-            msgstr0 = "電圧リミッターが不正なデータです。"
-            MsgBox(msgstr0, MsgBoxStyle.OkOnly, "入力確認")
+            MsgBox("電圧リミッターが不正なデータです。", MsgBoxStyle.OkOnly, "入力確認")
             Exit Function
         End Try
         ' Index 0 skips the component-type warning entirely.

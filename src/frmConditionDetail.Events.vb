@@ -141,7 +141,7 @@ Partial Friend Class frmConditionDetail
 	'フォーム表示
 	'==========================================
 	Private Sub frmConditionDetail_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-		Dim i As Integer, cmbx As ComboBox, iten As Boolean
+		Dim i As Integer, cmbx As ComboBox
 
 		' Both flags are reset on each load, so nothing carries over from an earlier showing of
 		' the form.
@@ -153,16 +153,16 @@ Partial Friend Class frmConditionDetail
 		'**********************************
 		'Form_Initializeサブルーチン内の「コントロール配列のデフォルト値設定」を参考
 		For Each cmbx In Combo1
-			iten = True : Call set_item_combo(cmbx, iten)
+			Call set_item_combo(cmbx, True)
 		Next cmbx
 		For Each cmbx In Combo2
-			iten = True : Call set_item_combo(cmbx, iten)
+			Call set_item_combo(cmbx, True)
 		Next cmbx
 		For Each cmbx In Combo3
 			Call set_fix_combo(cmbx)
 		Next cmbx
 		For Each cmbx In Combo4
-			iten = False : Call set_item_combo(cmbx, iten)
+			Call set_item_combo(cmbx, False)
 		Next cmbx
 
 		For i = 0 To Frame3.Count - 1
