@@ -10,17 +10,17 @@ Partial Friend Class frmConditionDetail
     ''' "0" and blank parameters. A row whose own Use is 0 also gets blank parameters.
     ''' </summary>
     Private Sub sk1_decode(ByRef sk_1 As JyoukenAccess.SK1_TYPE, ByRef idx As Short)
-        Dim ary1 As Object
+        Dim buf As Object
         Dim i As Integer
 
         If sk_1.Use = 0 Then
             Me.Combo4(idx).SelectedIndex = -1
             For i = 0 To 2
-                ary1 = "0"
-                Me.vaSpread5.DataGridViewArray(idx)(1, i).Value = ary1
-                ary1 = ""
-                Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = ary1
-                Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = ary1
+                buf = "0"
+                Me.vaSpread5.DataGridViewArray(idx)(1, i).Value = buf
+                buf = ""
+                Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = buf
+                Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = buf
             Next
             Me.Check2(idx).CheckState = System.Windows.Forms.CheckState.Unchecked
         Else
@@ -28,19 +28,19 @@ Partial Friend Class frmConditionDetail
             For i = 0 To 2
                 ' The 判定適用 check column holds "1" (ticked) or "0", as the other check
                 ' columns do.
-                ary1 = VB6.Format(sk_1.Blk(i).Use, "")
-                Me.vaSpread5.DataGridViewArray(idx)(1, i).Value = ary1
+                buf = VB6.Format(sk_1.Blk(i).Use, "")
+                Me.vaSpread5.DataGridViewArray(idx)(1, i).Value = buf
                 If sk_1.Blk(i).Use = 0 Then
-                    ary1 = ""
-                    Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = ary1
-                    Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = ary1
+                    buf = ""
+                    Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = buf
+                    Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = buf
                 Else
                     ' Always shows a sign and two decimals, e.g. 1.5 becomes " +1.50", -1.5
                     ' becomes "-1.50" and 0 becomes " +0.00".
-                    ary1 = Strings.Format(sk_1.Blk(i).Param1, " +##0.00;-##0.00")
-                    Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = ary1
-                    ary1 = Strings.Format(sk_1.Blk(i).Param2, " +##0.00;-##0.00")
-                    Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = ary1
+                    buf = Strings.Format(sk_1.Blk(i).Param1, " +##0.00;-##0.00")
+                    Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = buf
+                    buf = Strings.Format(sk_1.Blk(i).Param2, " +##0.00;-##0.00")
+                    Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = buf
                 End If
             Next
             Me.Check2(idx).CheckState = System.Windows.Forms.CheckState.Checked
@@ -51,33 +51,33 @@ Partial Friend Class frmConditionDetail
     ''' Same layout as sk1_decode over rows 0 to 12.
     ''' </summary>
     Private Sub sk2_decode(ByRef sk_2 As JyoukenAccess.SK2_TYPE, ByRef idx As Short)
-        Dim ary1 As Object
+        Dim buf As Object
         Dim i As Integer
 
         If sk_2.Use = 0 Then
             Me.Combo4(idx).SelectedIndex = -1
             For i = 0 To 12
-                ary1 = "0"
-                Me.vaSpread5.DataGridViewArray(idx)(1, i).Value = ary1
-                ary1 = ""
-                Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = ary1
-                Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = ary1
+                buf = "0"
+                Me.vaSpread5.DataGridViewArray(idx)(1, i).Value = buf
+                buf = ""
+                Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = buf
+                Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = buf
             Next
             Me.Check2(idx).CheckState = System.Windows.Forms.CheckState.Unchecked
         Else
             Me.Combo4(idx).SelectedIndex = sk_2.idx
             For i = 0 To 12
-                ary1 = VB6.Format(sk_2.Blk(i).Use, "")
-                Me.vaSpread5.DataGridViewArray(idx)(1, i).Value = ary1
+                buf = VB6.Format(sk_2.Blk(i).Use, "")
+                Me.vaSpread5.DataGridViewArray(idx)(1, i).Value = buf
                 If sk_2.Blk(i).Use = 0 Then
-                    ary1 = ""
-                    Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = ary1
-                    Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = ary1
+                    buf = ""
+                    Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = buf
+                    Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = buf
                 Else
-                    ary1 = Strings.Format(sk_2.Blk(i).Param1, " +##0.00;-##0.00")
-                    Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = ary1
-                    ary1 = Strings.Format(sk_2.Blk(i).Param2, " +##0.00;-##0.00")
-                    Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = ary1
+                    buf = Strings.Format(sk_2.Blk(i).Param1, " +##0.00;-##0.00")
+                    Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = buf
+                    buf = Strings.Format(sk_2.Blk(i).Param2, " +##0.00;-##0.00")
+                    Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = buf
                 End If
             Next
             Me.Check2(idx).CheckState = System.Windows.Forms.CheckState.Checked
@@ -89,41 +89,41 @@ Partial Friend Class frmConditionDetail
     ''' Param2.
     ''' </summary>
     Private Sub sk3_decode(ByRef sk_3 As JyoukenAccess.SK3_TYPE, ByRef idx As Short)
-        Dim ary1 As Object
+        Dim buf As Object
         Dim i As Integer
 
         If sk_3.Use = 0 Then
             Me.Combo4(idx).SelectedIndex = -1
             For i = 0 To 30
-                ary1 = "0"
-                Me.vaSpread5.DataGridViewArray(idx)(1, i).Value = ary1
-                ary1 = ""
-                Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = ary1
-                Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = ary1
-                Me.vaSpread5.DataGridViewArray(idx)(4, i).Value = ary1
-                Me.vaSpread5.DataGridViewArray(idx)(5, i).Value = ary1
+                buf = "0"
+                Me.vaSpread5.DataGridViewArray(idx)(1, i).Value = buf
+                buf = ""
+                Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = buf
+                Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = buf
+                Me.vaSpread5.DataGridViewArray(idx)(4, i).Value = buf
+                Me.vaSpread5.DataGridViewArray(idx)(5, i).Value = buf
             Next
             Me.Check2(idx).CheckState = System.Windows.Forms.CheckState.Unchecked
         Else
             Me.Combo4(idx).SelectedIndex = sk_3.idx
             For i = 0 To 30
-                ary1 = VB6.Format(sk_3.Blk(i).Use, "")
-                Me.vaSpread5.DataGridViewArray(idx)(1, i).Value = ary1
+                buf = VB6.Format(sk_3.Blk(i).Use, "")
+                Me.vaSpread5.DataGridViewArray(idx)(1, i).Value = buf
                 If sk_3.Blk(i).Use = 0 Then
-                    ary1 = ""
-                    Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = ary1
-                    Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = ary1
-                    Me.vaSpread5.DataGridViewArray(idx)(4, i).Value = ary1
-                    Me.vaSpread5.DataGridViewArray(idx)(5, i).Value = ary1
+                    buf = ""
+                    Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = buf
+                    Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = buf
+                    Me.vaSpread5.DataGridViewArray(idx)(4, i).Value = buf
+                    Me.vaSpread5.DataGridViewArray(idx)(5, i).Value = buf
                 Else
-                    ary1 = sk_3.Blk(i).classtxt
-                    Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = ary1
-                    ary1 = Strings.Format(sk_3.Blk(i).stacker, "    0;    -0")
-                    Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = ary1
-                    ary1 = Strings.Format(sk_3.Blk(i).Param1, " +##0.00;-##0.00")
-                    Me.vaSpread5.DataGridViewArray(idx)(4, i).Value = ary1
-                    ary1 = Strings.Format(sk_3.Blk(i).Param2, " +##0.00;-##0.00")
-                    Me.vaSpread5.DataGridViewArray(idx)(5, i).Value = ary1
+                    buf = sk_3.Blk(i).classtxt
+                    Me.vaSpread5.DataGridViewArray(idx)(2, i).Value = buf
+                    buf = Strings.Format(sk_3.Blk(i).stacker, "    0;    -0")
+                    Me.vaSpread5.DataGridViewArray(idx)(3, i).Value = buf
+                    buf = Strings.Format(sk_3.Blk(i).Param1, " +##0.00;-##0.00")
+                    Me.vaSpread5.DataGridViewArray(idx)(4, i).Value = buf
+                    buf = Strings.Format(sk_3.Blk(i).Param2, " +##0.00;-##0.00")
+                    Me.vaSpread5.DataGridViewArray(idx)(5, i).Value = buf
                 End If
             Next
             Me.Check2(idx).CheckState = System.Windows.Forms.CheckState.Checked
