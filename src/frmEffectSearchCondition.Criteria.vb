@@ -6,7 +6,7 @@ Partial Friend Class frmEffectSearchCondition
     Private Sub make_combo_list()
         Dim i As Short
         Dim str As String
-        Dim TextBoxItem As ComboBox
+        Dim cmb As ComboBox
         Dim j As Short
         Dim idx As Object
 
@@ -27,13 +27,13 @@ Partial Friend Class frmEffectSearchCondition
         Next
 
         '数値条件
-        For Each TextBoxItem In Combo2
-            TextBoxItem.Items.Clear()
+        For Each cmb In Combo2
+            cmb.Items.Clear()
             For i = 0 To 100
                 j = 0
                 str = ComboList.suuchi_jyouken(i, j)
                 If str = "" Then Exit For
-                TextBoxItem.Items.Add(str)
+                cmb.Items.Add(str)
             Next
         Next
 
@@ -44,15 +44,15 @@ Partial Friend Class frmEffectSearchCondition
         For i = Combo3.LBound To Combo3.UBound
             Combo4(0).Items.Add(VB6.Format(i + 1))
         Next
-        For Each TextBoxItem In Combo3
-            idx = Combo3.GetIndex(TextBoxItem)
+        For Each cmb In Combo3
+            idx = Combo3.GetIndex(cmb)
             Label4(idx).Text = "項目 " & VB6.Format(idx + 1)
-            TextBoxItem.Items.Clear()
+            cmb.Items.Clear()
             For i = 0 To 100
                 j = 0
                 str = ComboList.disp_item(i, j)
                 If str = "" Then Exit For
-                TextBoxItem.Items.Add(str)
+                cmb.Items.Add(str)
             Next
         Next
     End Sub
@@ -60,14 +60,14 @@ Partial Friend Class frmEffectSearchCondition
     Private Sub decode(ByRef fn As String)
         Dim i As Integer
         Dim fileno As Short
-        Dim wStatus0CheckBox As CheckBox
-        Dim wStatus0TextBox As TextBox
-        Dim wStatus0ComboBox As ComboBox
+        Dim wCheckBox As CheckBox
+        Dim wTextBox As TextBox
+        Dim wComboBox As ComboBox
         Dim wControlList As Control()
 
-        Dim wStatus0CheckBox1 As Short
-        Dim wStatus0TextBox1 As String
-        Dim wStatus0ComboBox1 As Short
+        Dim wCheckState As Short
+        Dim wText As String
+        Dim wSelectedIndex As Short
 
         ' Any read or conversion error stops loading partway, so controls already restored keep
         ' the file values and the rest keep what they had; the file is still closed and a message
@@ -85,9 +85,9 @@ Partial Friend Class frmEffectSearchCondition
                 ' control is skipped on both save and load, so both sides still agree.
                 wControlList = Me.Controls.Find(String.Format("_{0}_{1}", wKV.Key, i), True)
                 If wControlList IsNot Nothing AndAlso wControlList.Any Then
-                    wStatus0CheckBox = wControlList.First
-                    Input(fileno, wStatus0CheckBox1)
-                    wStatus0CheckBox.CheckState = wStatus0CheckBox1         'CheckState
+                    wCheckBox = wControlList.First
+                    Input(fileno, wCheckState)
+                    wCheckBox.CheckState = wCheckState         'CheckState
                 End If
             Next i
         Next
@@ -95,9 +95,9 @@ Partial Friend Class frmEffectSearchCondition
             For i = 0 To wKV.Value.UBound
                 wControlList = Me.Controls.Find(String.Format("_{0}_{1}", wKV.Key, i), True)
                 If wControlList IsNot Nothing AndAlso wControlList.Any Then
-                    wStatus0TextBox = wControlList.First
-                    Input(fileno, wStatus0TextBox1)
-                    wStatus0TextBox.Text = wStatus0TextBox1             'Text
+                    wTextBox = wControlList.First
+                    Input(fileno, wText)
+                    wTextBox.Text = wText             'Text
                 End If
             Next i
         Next
@@ -105,10 +105,10 @@ Partial Friend Class frmEffectSearchCondition
             For i = 0 To wKV.Value.UBound
                 wControlList = Me.Controls.Find(String.Format("_{0}_{1}", wKV.Key, i), True)
                 If wControlList IsNot Nothing AndAlso wControlList.Any Then
-                    wStatus0ComboBox = wControlList.First
-                    Input(fileno, wStatus0ComboBox1)
+                    wComboBox = wControlList.First
+                    Input(fileno, wSelectedIndex)
                     ' A saved -1 restores an empty selection.
-                    wStatus0ComboBox.SelectedIndex = wStatus0ComboBox1  'SelectedIndex
+                    wComboBox.SelectedIndex = wSelectedIndex  'SelectedIndex
                 End If
             Next i
         Next
@@ -124,15 +124,15 @@ EXCEPTION_LABEL:
     Private Sub encode(ByRef fn As String)
         Dim i As Integer
         Dim fileno As Short
-        Dim wStatus0CheckBox As CheckBox
-        Dim wStatus0TextBox As TextBox
-        Dim wStatus0ComboBox As ComboBox
+        Dim wCheckBox As CheckBox
+        Dim wTextBox As TextBox
+        Dim wComboBox As ComboBox
         Dim wControlList As Control()
 
 
-        Dim wStatus0CheckBox1 As Short
-        Dim wStatus0TextBox1 As String
-        Dim wStatus0ComboBox1 As Short
+        Dim wCheckState As Short
+        Dim wText As String
+        Dim wSelectedIndex As Short
 
         On Error GoTo EXCEPTION_LABEL
         fileno = FreeFile()
@@ -145,11 +145,11 @@ EXCEPTION_LABEL:
             For i = 0 To wKV.Value.UBound
                 wControlList = Me.Controls.Find(String.Format("_{0}_{1}", wKV.Key, i), True)
                 If wControlList IsNot Nothing AndAlso wControlList.Any Then
-                    wStatus0CheckBox = wControlList.First
-                    wStatus0CheckBox1 = wStatus0CheckBox.CheckState 'CheckState
+                    wCheckBox = wControlList.First
+                    wCheckState = wCheckBox.CheckState 'CheckState
                     ' WriteLine quotes strings, so text containing commas reads back whole through
                     ' Input.
-                    WriteLine(fileno, wStatus0CheckBox1)
+                    WriteLine(fileno, wCheckState)
                 End If
             Next i
         Next
@@ -157,9 +157,9 @@ EXCEPTION_LABEL:
             For i = 0 To wKV.Value.UBound
                 wControlList = Me.Controls.Find(String.Format("_{0}_{1}", wKV.Key, i), True)
                 If wControlList IsNot Nothing AndAlso wControlList.Any Then
-                    wStatus0TextBox = wControlList.First
-                    wStatus0TextBox1 = wStatus0TextBox.Text     'Text
-                    WriteLine(fileno, wStatus0TextBox1)
+                    wTextBox = wControlList.First
+                    wText = wTextBox.Text     'Text
+                    WriteLine(fileno, wText)
                 End If
             Next i
         Next
@@ -167,9 +167,9 @@ EXCEPTION_LABEL:
             For i = 0 To wKV.Value.UBound
                 wControlList = Me.Controls.Find(String.Format("_{0}_{1}", wKV.Key, i), True)
                 If wControlList IsNot Nothing AndAlso wControlList.Any Then
-                    wStatus0ComboBox = wControlList.First
-                    wStatus0ComboBox1 = wStatus0ComboBox.SelectedIndex 'SelectedIndex
-                    WriteLine(fileno, wStatus0ComboBox1)
+                    wComboBox = wControlList.First
+                    wSelectedIndex = wComboBox.SelectedIndex 'SelectedIndex
+                    WriteLine(fileno, wSelectedIndex)
                 End If
             Next i
         Next

@@ -13,7 +13,7 @@ Partial Friend Class frmEffectSearchCondition
 	
 	Private Sub Check1_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check1.CheckStateChanged
         Dim Index As Short = Check1.GetIndex(eventSender)
-        Dim i As Short = Check1(Index).CheckState
+        Dim Check As Short = Check1(Index).CheckState
 
         'チェックの変化で、各項目にフォーカスを持っていく。
         Select Case Index
@@ -22,7 +22,7 @@ Partial Friend Class frmEffectSearchCondition
             ' holds the upper value, which is used only while Check2 is ticked. That is why
             ' ticking Check1 does not enable Text2.
             Case 0, 1, 2, 3, 5, 6, 8, 9
-                If i = System.Windows.Forms.CheckState.Unchecked Then
+                If Check = System.Windows.Forms.CheckState.Unchecked Then
                     Text1(Index).Text = ""
                     Text2(Index).Text = ""
                     ' Unchecking Check2 also fires Check2_CheckStateChanged, which clears and
@@ -38,7 +38,7 @@ Partial Friend Class frmEffectSearchCondition
                 End If
             ' Indices 4 and 7 are list criteria that use Combo1 instead of the text boxes.
             Case 4, 7
-                If i = System.Windows.Forms.CheckState.Unchecked Then
+                If Check = System.Windows.Forms.CheckState.Unchecked Then
                     Combo1(Index).SelectedIndex = -1
                     Combo1(Index).Enabled = False
                 Else
@@ -51,12 +51,12 @@ Partial Friend Class frmEffectSearchCondition
 
     Private Sub Check2_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check2.CheckStateChanged
         Dim Index As Short = Check2.GetIndex(eventSender)
-        Dim i As Short = Check2(Index).CheckState
+        Dim Check As Short = Check2(Index).CheckState
 
         Select Case Index
 
             Case 0, 1, 2, 3, 5, 6, 8, 9
-                If i = System.Windows.Forms.CheckState.Unchecked Then
+                If Check = System.Windows.Forms.CheckState.Unchecked Then
                     Text2(Index).Text = ""
                     Text2(Index).Enabled = False
                 Else
@@ -68,11 +68,11 @@ Partial Friend Class frmEffectSearchCondition
 
     Private Sub Check3_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check3.CheckStateChanged
         Dim Index As Short = Check3.GetIndex(eventSender)
-        Dim i As Short = Check3(Index).CheckState
+        Dim Check As Short = Check3(Index).CheckState
 
         ' Check3 controls a whole numeric row: the Combo2 field choice, the Text3 value and the
         ' Check4 range switch. Unchecking it clears all three.
-        If i = System.Windows.Forms.CheckState.Unchecked Then
+        If Check = System.Windows.Forms.CheckState.Unchecked Then
             Text4(Index).Text = ""
             Check4(Index).CheckState = System.Windows.Forms.CheckState.Unchecked
             Text3(Index).Text = ""
@@ -90,8 +90,8 @@ Partial Friend Class frmEffectSearchCondition
 
     Private Sub Check4_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check4.CheckStateChanged
         Dim Index As Short = Check4.GetIndex(eventSender)
-        Dim i As Short = Check4(Index).CheckState
-        If i = System.Windows.Forms.CheckState.Unchecked Then
+        Dim Check As Short = Check4(Index).CheckState
+        If Check = System.Windows.Forms.CheckState.Unchecked Then
             Text4(Index).Text = ""
             Text4(Index).Enabled = False
         Else
@@ -478,7 +478,7 @@ Partial Friend Class frmEffectSearchCondition
         Next Index
 
         '一般条件チェック
-        Dim i As Short
+        Dim returnvalue As Short
         ' The checkbox indices are listed by hand here. A new element in Check1 or Check3 must be
         ' added to these conditions too.
         If (Check1(0).CheckState = System.Windows.Forms.CheckState.Unchecked And Check1(1).CheckState = System.Windows.Forms.CheckState.Unchecked And Check1(2).CheckState = System.Windows.Forms.CheckState.Unchecked And Check1(3).CheckState = System.Windows.Forms.CheckState.Unchecked And Check1(4).CheckState = System.Windows.Forms.CheckState.Unchecked And Check1(5).CheckState = System.Windows.Forms.CheckState.Unchecked And Check1(6).CheckState = System.Windows.Forms.CheckState.Unchecked) Then
@@ -492,10 +492,10 @@ Partial Friend Class frmEffectSearchCondition
                     Exit Function
                 End If
             End If
-            i = MsgBox("検索条件で、一般条件が入力されていません。" & vbCrLf & "そのため、膨大な記録を検索する必要があります。" & vbCrLf & "一般条件を指定する事で、検索速度は速く、結果も整理されます。" & vbCrLf & "判定結果や数値条件による、稀なケースを検索する場合のみ使えます。" & vbCrLf & vbCrLf & "この検索は推奨出来ませんが、強行しますか？", MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo, "実行前チェック")
+            returnvalue = MsgBox("検索条件で、一般条件が入力されていません。" & vbCrLf & "そのため、膨大な記録を検索する必要があります。" & vbCrLf & "一般条件を指定する事で、検索速度は速く、結果も整理されます。" & vbCrLf & "判定結果や数値条件による、稀なケースを検索する場合のみ使えます。" & vbCrLf & vbCrLf & "この検索は推奨出来ませんが、強行しますか？", MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo, "実行前チェック")
             ' 6 is MsgBoxResult.Yes. Any other answer, including closing the box, cancels the
             ' search.
-            If i <> 6 Then
+            If returnvalue <> 6 Then
                 Check1(0).Focus()
                 Exit Function
             End If

@@ -25,7 +25,7 @@ Friend Class frmSearchResult
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
         Dim Index As Short = Command1.GetIndex(eventSender)
         Dim recnum As Integer
-        Dim data_row As Integer
+        Dim fill_result As Integer
         Dim returnvalue As Short
         Dim retList As List(Of IGrouping(Of String, EffectEntity))
 
@@ -69,7 +69,7 @@ Friend Class frmSearchResult
                     set_spread_format()
                     vaSpread1.RowCount = recnum + 20
                 End If
-                data_row = get_effect_datas(NormalDefine.Database, retList)
+                fill_result = get_effect_datas(NormalDefine.Database, retList)
 
                 Now_on_search = False
                 ' StopFlag is cleared only after loading ends, so a stop pressed during one run
@@ -263,17 +263,17 @@ ERROR_RTN2_2:
                     If DisplayCondition.DisplayParamList(Index).Format = "0" Then
                         column = CreateGridViewNumberTextBoxColumn(DisplayCondition.DisplayParamList(Index).Title, DataGridViewContentAlignment.MiddleCenter, String.Empty, 107, DataGridViewContentAlignment.MiddleRight, 7, False, True, False)
                     Else
-                        Dim flg As Integer = 0
-                        ' flg is the number of decimal places, e.g. "0.00" gives 2. Any other
-                        ' format gives 0.
+                        Dim decimalDigits As Integer = 0
+                        ' decimalDigits is the number of decimal places, e.g. "0.00" gives 2. Any
+                        ' other format gives 0.
                         Select Case DisplayCondition.DisplayParamList(Index).Format
-                            Case "0.0" : flg = 1
-                            Case "0.00" : flg = 2
-                            Case "0.000" : flg = 3
-                            Case "0.0000" : flg = 4
+                            Case "0.0" : decimalDigits = 1
+                            Case "0.00" : decimalDigits = 2
+                            Case "0.000" : decimalDigits = 3
+                            Case "0.0000" : decimalDigits = 4
                         End Select
 
-                        column = CreateGridViewDecimalTextBoxColumn(DisplayCondition.DisplayParamList(Index).Title, String.Empty, 107, DataGridViewContentAlignment.MiddleRight, 7, flg, False, True)
+                        column = CreateGridViewDecimalTextBoxColumn(DisplayCondition.DisplayParamList(Index).Title, String.Empty, 107, DataGridViewContentAlignment.MiddleRight, 7, decimalDigits, False, True)
                     End If
                 Case Else
                     column = CreateGridViewDateTextBoxColumn(DisplayCondition.DisplayParamList(Index).Title, String.Empty, 107, False)
