@@ -7,7 +7,6 @@ Partial Friend Class frmEffectSearchCondition
         Dim i As Short
         Dim str As String
         Dim cmb As ComboBox
-        Dim j As Short
         Dim idx As Object
 
         'テキストボックス
@@ -20,8 +19,7 @@ Partial Friend Class frmEffectSearchCondition
         Combo1(7).Items.Clear()
         ' Lists end at the first empty entry, with at most 101 items.
         For i = 0 To 100
-            j = 0
-            str = ComboList.hantei_naiyou(i, j)
+            str = ComboList.hantei_naiyou(i, 0)
             If str = "" Then Exit For
             Combo1(7).Items.Add(str)
         Next
@@ -30,8 +28,7 @@ Partial Friend Class frmEffectSearchCondition
         For Each cmb In Combo2
             cmb.Items.Clear()
             For i = 0 To 100
-                j = 0
-                str = ComboList.suuchi_jyouken(i, j)
+                str = ComboList.suuchi_jyouken(i, 0)
                 If str = "" Then Exit For
                 cmb.Items.Add(str)
             Next
@@ -49,8 +46,7 @@ Partial Friend Class frmEffectSearchCondition
             Label4(idx).Text = "項目 " & VB6.Format(idx + 1)
             cmb.Items.Clear()
             For i = 0 To 100
-                j = 0
-                str = ComboList.disp_item(i, j)
+                str = ComboList.disp_item(i, 0)
                 If str = "" Then Exit For
                 cmb.Items.Add(str)
             Next
