@@ -493,9 +493,8 @@ Partial Friend Class frmEffectSearchCondition
                 End If
             End If
             returnvalue = MsgBox("検索条件で、一般条件が入力されていません。" & vbCrLf & "そのため、膨大な記録を検索する必要があります。" & vbCrLf & "一般条件を指定する事で、検索速度は速く、結果も整理されます。" & vbCrLf & "判定結果や数値条件による、稀なケースを検索する場合のみ使えます。" & vbCrLf & vbCrLf & "この検索は推奨出来ませんが、強行しますか？", MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo, "実行前チェック")
-            ' 6 is MsgBoxResult.Yes. Any other answer, including closing the box, cancels the
-            ' search.
-            If returnvalue <> 6 Then
+            ' Any answer other than Yes, including closing the box, cancels the search.
+            If returnvalue <> MsgBoxResult.Yes Then
                 Check1(0).Focus()
                 Exit Function
             End If
