@@ -447,7 +447,7 @@ Partial Friend Class frmEffectSearchCondition
             End If
         Next chk3
 
-        'STEP10: 数値チェック。
+        '数値チェック。
         '強引なやり方だ、、、
         For Each tb In {Text3, Text4}
             For Each tp As System.Windows.Forms.TextBox In tb
