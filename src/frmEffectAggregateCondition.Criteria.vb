@@ -208,12 +208,12 @@ err_encode:
     ''' Adds nothing unless Check1 ticks this line. When Check2 is ticked, Text1 and Text2 give an
     ''' inclusive range. Otherwise Text1 gives a single value.
     ''' </summary>
-    Private Function addck12_sql_where_1(ByRef loc_Renamed As Short, ByRef fld As String, ByRef numfld As Boolean, ByRef trails As Boolean) As String
+    Private Function addck12_sql_where_1(ByRef loc As Short, ByRef fld As String, ByRef numfld As Boolean, ByRef trails As Boolean) As String
 		Dim bq, dq As String
 		'枝番検索
         addck12_sql_where_1 = ""
 		'UPGRADE_WARNING: オブジェクト Check1().CheckState の既定プロパティを解決できませんでした。
-		If Check1(loc_Renamed).CheckState = System.Windows.Forms.CheckState.Unchecked Then Exit Function
+		If Check1(loc).CheckState = System.Windows.Forms.CheckState.Unchecked Then Exit Function
 			bq = ""
 			If trails Then bq = " and "
 			If numfld Then
@@ -222,27 +222,27 @@ err_encode:
 				dq = "'"
 			End If
 			'UPGRADE_WARNING: オブジェクト Check2().CheckState の既定プロパティを解決できませんでした。
-            If Check2(loc_Renamed).CheckState = System.Windows.Forms.CheckState.Checked Then
+            If Check2(loc).CheckState = System.Windows.Forms.CheckState.Checked Then
                 'UPGRADE_WARNING: オブジェクト Text1().Text の既定プロパティを解決できませんでした。
                 'UPGRADE_WARNING: オブジェクト Text2().Text の既定プロパティを解決できませんでした。
-                bq = bq & fld & ">=" & dq & sql_value(Text1(loc_Renamed).Text, numfld) & dq & " and "
+                bq = bq & fld & ">=" & dq & sql_value(Text1(loc).Text, numfld) & dq & " and "
                 ' Both ends are inclusive. Position 9 with 3 and 5 gives "DelivNo>=3 and
                 ' DelivNo<=5".
-                bq = bq & fld & "<=" & dq & sql_value(Text2(loc_Renamed).Text, numfld) & dq
+                bq = bq & fld & "<=" & dq & sql_value(Text2(loc).Text, numfld) & dq
 			Else
 				' Numeric fields always use "=". Only text fields can switch to LIKE.
 				If numfld Then
                     'UPGRADE_WARNING: オブジェクト Text1().Text の既定プロパティを解決できませんでした。
-                    bq = bq & fld & "=" & dq & sql_value(Text1(loc_Renamed).Text, numfld) & dq
+                    bq = bq & fld & "=" & dq & sql_value(Text1(loc).Text, numfld) & dq
                 Else
                     'UPGRADE_WARNING: オブジェクト Text1().Text の既定プロパティを解決できませんでした。
-                    If InStr(Text1(loc_Renamed).Text, "%") <> 0 Or InStr(Text1(loc_Renamed).Text, "_") <> 0 Then
+                    If InStr(Text1(loc).Text, "%") <> 0 Or InStr(Text1(loc).Text, "_") <> 0 Then
 						' A "%" or "_" anywhere in Text1 switches to a pattern match. Single
 						' quotes are doubled so they stay inside the literal.
-						bq = bq & fld & " like " & dq & Replace(Trim(Text1(loc_Renamed).Text), "'", "''") & dq
+						bq = bq & fld & " like " & dq & Replace(Trim(Text1(loc).Text), "'", "''") & dq
 					Else
                         'UPGRADE_WARNING: オブジェクト Text1().Text の既定プロパティを解決できませんでした。
-                        bq = bq & fld & "=" & dq & Replace(Trim(Text1(loc_Renamed).Text), "'", "''") & dq
+                        bq = bq & fld & "=" & dq & Replace(Trim(Text1(loc).Text), "'", "''") & dq
                     End If
 				End If
 			End If
@@ -259,14 +259,14 @@ err_encode:
         Return Replace(Trim(s), "'", "''")
     End Function
 
-    Private Function addckdt_sql_where_1(ByRef loc_Renamed As Short, ByRef fld As String, ByRef numfld As Boolean, ByRef trails As Boolean) As String
+    Private Function addckdt_sql_where_1(ByRef loc As Short, ByRef fld As String, ByRef numfld As Boolean, ByRef trails As Boolean) As String
 		Dim bq, dq As String
         ' Dates are compared as OLE Automation day numbers. DateValue drops any time of day.
         Dim ew, tw As Double
 		'日付検索
         addckdt_sql_where_1 = ""
 		'UPGRADE_WARNING: オブジェクト Check1().CheckState の既定プロパティを解決できませんでした。
-		If Check1(loc_Renamed).CheckState = System.Windows.Forms.CheckState.Unchecked Then Exit Function
+		If Check1(loc).CheckState = System.Windows.Forms.CheckState.Unchecked Then Exit Function
 		bq = ""
 		If trails Then bq = " and "
 		If numfld Then
@@ -275,18 +275,18 @@ err_encode:
 			dq = "'"
 		End If
 		'UPGRADE_WARNING: オブジェクト Check2().CheckState の既定プロパティを解決できませんでした。
-        If Check2(loc_Renamed).CheckState = System.Windows.Forms.CheckState.Checked Then
+        If Check2(loc).CheckState = System.Windows.Forms.CheckState.Checked Then
             'UPGRADE_WARNING: オブジェクト Text1().Text の既定プロパティを解決できませんでした。
-            ew = DateValue(Text1(loc_Renamed).Text).ToOADate
+            ew = DateValue(Text1(loc).Text).ToOADate
             'UPGRADE_WARNING: オブジェクト Text2().Text の既定プロパティを解決できませんでした。
-            tw = DateValue(Text2(loc_Renamed).Text).ToOADate + 1
+            tw = DateValue(Text2(loc).Text).ToOADate + 1
             'UPGRADE_WARNING: Format に新しい動作があります。 ヘルプをクリックしてください。
             bq = bq & fld & ">=" & dq & VB6.Format(ew, "") & dq & " and "
             'UPGRADE_WARNING: Format に新しい動作があります。 ヘルプをクリックしてください。
             bq = bq & fld & "<" & dq & VB6.Format(tw, "") & dq
         Else
             'UPGRADE_WARNING: オブジェクト Text1().Text の既定プロパティを解決できませんでした。
-            ew = DateValue(Text1(loc_Renamed).Text).ToOADate
+            ew = DateValue(Text1(loc).Text).ToOADate
             ' A single date covers one whole day. Day number 45000 gives ">=45000 and <45001".
             tw = ew + 1
             'UPGRADE_WARNING: Format に新しい動作があります。 ヘルプをクリックしてください。
@@ -298,13 +298,13 @@ err_encode:
         addckdt_sql_where_1 = bq
     End Function
 
-    Private Function addcb_sql_where_1(ByRef loc_Renamed As Short, ByRef fld As String, ByRef numfld As Boolean, ByRef trails As Boolean) As String
+    Private Function addcb_sql_where_1(ByRef loc As Short, ByRef fld As String, ByRef numfld As Boolean, ByRef trails As Boolean) As String
 		Dim bq, dq As String
 		Dim tsq As String
 		'コンボボックスの値検索
         addcb_sql_where_1 = ""
 		'UPGRADE_WARNING: オブジェクト Check1().CheckState の既定プロパティを解決できませんでした。
-		If Check1(loc_Renamed).CheckState = System.Windows.Forms.CheckState.Unchecked Then Exit Function
+		If Check1(loc).CheckState = System.Windows.Forms.CheckState.Unchecked Then Exit Function
 		bq = ""
 		If trails Then bq = " and "
 		If numfld Then
@@ -314,16 +314,16 @@ err_encode:
 		End If
         ' Only positions 4 and 7 set tsq. Position 4 uses the list index itself as the number.
         ' Position 7 uses the text that ComboList gives for that index.
-        Select Case loc_Renamed
+        Select Case loc
             Case 4 '造り分け
                 'UPGRADE_WARNING: オブジェクト Combo1().ItemData の既定プロパティを解決できませんでした。
                 'UPGRADE_WARNING: オブジェクト Combo1().ListIndex の既定プロパティを解決できませんでした。
                 'UPGRADE_WARNING: Format に新しい動作があります。 ヘルプをクリックしてください。
-                tsq = VB6.Format(Combo1(loc_Renamed).SelectedIndex, "")
+                tsq = VB6.Format(Combo1(loc).SelectedIndex, "")
             Case 7
                 'UPGRADE_WARNING: オブジェクト tsq の既定プロパティを解決できませんでした。
                 'UPGRADE_WARNING: オブジェクト Combo1().ListIndex の既定プロパティを解決できませんでした。
-                tsq = ComboList.hantei_naiyou(Combo1(loc_Renamed).SelectedIndex, 1)
+                tsq = ComboList.hantei_naiyou(Combo1(loc).SelectedIndex, 1)
         End Select
 		'UPGRADE_WARNING: オブジェクト Combo1().ListIndex の既定プロパティを解決できませんでした。
 		'UPGRADE_WARNING: オブジェクト tsq の既定プロパティを解決できませんでした。
