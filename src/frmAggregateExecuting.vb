@@ -89,7 +89,6 @@ Friend Class frmAggregateExecuting
 		Dim rng_rw, rng_clm As Integer
 		Dim max, ii As Double
 		Dim chop, cnt, Lot_num, Lot_stat_num As Integer
-		Dim str As String
 		Dim EffectParam As EffectParameter
         Dim EffectList As List(Of EffectEntity)
         Dim meanvals, stdevvals, meanstdvals As List(Of Double)
@@ -100,16 +99,16 @@ Friend Class frmAggregateExecuting
 		' False and nothing is saved or closed.
 		On Error GoTo L1
 		Xl.Exe_path = Excel_exe_path
-        str = "EXCEL本体パス:" & Excel_exe_path : add_cmt(str)
-        str = "元帳票のロード:" & Seisekisho.org_path : add_cmt(str)
-        str = "ターゲット帳票へコピー:" & Seisekisho.tgt_excel_path : add_cmt(str)
+        add_cmt("EXCEL本体パス:" & Excel_exe_path)
+        add_cmt("元帳票のロード:" & Seisekisho.org_path)
+        add_cmt("ターゲット帳票へコピー:" & Seisekisho.tgt_excel_path)
 
         ' All writes go to the copy opened below, so the template at org_path is left unchanged.
         FileCopy(Seisekisho.org_path, Seisekisho.tgt_excel_path)
-        str = "帳票のオープン" : add_cmt(str)
+        add_cmt("帳票のオープン")
 		ret = open_excel(Seisekisho.tgt_excel_path)
 		If ret = False Then
-            str = "リモートコントロールでのEXCEL実行に失敗" : add_cmt(str)
+            add_cmt("リモートコントロールでのEXCEL実行に失敗")
             MsgBox("リモートコントロールでのEXCEL実行に失敗しました。", MsgBoxStyle.OkOnly, "失敗")
 			Exit Sub
 		End If
@@ -132,7 +131,7 @@ Friend Class frmAggregateExecuting
         If doevents_stop() Then GoTo L0
 
         '試験素子数の取得
-        str = "試験素子数の取得中" : add_cmt(str)
+        add_cmt("試験素子数の取得中")
 		EffectParam = New EffectParameter(True) With {
 		.Kishu = Seisekisho.lot_param(0),
 		.LotMaker = Seisekisho.lot_param(2),
@@ -146,19 +145,19 @@ Friend Class frmAggregateExecuting
         ' saved with only the lot details filled in.
         cnt = If(EffectList Is Nothing, 0, EffectList.Count)
         If cnt <= 0 Then
-            str = "該当素子が見つかりません" : add_cmt(str)
+            add_cmt("該当素子が見つかりません")
             GoTo L0
         Else
             ' The count is written with a "pcs" suffix, for example 25 becomes "25pcs".
             Xl.Sheet.Cells(7, 3).Value = ( _
                 VB6.Format(cnt, "") & "pcs" _
             )
-            str = "試験素子数 = " & VB6.Format(cnt, "") : add_cmt(str)
+            add_cmt("試験素子数 = " & VB6.Format(cnt, ""))
         End If
         If doevents_stop() Then GoTo L0
 
         'Vrefヒストグラムデータの単位作成
-        str = "Vref ヒストグラムの単位作成中" : add_cmt(str)
+        add_cmt("Vref ヒストグラムの単位作成中")
         Xl.Sheet = Nothing
         Xl.Sheet = Xl.Book.sheets(Seisekisho.vref_pos.sht_num)
         rng_rw = Seisekisho.vref_pos.cell_rw
@@ -208,7 +207,7 @@ Friend Class frmAggregateExecuting
         If doevents_stop() Then GoTo L0
 
         'Vrefヒストグラムデータの集計
-        str = "Vref ヒストグラムの集計中" : add_cmt(str)
+        add_cmt("Vref ヒストグラムの集計中")
         If doevents_stop() Then GoTo L0
 
         For Each data As EffectEntity In EffectList
@@ -238,7 +237,7 @@ Friend Class frmAggregateExecuting
         Next
 
         'Vresヒストグラムデータの単位作成
-        str = "Vres ヒストグラムの単位作成中" : add_cmt(str)
+        add_cmt("Vres ヒストグラムの単位作成中")
         Xl.Sheet = Nothing
         Xl.Sheet = Xl.Book.sheets(Seisekisho.vres_pos.sht_num)
         If doevents_stop() Then GoTo L0
@@ -285,7 +284,7 @@ Friend Class frmAggregateExecuting
         If doevents_stop() Then GoTo L0
 
         'Vresヒストグラムデータの集計
-        str = "Vres ヒストグラムの集計中" : add_cmt(str)
+        add_cmt("Vres ヒストグラムの集計中")
         If doevents_stop() Then GoTo L0
 
         For Each data As EffectEntity In EffectList
@@ -309,7 +308,7 @@ Friend Class frmAggregateExecuting
         If doevents_stop() Then GoTo L0
 
         '相関データ取得
-        str = "制限電圧比 : Vref 相関図の取得中" : add_cmt(str)
+        add_cmt("制限電圧比 : Vref 相関図の取得中")
         Xl.Sheet = Nothing
         Xl.Sheet = Xl.Book.sheets(Seisekisho.plot_pos.sht_num)
         rng_rw = Seisekisho.plot_pos.cell_rw + 3
@@ -338,7 +337,7 @@ Friend Class frmAggregateExecuting
         If doevents_stop() Then GoTo L0
 
         'ロット統計データの値取得
-        str = "ロット統計データの取得中" : add_cmt(str)
+        add_cmt("ロット統計データの取得中")
         Xl.Sheet = Nothing
         Xl.Sheet = Xl.Book.sheets(Seisekisho.lotstat_pos.sht_num)
         rng_rw = Seisekisho.lotstat_pos.cell_rw
@@ -372,7 +371,7 @@ Friend Class frmAggregateExecuting
         If doevents_stop() Then GoTo L0
 
         'グループ毎の統計データの値取得
-		str = "グループ毎の統計データの取得中" : add_cmt(str)
+		add_cmt("グループ毎の統計データの取得中")
 		Xl.Sheet = Nothing
 		Xl.Sheet = Xl.Book.sheets(Seisekisho.group_pos.sht_num)
 		rng_rw = Seisekisho.group_pos.cell_rw
@@ -380,7 +379,7 @@ Friend Class frmAggregateExecuting
         ' A lot_param(4) of 1 writes L/M/H labels and 2 writes labels 1 to 13. Any other non-zero
         ' value writes no labels but still writes group rows.
         If Val(Seisekisho.lot_param(4)) = 0 Then
-            str = "グループ毎の識別無しのロットです" : add_cmt(str)
+            add_cmt("グループ毎の識別無しのロットです")
         Else
             If Val(Seisekisho.lot_param(4)) = 1 Then
                 Xl.Sheet.Cells(rng_rw + 2, rng_clm).Value = "L"
@@ -458,11 +457,10 @@ L1:
         ' DoEvents lets the abort button click and repaints be handled during the run. Once
         ' Abort_req is set, it stays True for the rest of the run.
         Dim ret As Boolean
-        Dim str As String
         Call System.Windows.Forms.Application.DoEvents()
         ret = Abort_req
         If ret = True Then
-            str = "画面より中断が指示されました" : add_cmt(str)
+            add_cmt("画面より中断が指示されました")
         End If
         doevents_stop = ret
     End Function
@@ -474,10 +472,8 @@ L1:
     ''' <param name="c2">終了列</param>
     ''' <param name="r2">終了行</param>
     Private Function make_excel_range(ByRef c1 As Object, ByRef r1 As Object, ByRef c2 As Object, ByRef r2 As Object) As String
-        Dim ret As String
         ' Chr(64 + c) maps columns 1 to 26 onto A to Z, so (2, 3, 4, 10) gives "B3:D10". Columns
         ' above 26 do not produce valid letters.
-        ret = Chr(64 + c1) & VB6.Format(r1) & ":" & Chr(64 + c2) & VB6.Format(r2)
-        make_excel_range = ret
+        make_excel_range = Chr(64 + c1) & VB6.Format(r1) & ":" & Chr(64 + c2) & VB6.Format(r2)
     End Function
 End Class

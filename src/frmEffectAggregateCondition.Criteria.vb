@@ -170,14 +170,10 @@ err_encode:
 	End Sub
 
     Private Sub make_where_sql()
-		Dim loc As Short
-		Dim bq, fld As String
-		Dim numfld,trails As Boolean
+		Dim trails As Boolean
 
         Where_sql = "where ("
 
-		loc = 0
-		bq = "Kishu"
 		' Passed ByRef to every helper. The first ticked line sets it, and each later ticked line
 		' then begins with " and ".
 		trails = False

@@ -544,10 +544,9 @@ ERR_RTN2:
 		
 		'集計方法
 		For Each cmb In Combo5
-			Dim o As Object = DisplayConditionType.SYUKEI_PARAM.GetList()
 			' Clearing DataSource first makes the new list bind fresh.
 			cmb.DataSource = Nothing
-			cmb.DataSource = o
+			cmb.DataSource = DisplayConditionType.SYUKEI_PARAM.GetList()
 			cmb.DisplayMember = "DisplayName"
 			cmb.ValueMember = "SyukeiMethod"
 			' Binding a DataSource selects the first item, so this resets the combo to no
