@@ -87,11 +87,11 @@ Friend Class frmAggregateExecuting
         Dim EffectDao As EffectDao = EffectLogic.get_EffectDao(NormalDefine.Database, Me.Name)
 		Dim ret As Boolean
 		Dim rng_rw, rng_clm As Integer
-		Dim max, ii As Double
-		Dim chop, cnt, Lot_num, Lot_stat_num As Integer
+		Dim max, value As Double
+		Dim chop, cnt, Lot_len, Lot_stat_num As Integer
 		Dim EffectParam As EffectParameter
         Dim EffectList As List(Of EffectEntity)
-        Dim meanvals, stdevvals, meanstdvals As List(Of Double)
+        Dim vdr_vals, vs_vals, vsvd_vals As List(Of Double)
         Dim work_stat_list As List(Of String)
         Dim work_groupby As List(Of IGrouping(Of String, EffectEntity))
 
@@ -120,8 +120,8 @@ Friend Class frmAggregateExecuting
         ' For type 2 the suffix is added only when the lot number does not start with "SP". For
         ' example, "A123" becomes "A123-SP", and an "SP" lot leaves the template cell unchanged.
         If Seisekisho.lot_param(4) = 2 Then
-            Lot_num = Len(Seisekisho.lot_param(1))
-            If Lot_num < 2 Or Strings.Left(Seisekisho.lot_param(1), 2) <> "SP" Then
+            Lot_len = Len(Seisekisho.lot_param(1))
+            If Lot_len < 2 Or Strings.Left(Seisekisho.lot_param(1), 2) <> "SP" Then
                 Xl.Sheet.Cells(4, 2).Value = Seisekisho.lot_param(1) & "-SP"
             End If
         Else
@@ -212,19 +212,19 @@ Friend Class frmAggregateExecuting
 
         For Each data As EffectEntity In EffectList
             If doevents_stop() Then GoTo L0
-            ii = data.VdR
-            If ii < Seisekisho.vref_low Then
+            value = data.VdR
+            If value < Seisekisho.vref_low Then
                 cnt = 0
-            ElseIf ii = Seisekisho.vref_high Then
+            ElseIf value = Seisekisho.vref_high Then
                 cnt = chop - 1
-            ElseIf ii > Seisekisho.vref_high Then
+            ElseIf value > Seisekisho.vref_high Then
                 cnt = chop
             Else
                 ' The operands are scaled by 10000 because \ rounds Double operands to whole
                 ' numbers first; unscaled, a step of 0.25 would round to 0. With low 1.00, step
                 ' 0.25 and Vref 1.37: 3700 \ 2500 = 1, plus 1 gives bin 2, "1.25<=Vref<1.50".
                 cnt = ( _
-                    ((((ii) - Seisekisho.vref_low) * 10000) \ _
+                    ((((value) - Seisekisho.vref_low) * 10000) \ _
                      ((Seisekisho.vref_chop) * 10000)) + _
                     1 _
                 )
@@ -289,14 +289,14 @@ Friend Class frmAggregateExecuting
 
         For Each data As EffectEntity In EffectList
             If doevents_stop() Then GoTo L0
-            ii = data.Vs
-            If ii < Seisekisho.vres_low Then
+            value = data.Vs
+            If value < Seisekisho.vres_low Then
                 cnt = 0
-            ElseIf ii >= Seisekisho.vres_high Then
+            ElseIf value >= Seisekisho.vres_high Then
                 cnt = chop
             Else
                 cnt = ( _
-                    ((((ii) - Seisekisho.vres_low) * 10000) \ _
+                    ((((value) - Seisekisho.vres_low) * 10000) \ _
                      ((Seisekisho.vres_chop) * 10000)) + _
                     1 _
                 )
@@ -347,26 +347,26 @@ Friend Class frmAggregateExecuting
         Xl.Sheet.Cells(rng_rw + 1, rng_clm + 2) = ( _
             VB6.Format(cnt, "") _
         )
-        meanvals = EffectList.Select(Of Double)(Function(data) data.VdR).ToList()
-        stdevvals = EffectList.Select(Of Double)(Function(data) data.Vs).ToList()
-        meanstdvals = EffectList.Select(Of Double)(Function(data) data.VsVd).ToList()
+        vdr_vals = EffectList.Select(Of Double)(Function(data) data.VdR).ToList()
+        vs_vals = EffectList.Select(Of Double)(Function(data) data.Vs).ToList()
+        vsvd_vals = EffectList.Select(Of Double)(Function(data) data.VsVd).ToList()
         Xl.Sheet.Cells(rng_rw + 4, rng_clm + 2).Value = ( _
-            VB6.Format(MathUtil.Mean(meanvals), "0.00") _
+            VB6.Format(MathUtil.Mean(vdr_vals), "0.00") _
         )
         Xl.Sheet.Cells(rng_rw + 5, rng_clm + 2).Value = ( _
-            VB6.Format(MathUtil.Mean(stdevvals), "0.00") _
+            VB6.Format(MathUtil.Mean(vs_vals), "0.00") _
         )
         Xl.Sheet.Cells(rng_rw + 6, rng_clm + 2).Value = ( _
-            VB6.Format(MathUtil.Mean(meanstdvals), "0.000") _
+            VB6.Format(MathUtil.Mean(vsvd_vals), "0.000") _
         )
         Xl.Sheet.Cells(rng_rw + 4, rng_clm + 3).Value = ( _
-            VB6.Format(MathUtil.PopulationStandardDeviation(meanvals), "0.000") _
+            VB6.Format(MathUtil.PopulationStandardDeviation(vdr_vals), "0.000") _
         )
         Xl.Sheet.Cells(rng_rw + 5, rng_clm + 3).Value = ( _
-            VB6.Format(MathUtil.PopulationStandardDeviation(stdevvals), "0.000") _
+            VB6.Format(MathUtil.PopulationStandardDeviation(vs_vals), "0.000") _
         )
         Xl.Sheet.Cells(rng_rw + 6, rng_clm + 3).Value = ( _
-            VB6.Format(MathUtil.PopulationStandardDeviation(meanstdvals), "0.000") _
+            VB6.Format(MathUtil.PopulationStandardDeviation(vsvd_vals), "0.000") _
         )
         If doevents_stop() Then GoTo L0
 
@@ -398,38 +398,37 @@ Friend Class frmAggregateExecuting
             ' Only KyuuNo 1 to 13 are grouped. Each group lands on row rng_rw + KyuuNo + 1, so
             ' KyuuNo 1 writes rng_rw + 2, the first label row.
             work_groupby = EffectLogic.GetGroupByList(EffectList.Where(Function(d) d.KyuuNo >= 1 AndAlso d.KyuuNo <= 13).ToList(), work_stat_list)
-            For Each ggg In work_groupby
+            For Each kyuu_group In work_groupby
                 If doevents_stop() Then GoTo L0
-                cnt = ggg.First().KyuuNo + 1
-                ' Columns +1 to +6 come from Vs and columns +7 and +8 from VdR, despite the list
-                ' names.
-                stdevvals = ggg.Select(Of Double)(Function(data) data.Vs).ToList()
-                meanvals = ggg.Select(Of Double)(Function(data) data.VdR).ToList()
-                Lot_stat_num = ggg.Count()
+                cnt = kyuu_group.First().KyuuNo + 1
+                ' Columns +1 to +6 come from Vs and columns +7 and +8 from VdR.
+                vs_vals = kyuu_group.Select(Of Double)(Function(data) data.Vs).ToList()
+                vdr_vals = kyuu_group.Select(Of Double)(Function(data) data.VdR).ToList()
+                Lot_stat_num = kyuu_group.Count()
 
                 Xl.Sheet.Cells(rng_rw + cnt, rng_clm + 1).Value = ( _
-                    VB6.Format(stdevvals.Min(), "0.00") _
+                    VB6.Format(vs_vals.Min(), "0.00") _
                 )
                 Xl.Sheet.Cells(rng_rw + cnt, rng_clm + 2).Value = ( _
-                    VB6.Format(stdevvals.Max(), "0.00") _
+                    VB6.Format(vs_vals.Max(), "0.00") _
                 )
                 Xl.Sheet.Cells(rng_rw + cnt, rng_clm + 3).Value = ( _
-                    VB6.Format(stdevvals.Max() - stdevvals.Min(), "0.00") _
+                    VB6.Format(vs_vals.Max() - vs_vals.Min(), "0.00") _
                 )
                 Xl.Sheet.Cells(rng_rw + cnt, rng_clm + 4).Value = ( _
-                    VB6.Format(MathUtil.Mean(stdevvals), "0.000") _
+                    VB6.Format(MathUtil.Mean(vs_vals), "0.000") _
                 )
                 Xl.Sheet.Cells(rng_rw + cnt, rng_clm + 5).Value = ( _
-                    VB6.Format(MathUtil.PopulationStandardDeviation(stdevvals), "0.00") _
+                    VB6.Format(MathUtil.PopulationStandardDeviation(vs_vals), "0.00") _
                 )
                 Xl.Sheet.Cells(rng_rw + cnt, rng_clm + 6).Value = ( _
                     VB6.Format(Lot_stat_num, "0") _
                 )
                 Xl.Sheet.Cells(rng_rw + cnt, rng_clm + 7).Value = ( _
-                    VB6.Format(MathUtil.Mean(meanvals), "0.00") _
+                    VB6.Format(MathUtil.Mean(vdr_vals), "0.00") _
                 )
                 Xl.Sheet.Cells(rng_rw + cnt, rng_clm + 8).Value = ( _
-                    VB6.Format(MathUtil.PopulationStandardDeviation(meanvals), "0.000") _
+                    VB6.Format(MathUtil.PopulationStandardDeviation(vdr_vals), "0.000") _
                 )
             Next
         End If

@@ -68,10 +68,10 @@ Friend Class frmAggregateExecuting2
     Private Sub run_excel_calc()
         Dim open_ok As Boolean
         Dim i As Integer
-        Dim zz As String
+        Dim where_sql As String
         Dim kaisu(14) As Integer
         Dim t As Short
-        Dim dd As EffectDao = Logic.EffectLogic.get_EffectDao(NormalDefine.Database, Me.Name)
+        Dim EffectDao As EffectDao = Logic.EffectLogic.get_EffectDao(NormalDefine.Database, Me.Name)
 
         On Error GoTo err_
 
@@ -120,12 +120,12 @@ Friend Class frmAggregateExecuting2
 
         ' Single quotes are doubled in the text values. If the test series or Sk2Use value is not
         ' numeric, CDbl raises an error and control jumps to err_.
-        zz = "where Kishu='" & Replace(Seisekisho.lot_param(0), "'", "''") & "' and LotMaker='" & Replace(Seisekisho.lot_param(2), "'", "''") & "' and LotTest=" & CDbl(Seisekisho.lot_param(3)) & " and Sk2Use=" & CDbl(Seisekisho.lot_param(4)) & " and KyuuNo>0 and KyuuNo<14"
+        where_sql = "where Kishu='" & Replace(Seisekisho.lot_param(0), "'", "''") & "' and LotMaker='" & Replace(Seisekisho.lot_param(2), "'", "''") & "' and LotTest=" & CDbl(Seisekisho.lot_param(3)) & " and Sk2Use=" & CDbl(Seisekisho.lot_param(4)) & " and KyuuNo>0 and KyuuNo<14"
         If VB.Left(Seisekisho.lot_param(1), 2) <> "TZ" Then
             '扁平
-            ds = dd.SelectRawSql("select SosiSNo, Vs, VdP, KyuuNo from Effect " & zz & " order by SosiSNo", True)
+            ds = EffectDao.SelectRawSql("select SosiSNo, Vs, VdP, KyuuNo from Effect " & where_sql & " order by SosiSNo", True)
         Else
-            ds = dd.SelectRawSql("select SosiSNo, Vs, VdR, KyuuNo from Effect " & zz & " order by SosiSNo", True)
+            ds = EffectDao.SelectRawSql("select SosiSNo, Vs, VdR, KyuuNo from Effect " & where_sql & " order by SosiSNo", True)
         End If
 
         If doevents_stop() = True Then GoTo end_

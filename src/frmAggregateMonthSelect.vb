@@ -4,7 +4,7 @@ Imports VBCommon
 Partial Friend Class frmAggregateMonthSelect
     Inherits System.Windows.Forms.Form
 
-	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOk.Click
+	Private Sub cmdOk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOk.Click
         ' Stored as an OLE Automation date number, which the caller reads back after the dialog
         ' closes.
         frmAggregateMonthSelect_date = DateSerial(DateTimePicker1.Value.Year, DateTimePicker1.Value.Month, 1).ToOADate()

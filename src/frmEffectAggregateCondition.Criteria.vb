@@ -205,45 +205,45 @@ err_encode:
     ''' inclusive range. Otherwise Text1 gives a single value.
     ''' </summary>
     Private Function addck12_sql_where_1(ByRef loc As Short, ByRef fld As String, ByRef numfld As Boolean, ByRef trails As Boolean) As String
-		Dim bq, dq As String
+		Dim str, qut As String
 		'枝番検索
         addck12_sql_where_1 = ""
 		'UPGRADE_WARNING: オブジェクト Check1().CheckState の既定プロパティを解決できませんでした。
 		If Check1(loc).CheckState = System.Windows.Forms.CheckState.Unchecked Then Exit Function
-			bq = ""
-			If trails Then bq = " and "
+			str = ""
+			If trails Then str = " and "
 			If numfld Then
-				dq = ""
+				qut = ""
 			Else
-				dq = "'"
+				qut = "'"
 			End If
 			'UPGRADE_WARNING: オブジェクト Check2().CheckState の既定プロパティを解決できませんでした。
             If Check2(loc).CheckState = System.Windows.Forms.CheckState.Checked Then
                 'UPGRADE_WARNING: オブジェクト Text1().Text の既定プロパティを解決できませんでした。
                 'UPGRADE_WARNING: オブジェクト Text2().Text の既定プロパティを解決できませんでした。
-                bq = bq & fld & ">=" & dq & sql_value(Text1(loc).Text, numfld) & dq & " and "
+                str = str & fld & ">=" & qut & sql_value(Text1(loc).Text, numfld) & qut & " and "
                 ' Both ends are inclusive. Position 9 with 3 and 5 gives "DelivNo>=3 and
                 ' DelivNo<=5".
-                bq = bq & fld & "<=" & dq & sql_value(Text2(loc).Text, numfld) & dq
+                str = str & fld & "<=" & qut & sql_value(Text2(loc).Text, numfld) & qut
 			Else
 				' Numeric fields always use "=". Only text fields can switch to LIKE.
 				If numfld Then
                     'UPGRADE_WARNING: オブジェクト Text1().Text の既定プロパティを解決できませんでした。
-                    bq = bq & fld & "=" & dq & sql_value(Text1(loc).Text, numfld) & dq
+                    str = str & fld & "=" & qut & sql_value(Text1(loc).Text, numfld) & qut
                 Else
                     'UPGRADE_WARNING: オブジェクト Text1().Text の既定プロパティを解決できませんでした。
                     If InStr(Text1(loc).Text, "%") <> 0 Or InStr(Text1(loc).Text, "_") <> 0 Then
 						' A "%" or "_" anywhere in Text1 switches to a pattern match. Single
 						' quotes are doubled so they stay inside the literal.
-						bq = bq & fld & " like " & dq & Replace(Trim(Text1(loc).Text), "'", "''") & dq
+						str = str & fld & " like " & qut & Replace(Trim(Text1(loc).Text), "'", "''") & qut
 					Else
                         'UPGRADE_WARNING: オブジェクト Text1().Text の既定プロパティを解決できませんでした。
-                        bq = bq & fld & "=" & dq & Replace(Trim(Text1(loc).Text), "'", "''") & dq
+                        str = str & fld & "=" & qut & Replace(Trim(Text1(loc).Text), "'", "''") & qut
                     End If
 				End If
 			End If
 			trails = True
-            addck12_sql_where_1 = bq
+            addck12_sql_where_1 = str
     End Function
 
     Private Function sql_value(ByVal s As String, ByVal numfld As Boolean) As String
@@ -256,76 +256,76 @@ err_encode:
     End Function
 
     Private Function addckdt_sql_where_1(ByRef loc As Short, ByRef fld As String, ByRef numfld As Boolean, ByRef trails As Boolean) As String
-		Dim bq, dq As String
+		Dim str, qut As String
         ' Dates are compared as OLE Automation day numbers. DateValue drops any time of day.
-        Dim ew, tw As Double
+        Dim numed1, numed2 As Double
 		'日付検索
         addckdt_sql_where_1 = ""
 		'UPGRADE_WARNING: オブジェクト Check1().CheckState の既定プロパティを解決できませんでした。
 		If Check1(loc).CheckState = System.Windows.Forms.CheckState.Unchecked Then Exit Function
-		bq = ""
-		If trails Then bq = " and "
+		str = ""
+		If trails Then str = " and "
 		If numfld Then
-			dq = ""
+			qut = ""
 		Else
-			dq = "'"
+			qut = "'"
 		End If
 		'UPGRADE_WARNING: オブジェクト Check2().CheckState の既定プロパティを解決できませんでした。
         If Check2(loc).CheckState = System.Windows.Forms.CheckState.Checked Then
             'UPGRADE_WARNING: オブジェクト Text1().Text の既定プロパティを解決できませんでした。
-            ew = DateValue(Text1(loc).Text).ToOADate
+            numed1 = DateValue(Text1(loc).Text).ToOADate
             'UPGRADE_WARNING: オブジェクト Text2().Text の既定プロパティを解決できませんでした。
-            tw = DateValue(Text2(loc).Text).ToOADate + 1
+            numed2 = DateValue(Text2(loc).Text).ToOADate + 1
             'UPGRADE_WARNING: Format に新しい動作があります。 ヘルプをクリックしてください。
-            bq = bq & fld & ">=" & dq & VB6.Format(ew, "") & dq & " and "
+            str = str & fld & ">=" & qut & VB6.Format(numed1, "") & qut & " and "
             'UPGRADE_WARNING: Format に新しい動作があります。 ヘルプをクリックしてください。
-            bq = bq & fld & "<" & dq & VB6.Format(tw, "") & dq
+            str = str & fld & "<" & qut & VB6.Format(numed2, "") & qut
         Else
             'UPGRADE_WARNING: オブジェクト Text1().Text の既定プロパティを解決できませんでした。
-            ew = DateValue(Text1(loc).Text).ToOADate
+            numed1 = DateValue(Text1(loc).Text).ToOADate
             ' A single date covers one whole day. Day number 45000 gives ">=45000 and <45001".
-            tw = ew + 1
+            numed2 = numed1 + 1
             'UPGRADE_WARNING: Format に新しい動作があります。 ヘルプをクリックしてください。
-            bq = bq & fld & ">=" & dq & VB6.Format(ew, "") & dq & " and "
+            str = str & fld & ">=" & qut & VB6.Format(numed1, "") & qut & " and "
             'UPGRADE_WARNING: Format に新しい動作があります。 ヘルプをクリックしてください。
-            bq = bq & fld & "<" & dq & VB6.Format(tw, "") & dq
+            str = str & fld & "<" & qut & VB6.Format(numed2, "") & qut
         End If
 		trails = True
-        addckdt_sql_where_1 = bq
+        addckdt_sql_where_1 = str
     End Function
 
     Private Function addcb_sql_where_1(ByRef loc As Short, ByRef fld As String, ByRef numfld As Boolean, ByRef trails As Boolean) As String
-		Dim bq, dq As String
-		Dim tsq As String
+		Dim str, qut As String
+		Dim fvale As String
 		'コンボボックスの値検索
         addcb_sql_where_1 = ""
 		'UPGRADE_WARNING: オブジェクト Check1().CheckState の既定プロパティを解決できませんでした。
 		If Check1(loc).CheckState = System.Windows.Forms.CheckState.Unchecked Then Exit Function
-		bq = ""
-		If trails Then bq = " and "
+		str = ""
+		If trails Then str = " and "
 		If numfld Then
-			dq = ""
+			qut = ""
 		Else
-			dq = "'"
+			qut = "'"
 		End If
-        ' Only positions 4 and 7 set tsq. Position 4 uses the list index itself as the number.
+        ' Only positions 4 and 7 set fvale. Position 4 uses the list index itself as the number.
         ' Position 7 uses the text that ComboList gives for that index.
         Select Case loc
             Case 4 '造り分け
                 'UPGRADE_WARNING: オブジェクト Combo1().ItemData の既定プロパティを解決できませんでした。
                 'UPGRADE_WARNING: オブジェクト Combo1().ListIndex の既定プロパティを解決できませんでした。
                 'UPGRADE_WARNING: Format に新しい動作があります。 ヘルプをクリックしてください。
-                tsq = VB6.Format(Combo1(loc).SelectedIndex, "")
+                fvale = VB6.Format(Combo1(loc).SelectedIndex, "")
             Case 7
-                'UPGRADE_WARNING: オブジェクト tsq の既定プロパティを解決できませんでした。
+                'UPGRADE_WARNING: オブジェクト fvale の既定プロパティを解決できませんでした。
                 'UPGRADE_WARNING: オブジェクト Combo1().ListIndex の既定プロパティを解決できませんでした。
-                tsq = ComboList.hantei_naiyou(Combo1(loc).SelectedIndex, 1)
+                fvale = ComboList.hantei_naiyou(Combo1(loc).SelectedIndex, 1)
         End Select
 		'UPGRADE_WARNING: オブジェクト Combo1().ListIndex の既定プロパティを解決できませんでした。
-		'UPGRADE_WARNING: オブジェクト tsq の既定プロパティを解決できませんでした。
-		bq = bq & fld & "=" & dq & tsq & dq
+		'UPGRADE_WARNING: オブジェクト fvale の既定プロパティを解決できませんでした。
+		str = str & fld & "=" & qut & fvale & qut
 		trails = True
-        addcb_sql_where_1 = bq
+        addcb_sql_where_1 = str
     End Function
 
     ''' <summary>
