@@ -148,7 +148,7 @@ Friend Class frmAggregateExecuting2
             Xl.Sheet.Cells(4 + i, 2).Value = VB6.Format(vVdRP, "0.00")
             Xl.Sheet.Cells(4 + i, 1).Value = VB6.Format(vSosiSNo, "0")
 
-            t = VB6.Format(vKyuuNo, "0") '急速比率１～１３
+            t = vKyuuNo '急速比率１～１３
             If Seisekisho.lot_param(4) = 2 Then
                 If t >= 1 And t <= 13 Then
                     ' Series t writes to a column pair: t = 1 gives columns 32 and 33, and t = 13
