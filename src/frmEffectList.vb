@@ -69,7 +69,7 @@ Friend Class frmEffectList
 
                     If String.IsNullOrEmpty(Sk2Use) Then Exit Sub
 
-                    Msg_rc = MsgBox("現在のカーソル行データ [ Kishu:" & Kishu & " / LotTest:" & LotTest & " / Sk2Use:" & Sk2Use & " ] 全体を削除します。" & vbCrLf & "削除を行うと、復旧は出来ません。" & vbCrLf & "よろしいですか？", CType(MsgBoxStyle.YesNo, MsgBoxStyle), "削除確認")
+                    Msg_rc = MsgBox("現在のカーソル行データ [ Kishu:" & Kishu & " / LotTest:" & LotTest & " / Sk2Use:" & Sk2Use & " ] 全体を削除します。" & vbCrLf & "削除を行うと、復旧は出来ません。" & vbCrLf & "よろしいですか？", MsgBoxStyle.YesNo, "削除確認")
 
                     ' 6 is the Yes result of MsgBox.
                     If Msg_rc = 6 Then
@@ -112,7 +112,7 @@ Friend Class frmEffectList
                     SosiSNo = If(SosiSNo Is Nothing, String.Empty, SosiSNo.ToString)
                     If String.IsNullOrEmpty(SosiSNo) Then Exit Sub
 
-                    Msg_rc = MsgBox("現在のカーソル行データ [ Kishu:" & Kishu & " / LotTest:" & LotTest & " / SosiSNo:" & SosiSNo & " ] を削除します。" & vbCrLf & "削除を行うと、復旧は出来ません。" & vbCrLf & "よろしいですか？", CType(MsgBoxStyle.YesNo, MsgBoxStyle), "削除確認")
+                    Msg_rc = MsgBox("現在のカーソル行データ [ Kishu:" & Kishu & " / LotTest:" & LotTest & " / SosiSNo:" & SosiSNo & " ] を削除します。" & vbCrLf & "削除を行うと、復旧は出来ません。" & vbCrLf & "よろしいですか？", MsgBoxStyle.YesNo, "削除確認")
 
                     If Msg_rc = 6 Then
 
@@ -362,7 +362,7 @@ Friend Class frmEffectList
                     ot = ot & "----" & vbCrLf
                 End If
 
-                MsgBox(ot, CType(MsgBoxStyle.OkOnly, MsgBoxStyle), "日時表示")
+                MsgBox(ot, MsgBoxStyle.OkOnly, "日時表示")
         End Select
     End Sub
 
