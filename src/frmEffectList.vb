@@ -71,8 +71,7 @@ Friend Class frmEffectList
 
                     Msg_rc = MsgBox("現在のカーソル行データ [ Kishu:" & Kishu & " / LotTest:" & LotTest & " / Sk2Use:" & Sk2Use & " ] 全体を削除します。" & vbCrLf & "削除を行うと、復旧は出来ません。" & vbCrLf & "よろしいですか？", MsgBoxStyle.YesNo, "削除確認")
 
-                    ' 6 is the Yes result of MsgBox.
-                    If Msg_rc = 6 Then
+                    If Msg_rc = MsgBoxResult.Yes Then
 
                         ' Only the lot keys are set, with Sk2Use and no SosiSNo, so this delete is
                         ' keyed on the lot as a whole, as the confirmation text states.
@@ -114,7 +113,7 @@ Friend Class frmEffectList
 
                     Msg_rc = MsgBox("現在のカーソル行データ [ Kishu:" & Kishu & " / LotTest:" & LotTest & " / SosiSNo:" & SosiSNo & " ] を削除します。" & vbCrLf & "削除を行うと、復旧は出来ません。" & vbCrLf & "よろしいですか？", MsgBoxStyle.YesNo, "削除確認")
 
-                    If Msg_rc = 6 Then
+                    If Msg_rc = MsgBoxResult.Yes Then
 
                         Dim param As New EffectParameter(True)
                         param.Kishu = TypeConverterUtil.ToString(Kishu, "")
