@@ -506,9 +506,7 @@ Friend Class frmEffectList
     End Sub
 
     Private Sub InitGrid()
-        Dim grd As CsDataGridView = fpSpread1
-        GridSetting(grd)
-        fpSpread1 = grd
+        GridSetting(fpSpread1)
     End Sub
 
     Private Sub GridSetting(ByRef grd As CsDataGridView)

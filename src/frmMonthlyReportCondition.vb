@@ -362,14 +362,11 @@ file_in_err:
             Dim the_month_last As Double = the_first_last.ToOADate
             Dim the_month_last_true As DateTime = DateTime.FromOADate(the_month_last - 1)
 
-            Dim month_info_in_year As Nullable(Of Integer) = the_month.Year
-            Dim month_info_in_month As Nullable(Of Integer) = the_month.Month
+            condition.MonthInfoInYear = the_month.Year
+            condition.MonthInfoInMonth = the_month.Month
             ' Difference of two OLE Automation dates that are whole days apart. For example,
             ' October gives 31 and February 2016 gives 29.
-            Dim month_info_in_max_day_num As Nullable(Of Integer) = CType(the_month_last - the_month_first, Short)
-            condition.MonthInfoInYear = month_info_in_year
-            condition.MonthInfoInMonth = month_info_in_month
-            condition.MonthInfoInDayCount = month_info_in_max_day_num
+            condition.MonthInfoInDayCount = CType(the_month_last - the_month_first, Short)
 
             '| group by
             Dim group_by As String = String.Join(",", condition.GroupByList)
@@ -381,11 +378,10 @@ file_in_err:
 
             ' 検索数量の設定  外側のselect文　数の取得にたぶん使われている。 Monthly_data_IO.vb内　get_countというprivate関数内の変数コマンドに値が入る
             '| ここkishuのみ限定で検索時間の短縮
-            Dim condition_string As String = month_condition_string
             Dim select_part As Short = 0
             ' Counts the distinct combinations of the grouping fields within the month, not the
             ' records.
-            condition.CountSQL = "select count(*) from (select kishu from Effect where " & condition_string & sql_tail & " )" ''' maybe fast
+            condition.CountSQL = "select count(*) from (select kishu from Effect where " & month_condition_string & sql_tail & " )" ''' maybe fast
 
             Dim select_string As Object = group_by & ",DateStart"
             ' No group by here, so one row comes back per matching record, with DateStart after

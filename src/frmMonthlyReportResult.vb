@@ -48,8 +48,7 @@ Partial Friend Class frmMonthlyReportResult
         ' Index follows the designer's SetIndex: 0 hidden count, 1 stop, 2 save, 3 append, 4
         ' close.
         Dim Index As Short = Command1.GetIndex(eventSender)
-        Dim flag, ii, recnum As Integer
-        Dim s As String
+        Dim flag, recnum As Integer
         Select Case Index
             Case 0
                 recnum = get_recnum(Database)
@@ -59,9 +58,8 @@ Partial Friend Class frmMonthlyReportResult
                     MsgBox("該当レコードの件数取得に失敗しました。", vbOKOnly, "レコード件数取得")
                     Exit Sub
                 End If
-                ii = recnum
-                Label2(2).Text = VB6.Format(ii)
-                If ii = 0 Then
+                Label2(2).Text = VB6.Format(recnum)
+                If recnum = 0 Then
                     Now_on_search = 0
                     MsgBox("該当レコードは存在しませんでした。", vbOKOnly, "レコード件数取得")
                     Exit Sub
@@ -93,8 +91,7 @@ Partial Friend Class frmMonthlyReportResult
                     Else
                         ' Dir with the Directory attribute returns "" when nothing exists there,
                         ' so a path that has gone falls back to APP_PATH.
-                        s = Dir(frmSearchResult_path, FileAttribute.Directory)
-                        If s <> "" Then
+                        If Dir(frmSearchResult_path, FileAttribute.Directory) <> "" Then
                             CommonDialog1Open.InitialDirectory = frmSearchResult_path
                             CommonDialog1Save.InitialDirectory = frmSearchResult_path
                         Else
@@ -147,8 +144,7 @@ SaveErrRetry:
                         CommonDialog1Open.InitialDirectory = APP_PATH
                         CommonDialog1Save.InitialDirectory = APP_PATH
                     Else
-                        s = Dir(frmSearchResult_path, FileAttribute.Directory)
-                        If s <> "" Then
+                        If Dir(frmSearchResult_path, FileAttribute.Directory) <> "" Then
                             CommonDialog1Open.InitialDirectory = frmSearchResult_path
                             CommonDialog1Save.InitialDirectory = frmSearchResult_path
                         Else
@@ -342,10 +338,9 @@ AppendErrRetry:
 
         get_recnum = -1
 
-        Dim sql As String = DisplayCondition.CountSQL
         ' The count is expected in the first cell of the first row, as text, and is compared and
         ' returned through implicit numeric conversion.
-        Dim table As List(Of List(Of String)) = dao.SelectRawSql(sql, True)
+        Dim table As List(Of List(Of String)) = dao.SelectRawSql(DisplayCondition.CountSQL, True)
 
         ' An empty result, or a count of zero or less, returns 0 so the caller reports no records.
         If table Is Nothing OrElse Not table.Any() OrElse table(0)(0) <= 0 Then
@@ -439,7 +434,7 @@ AppendErrRetry:
     Private Sub write_ss_data(ByRef dt1 As List(Of String), ByRef flds As Integer, ByRef loc_Renamed As Integer, ByRef rwmax As Integer)
 
         Dim k As Integer
-        Dim dt2, dt3 As Object
+        Dim dt2 As Object
 
         For rcnt As Integer = 0 To rwmax - 1 Step 1
             For k = 0 To flds - 1 Step 1
@@ -448,8 +443,7 @@ AppendErrRetry:
             Next
             If k > flds Then
                 dt2 = VB6.Format(dt1(flds), "")
-                dt3 = dt2
-                vaSpread1.Item(flds + loc_Renamed, rcnt - 1).Value = dt3
+                vaSpread1.Item(flds + loc_Renamed, rcnt - 1).Value = dt2
                 Exit For
             End If
         Next
