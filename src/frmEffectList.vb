@@ -143,22 +143,22 @@ Friend Class frmEffectList
                     Kishu = If(Kishu Is Nothing, String.Empty, Kishu.ToString)
 
                     If String.IsNullOrEmpty(Kishu) Then Exit Sub
-                    LotMaker = fpSpread1(1, Row).Value
-                    LotMaker = If(LotMaker Is Nothing, String.Empty, LotMaker.ToString)
-
-                    If String.IsNullOrEmpty(LotMaker) Then Exit Sub
-                    LotTest = fpSpread1(2, Row).Value
-                    LotTest = If(LotTest Is Nothing, String.Empty, LotTest.ToString)
-
-                    If String.IsNullOrEmpty(LotTest) Then Exit Sub
-                    Sk2Use = fpSpread1(3, Row).Value
-                    Sk2Use = If(Sk2Use Is Nothing, String.Empty, Sk2Use.ToString)
-
-                    If String.IsNullOrEmpty(Sk2Use) Then Exit Sub
-                    Dim Kishuprint = fpSpread1(4, Row).Value
+                    Dim Kishuprint = fpSpread1(1, Row).Value
                     Kishuprint = If(Kishuprint Is Nothing, String.Empty, Kishuprint.ToString)
 
                     If String.IsNullOrEmpty(Kishuprint) Then Exit Sub
+                    LotMaker = fpSpread1(2, Row).Value
+                    LotMaker = If(LotMaker Is Nothing, String.Empty, LotMaker.ToString)
+
+                    If String.IsNullOrEmpty(LotMaker) Then Exit Sub
+                    LotTest = fpSpread1(3, Row).Value
+                    LotTest = If(LotTest Is Nothing, String.Empty, LotTest.ToString)
+
+                    If String.IsNullOrEmpty(LotTest) Then Exit Sub
+                    Sk2Use = fpSpread1(4, Row).Value
+                    Sk2Use = If(Sk2Use Is Nothing, String.Empty, Sk2Use.ToString)
+
+                    If String.IsNullOrEmpty(Sk2Use) Then Exit Sub
                     ' Column 10 of the lot view is Max(VdUpdateVer).
                     Dim VdUpdateVer = fpSpread1(10, Row).Value
                     VdUpdateVer = If(VdUpdateVer Is Nothing, String.Empty, VdUpdateVer.ToString)
@@ -167,10 +167,10 @@ Friend Class frmEffectList
                     ' The chosen lot is passed back through the Label3 captions of the calling
                     ' form's default instance.
                     frmPerformanceInput.Label3(0).Text = Kishu
-                    frmPerformanceInput.Label3(1).Text = LotMaker
-                    frmPerformanceInput.Label3(2).Text = LotTest
-                    frmPerformanceInput.Label3(3).Text = Sk2Use
-                    frmPerformanceInput.Label3(4).Text = Kishuprint
+                    frmPerformanceInput.Label3(1).Text = Kishuprint
+                    frmPerformanceInput.Label3(2).Text = LotMaker
+                    frmPerformanceInput.Label3(3).Text = LotTest
+                    frmPerformanceInput.Label3(4).Text = Sk2Use
                     frmPerformanceInput.Label3(5).Text = VdUpdateVer
                     Me.Close()
                 End If
@@ -185,31 +185,31 @@ Friend Class frmEffectList
                     Kishu = If(Kishu Is Nothing, String.Empty, Kishu.ToString)
 
                     If String.IsNullOrEmpty(Kishu) Then Exit Sub
-                    LotMaker = fpSpread1(1, Row).Value
-                    LotMaker = If(LotMaker Is Nothing, String.Empty, LotMaker.ToString)
-
-                    If String.IsNullOrEmpty(LotMaker) Then Exit Sub
-                    LotTest = fpSpread1(2, Row).Value
-                    LotTest = If(LotTest Is Nothing, String.Empty, LotTest.ToString)
-
-                    If String.IsNullOrEmpty(LotTest) Then Exit Sub
-                    Sk2Use = fpSpread1(3, Row).Value
-                    Sk2Use = If(Sk2Use Is Nothing, String.Empty, Sk2Use.ToString)
-
-                    If String.IsNullOrEmpty(Sk2Use) Then Exit Sub
-                    Dim Kishuprint = fpSpread1(4, Row).Value
+                    Dim Kishuprint = fpSpread1(1, Row).Value
                     Kishuprint = If(Kishuprint Is Nothing, String.Empty, Kishuprint.ToString)
 
                     If String.IsNullOrEmpty(Kishuprint) Then Exit Sub
+                    LotMaker = fpSpread1(2, Row).Value
+                    LotMaker = If(LotMaker Is Nothing, String.Empty, LotMaker.ToString)
+
+                    If String.IsNullOrEmpty(LotMaker) Then Exit Sub
+                    LotTest = fpSpread1(3, Row).Value
+                    LotTest = If(LotTest Is Nothing, String.Empty, LotTest.ToString)
+
+                    If String.IsNullOrEmpty(LotTest) Then Exit Sub
+                    Sk2Use = fpSpread1(4, Row).Value
+                    Sk2Use = If(Sk2Use Is Nothing, String.Empty, Sk2Use.ToString)
+
+                    If String.IsNullOrEmpty(Sk2Use) Then Exit Sub
                     Dim VdUpdateVer = fpSpread1(10, Row).Value
                     VdUpdateVer = If(VdUpdateVer Is Nothing, String.Empty, VdUpdateVer.ToString)
 
                     If String.IsNullOrEmpty(VdUpdateVer) Then Exit Sub
                     frmPerformanceInput2.Label3(0).Text = Kishu
-                    frmPerformanceInput2.Label3(1).Text = LotMaker
-                    frmPerformanceInput2.Label3(2).Text = LotTest
-                    frmPerformanceInput2.Label3(3).Text = Sk2Use
-                    frmPerformanceInput2.Label3(4).Text = Kishuprint
+                    frmPerformanceInput2.Label3(1).Text = Kishuprint
+                    frmPerformanceInput2.Label3(2).Text = LotMaker
+                    frmPerformanceInput2.Label3(3).Text = LotTest
+                    frmPerformanceInput2.Label3(4).Text = Sk2Use
                     frmPerformanceInput2.Label3(5).Text = VdUpdateVer
                     Me.Close()
                 End If
@@ -238,14 +238,14 @@ Friend Class frmEffectList
                     LotTest = If(LotTest Is Nothing, String.Empty, LotTest.ToString)
 
                     If String.IsNullOrEmpty(LotTest) Then Exit Sub
-                    SosiSNo = fpSpread1(4, Row).Value
-                    SosiSNo = If(SosiSNo Is Nothing, String.Empty, SosiSNo.ToString)
+                    Sk2Use = fpSpread1(4, Row).Value
+                    Sk2Use = If(Sk2Use Is Nothing, String.Empty, Sk2Use.ToString)
 
-                    If String.IsNullOrEmpty(SosiSNo) Then Exit Sub
+                    If String.IsNullOrEmpty(Sk2Use) Then Exit Sub
                     Line_Kishu = Kishu
                     Line_LotMaker = LotMaker
                     Line_LotTest = LotTest
-                    Line_LotSk = SosiSNo
+                    Line_LotSk = Sk2Use
                     Lot_mode = False
                     txtTitle.Text = "実績テーブル"
                     data_select(True)
