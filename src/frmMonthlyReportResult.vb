@@ -363,17 +363,17 @@ AppendErrRetry:
         If effectList Is Nothing OrElse Not effectList.Any() Then Exit Function
 
         ' Row i of the grid is group i, in the order GetGroupByList returns them.
-        Dim fileChangeList As List(Of System.Linq.IGrouping(Of String, Logic.Entity.EffectEntity)) = EffectLogic.GetGroupByList(effectList, DisplayCondition.GroupByList)
+        Dim groupingList As List(Of System.Linq.IGrouping(Of String, Logic.Entity.EffectEntity)) = EffectLogic.GetGroupByList(effectList, DisplayCondition.GroupByList)
 
         vaSpread1.SuspendLayout()
 
         Dim value As Object
 
-        For i As Integer = 0 To fileChangeList.Count - 1 Step 1
+        For i As Integer = 0 To groupingList.Count - 1 Step 1
             For columnCount As Integer = 0 To DisplayCondition.DisplayParamList.Count - 1 Step 1
                 Dim displayParam As DisplayConditionType.DISPLAY_PARAM = DisplayCondition.DisplayParamList(columnCount)
                 If displayParam.FieldName = "MONTH_SUM" Then
-                    value = fileChangeList(i).Count
+                    value = groupingList(i).Count
                 ElseIf displayParam.FieldName.StartsWith(ConstUtil.MonthInfoDayColumnName) Then
                     ' The day number is the column name with the day prefix removed, e.g. prefix
                     ' followed by "15" gives day 15.
@@ -384,9 +384,9 @@ AppendErrRetry:
                     Dim comparing As DateTime = comparing1DayBefore.AddDays(1)
                     ' DateStart is an OLE Automation date. A midnight converts to a whole number
                     ' n, so the window is n <= DateStart < n + 1.
-                    Dim monthEffect As List(Of Logic.Entity.EffectEntity) = fileChangeList(i).Where(Function(effect) effect.DateStart >= comparing1DayBefore.ToOADate AndAlso effect.DateStart < comparing.ToOADate).ToList()
-                    If monthEffect.Any() AndAlso monthEffect.Count > 0 Then
-                        value = monthEffect.Count
+                    Dim dayEffect As List(Of Logic.Entity.EffectEntity) = groupingList(i).Where(Function(effect) effect.DateStart >= comparing1DayBefore.ToOADate AndAlso effect.DateStart < comparing.ToOADate).ToList()
+                    If dayEffect.Any() AndAlso dayEffect.Count > 0 Then
+                        value = dayEffect.Count
                     Else
                         ' Days without events are left blank rather than shown as 0.
                         value = Nothing
@@ -395,7 +395,7 @@ AppendErrRetry:
                 Else
                     ' FieldName must match an EffectEntity property name exactly. The value comes
                     ' from the group's first entity, so it should be uniform within the group.
-                    value = GetType(VBCommon.Logic.Entity.EffectEntity).GetProperty(displayParam.FieldName).GetValue(fileChangeList(i).First())
+                    value = GetType(VBCommon.Logic.Entity.EffectEntity).GetProperty(displayParam.FieldName).GetValue(groupingList(i).First())
                 End If
 
                 If Not value Is Nothing Then
@@ -431,7 +431,7 @@ AppendErrRetry:
         vaSpread1.Refresh()
     End Function
 
-    Private Sub write_ss_data(ByRef dt1 As List(Of String), ByRef flds As Integer, ByRef loc_Renamed As Integer, ByRef rwmax As Integer)
+    Private Sub write_ss_data(ByRef dt1 As List(Of String), ByRef flds As Integer, ByRef loc As Integer, ByRef rwmax As Integer)
 
         Dim k As Integer
         Dim dt2 As Object
@@ -443,7 +443,7 @@ AppendErrRetry:
             Next
             If k > flds Then
                 dt2 = VB6.Format(dt1(flds), "")
-                vaSpread1.Item(flds + loc_Renamed, rcnt - 1).Value = dt2
+                vaSpread1.Item(flds + loc, rcnt - 1).Value = dt2
                 Exit For
             End If
         Next

@@ -4,7 +4,7 @@ Imports Microsoft.VisualBasic.Compatibility
 Friend Class frmSystemSetting
     Inherits System.Windows.Forms.Form
     Private Const lblDefaultCsvBackupFolderTextFormat As String = "※設定なし時の設定値：{0}"
-    Private Sub Command_Click(eventSender As Object, eventArgs As EventArgs) Handles cmdOk.Click
+    Private Sub cmdOk_Click(eventSender As Object, eventArgs As EventArgs) Handles cmdOk.Click
         Dim msg As String = Nothing
         If Not VBCommon.Util.InputCheck.CheckDirectory(txtBackupDir.Text, "CSVバックアップフォルダ", False, msg) Then
             MsgBox(msg, MsgBoxStyle.OkOnly, "入力確認")
@@ -29,7 +29,7 @@ Friend Class frmSystemSetting
         Me.Close()
     End Sub
 
-    Private Sub Command2_Click(eventSender As Object, eventArgs As EventArgs) Handles cmdBackupDir.Click
+    Private Sub cmdBackupDir_Click(eventSender As Object, eventArgs As EventArgs) Handles cmdBackupDir.Click
         ' frmFolderSelect takes its title and start path from these shared variables, so set them
         ' before ShowDialog.
         frmFolderSelect_title = "ＣＳＶファイルバックアップパス"
