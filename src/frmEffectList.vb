@@ -215,9 +215,8 @@ Friend Class frmEffectList
                 End If
 
 
-                ' In the lot view column 4 holds Sk2Use, not an element number. It is kept in
-                ' Line_LotSk and becomes the Sk2Use filter when data_select builds the record
-                ' view.
+                ' In the lot view column 4 holds Sk2Use. It is kept in Line_LotSk and becomes
+                ' the Sk2Use filter when data_select builds the record view.
                 If Lot_mode Then
                     '項目変更
                     '前確定
