@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Record search (issue 7): frmEffectSearchCondition opened from the menu, its date dialog and
+''' Record search: frmEffectSearchCondition opened from the menu, its date dialog and
 ''' criteria files, and frmSearchResult's count, fill, stop, sort and CSV files.
 ''' </summary>
 Public Class SearchTests
