@@ -9,8 +9,8 @@ Namespace VBCommon.Dao
     Public Class JyoukenDao
         Inherits BaseDao(Of JyoukenEntity)
 
-        Public Sub New(ByVal database As Database, ByVal programId As String)
-            MyBase.New(database, programId, "JYOUKEN")
+        Public Sub New(ByVal database As Database, ByVal callerName As String)
+            MyBase.New(database, callerName, "JYOUKEN")
         End Sub
 
         ''' <summary>Per Kishu (matching the parameter, or all), its highest UpdateVer; only Kishu and UpdateVer are filled.</summary>

@@ -36,8 +36,8 @@ Namespace VBCommon.Logic
         Private Sub New()
         End Sub
 
-        Public Shared Function get_JyoukenDao(ByVal database As Database, ByVal name As String) As JyoukenDao
-            Return New JyoukenDao(database, name)
+        Public Shared Function get_JyoukenDao(ByVal database As Database, ByVal callerName As String) As JyoukenDao
+            Return New JyoukenDao(database, callerName)
         End Function
     End Class
 End Namespace
