@@ -62,8 +62,7 @@ Namespace VBCommon.Util
         End Function
 
         Public Shared Function ToDouble(ByVal value As Object, ByVal defaultValue As Double) As Double
-            Dim d = ToNullableDouble(value, Nothing)
-            Return If(d, defaultValue)
+            Return If(ToNullableDouble(value, Nothing), defaultValue)
         End Function
 
         Public Shared Function ToNullableDouble(ByVal value As Object, ByVal defaultValue As Double?) As Double?
