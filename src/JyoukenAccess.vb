@@ -1304,7 +1304,7 @@ Module JyoukenAccess
         Dim dt1 As JYOUKEN_TYPE = New JYOUKEN_TYPE
         Dim jykdao As VBCommon.Dao.JyoukenDao
 
-        jykdao = VBCommon.Logic.JyoukenLogic.get_JyoukenDao(db, programId)
+        jykdao = VBCommon.Logic.JyoukenLogic.JyoukenDao(db, programId)
         ' Allocates OptionHard.Sw and Sk1 before decode_jyouken_com writes into them.
         dt1.Initialize()
         ss.ClearText()
@@ -1407,7 +1407,7 @@ Module JyoukenAccess
         Dim rec As VBCommon.Logic.Entity.JyoukenEntity
         Dim updms As String
 
-        jykdao = VBCommon.Logic.JyoukenLogic.get_JyoukenDao(db, programId)
+        jykdao = VBCommon.Logic.JyoukenLogic.JyoukenDao(db, programId)
         ' Cleared first, so the caller receives an empty structure when nothing is found.
         clear_jyouken(jk)
         ' The model name is trimmed before every lookup.
@@ -1435,7 +1435,7 @@ Module JyoukenAccess
         Dim jykdao As VBCommon.Dao.JyoukenDao
         Dim rec As Object
 
-        jykdao = VBCommon.Logic.JyoukenLogic.get_JyoukenDao(db, programId)
+        jykdao = VBCommon.Logic.JyoukenLogic.JyoukenDao(db, programId)
         ' Cleared first, as in get_jyouken_kishu.
         clear_jyouken(jk)
         ' ver is converted to a number, with 0 given as the fallback, before the lookup.
@@ -1450,7 +1450,7 @@ Module JyoukenAccess
         Dim jykdao As VBCommon.Dao.JyoukenDao
         Dim lCount As Integer
 
-        jykdao = VBCommon.Logic.JyoukenLogic.get_JyoukenDao(db, programId)
+        jykdao = VBCommon.Logic.JyoukenLogic.JyoukenDao(db, programId)
         ret = False
         ' Counts rows of any version. True means at least one version exists for the trimmed model
         ' name.
@@ -1474,7 +1474,7 @@ Module JyoukenAccess
         Dim dtUpdateVerKey As String
         Dim jykdao As VBCommon.Dao.JyoukenDao
 
-        jykdao = VBCommon.Logic.JyoukenLogic.get_JyoukenDao(db, programId)
+        jykdao = VBCommon.Logic.JyoukenLogic.JyoukenDao(db, programId)
         ret = False
         Dim upvers As List(Of VBCommon.Logic.Entity.JyoukenEntity)
         ' 指定機種の尤も大きな更新年月日を探す
@@ -1885,7 +1885,7 @@ Module JyoukenAccess
     Public Function getJyokenIchiranData(ByVal db As VBCommon.Util.Database, ByVal programId As String) As List(Of VBCommon.Logic.Entity.JyoukenEntity)
 
         ' 測定条件ＤＡＯの取得
-        Dim jykDao As VBCommon.Dao.JyoukenDao = VBCommon.Logic.JyoukenLogic.get_JyoukenDao(db, programId)
+        Dim jykDao As VBCommon.Dao.JyoukenDao = VBCommon.Logic.JyoukenLogic.JyoukenDao(db, programId)
         ' Rows are sorted by model, then by version in ascending order.
         Dim param As New VBCommon.Logic.Parameter.JyoukenParameter()
         param.SortList = New List(Of VBCommon.Logic.Parameter.BaseParameter.SortParameter)()

@@ -84,7 +84,7 @@ Module NormalDefine
         ' exception reaching here closes the form, is logged and shows the log path (neither when
         ' the log itself could not be created), and the sub then returns normally.
         Try
-            log = New LogWriter(get_ErrorLogPath(KidoProject), AppConfig.LogLevel)
+            log = New LogWriter(ErrorLogPath(KidoProject), AppConfig.LogLevel)
             frm.ShowDialog()
         Catch ex As Exception
             frm.Close()

@@ -84,7 +84,7 @@ Friend Class frmAggregateExecuting
     ''' エクセルの計算実行
     ''' </summary>
 	Private Sub run_excel_calc()
-        Dim EffectDao As EffectDao = EffectLogic.get_EffectDao(NormalDefine.Database, Me.Name)
+        Dim EffectDao As EffectDao = EffectLogic.EffectDao(NormalDefine.Database, Me.Name)
 		Dim ret As Boolean
 		Dim rng_rw, rng_clm As Integer
 		Dim max, value As Double

@@ -71,7 +71,7 @@ Friend Class frmAggregateExecuting2
         Dim where_sql As String
         Dim kaisu(14) As Integer
         Dim t As Short
-        Dim EffectDao As EffectDao = Logic.EffectLogic.get_EffectDao(NormalDefine.Database, Me.Name)
+        Dim EffectDao As EffectDao = Logic.EffectLogic.EffectDao(NormalDefine.Database, Me.Name)
 
         On Error GoTo err_
 

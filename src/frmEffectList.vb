@@ -39,7 +39,7 @@ Friend Class frmEffectList
         Dim Row As Integer
         Dim Kishu, LotMaker, LotTest, Sk2Use, SosiSNo As Object
         Dim Mes(10) As String, ot As String
-        Dim effDao As EffectDao = EffectLogic.get_EffectDao(NormalDefine.Database, Name)
+        Dim effDao As EffectDao = EffectLogic.EffectDao(NormalDefine.Database, Name)
 
         Select Case Index
             Case 0 '閉じる
@@ -388,7 +388,7 @@ Friend Class frmEffectList
     ''' choice.
     ''' </summary>
     Private Sub data_select(ByVal isClear As Boolean)
-        Dim effDao As EffectDao = EffectLogic.get_EffectDao(NormalDefine.Database, Name)
+        Dim effDao As EffectDao = EffectLogic.EffectDao(NormalDefine.Database, Name)
         Dim rsc As Integer
         Dim rec As Integer
         Dim ar As List(Of List(Of String))

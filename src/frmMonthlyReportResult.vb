@@ -334,7 +334,7 @@ AppendErrRetry:
 
     Private Function get_recnum(ByRef db As Util.Database) As Integer
 
-        Dim dao As EffectDao = EffectLogic.get_EffectDao(db, Me.Name)
+        Dim dao As EffectDao = EffectLogic.EffectDao(db, Me.Name)
 
         get_recnum = -1
 
@@ -355,7 +355,7 @@ AppendErrRetry:
     End Function
 
     Private Function get_lists(ByRef db As Util.Database) As Integer
-        Dim dao As EffectDao = EffectLogic.get_EffectDao(db, Me.Name)
+        Dim dao As EffectDao = EffectLogic.EffectDao(db, Me.Name)
         ' Stays -1 on an empty result or a stop; 0 only when every group was written.
         get_lists = -1
         Label2(0).Text = "分類リスト取得中"

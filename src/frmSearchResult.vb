@@ -294,7 +294,7 @@ ERROR_RTN2_2:
         '   戻り値: 0以上 該当するレコード数（キーに対する更新件数）
         '-----------------------------------------------------------------------------------------------------------------------
 
-        Dim logicDao = EffectLogic.get_EffectDao(db, Me.Name)
+        Dim logicDao = EffectLogic.EffectDao(db, Me.Name)
 
         Dim sql As String = DisplayCondition.CountSQL
 
@@ -313,7 +313,7 @@ ERROR_RTN2_2:
     End Function
 
     Private Function getDisplayData(ByRef db As Database) As List(Of IGrouping(Of String, EffectEntity))
-        Dim logicDao = EffectLogic.get_EffectDao(db, Me.Name)
+        Dim logicDao = EffectLogic.EffectDao(db, Me.Name)
 
         Dim sql As String = DisplayCondition.MainSQL
 

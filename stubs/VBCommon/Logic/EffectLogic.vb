@@ -11,9 +11,11 @@ Namespace VBCommon.Logic
         Private Sub New()
         End Sub
 
-        Public Shared Function get_EffectDao(ByVal database As Database, ByVal callerName As String) As EffectDao
-            Return New EffectDao(database, callerName)
-        End Function
+        Public Shared ReadOnly Property EffectDao(ByVal database As Database, ByVal callerName As String) As Dao.EffectDao
+            Get
+                Return New Dao.EffectDao(database, callerName)
+            End Get
+        End Property
 
         ''' <summary>
         ''' Groups the entities by the values of the named properties (key: the values joined with a
@@ -36,8 +38,10 @@ Namespace VBCommon.Logic
         Private Sub New()
         End Sub
 
-        Public Shared Function get_JyoukenDao(ByVal database As Database, ByVal callerName As String) As JyoukenDao
-            Return New JyoukenDao(database, callerName)
-        End Function
+        Public Shared ReadOnly Property JyoukenDao(ByVal database As Database, ByVal callerName As String) As Dao.JyoukenDao
+            Get
+                Return New Dao.JyoukenDao(database, callerName)
+            End Get
+        End Property
     End Class
 End Namespace

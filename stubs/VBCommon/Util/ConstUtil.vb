@@ -27,8 +27,10 @@ Namespace VBCommon.Util
         End Property
 
         ''' <summary>Error log file of a program, in the log folder.</summary>
-        Public Shared Function get_ErrorLogPath(ByVal project As ProjectEnum) As String
-            Return Path.Combine(AppConfig.LogFolder, "Error_" & project.ToString() & ".log")
-        End Function
+        Public Shared ReadOnly Property ErrorLogPath(ByVal project As ProjectEnum) As String
+            Get
+                Return Path.Combine(AppConfig.LogFolder, "Error_" & project.ToString() & ".log")
+            End Get
+        End Property
     End Class
 End Namespace
