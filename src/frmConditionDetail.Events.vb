@@ -2,8 +2,6 @@ Option Strict Off
 Option Explicit On
 
 Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
-Imports VBCommon.AppManager
-Imports VBCommon.Definition
 
 Partial Friend Class frmConditionDetail
 	Inherits System.Windows.Forms.Form

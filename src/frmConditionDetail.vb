@@ -1,11 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Imports ServerView.CmnModule
 Imports VBCommon.Control.Grid
-Imports VBCommon.toLongDate
-Imports VBCommon.ReopjoProc
-Imports VBCommon.JoinProc
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Friend Class frmConditionDetail

@@ -1,4 +1,4 @@
-Imports VBCommon.Utility
+Imports VBCommon.Util
 
 <Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Friend Class frmEffectAggregateCondition

@@ -1,8 +1,7 @@
 Option Explicit On
 
-Imports VBCommon.NormalDefine
+Imports ServerView.NormalDefine
 
-Imports ModDefine.MonthlyReport
 Imports VBCommon
 Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 ''' <summary>

@@ -1,7 +1,5 @@
 Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 Imports VBCommon.Control.Grid.CsDataGridView
-Imports VBCommon.Constants
-Imports VBCommon.Super.Constants.GRID_FORDER_TYPE
 Imports VBCommon.Logic
 Imports VBCommon.Util
 Imports VBCommon.Dao
