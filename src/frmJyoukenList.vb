@@ -178,10 +178,10 @@ Friend Class frmJyoukenList
         Dim targets = GetType(JyoukenEntity).GetProperties()
 
         For Each target In targets
-            Dim align = ContentAlignment.MiddleLeft
+            Dim align = DataGridViewContentAlignment.MiddleLeft
             ' Non-string properties are right-aligned as numbers.
             If Not GetType(String).Equals(target.PropertyType) Then
-                align = ContentAlignment.MiddleRight
+                align = DataGridViewContentAlignment.MiddleRight
             End If
 
             fpSpread1.Columns.Add(CsDataGridView.CreateGridViewTextBoxColumn(
