@@ -1,5 +1,3 @@
-Imports VBCommon.Util
-
 <Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Friend Class frmEffectAggregateCondition
     Inherits System.Windows.Forms.Form

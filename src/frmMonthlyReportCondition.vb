@@ -1,7 +1,5 @@
 Option Explicit On
 
-Imports ServerView.NormalDefine
-
 Imports VBCommon
 Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 ''' <summary>
